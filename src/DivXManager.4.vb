@@ -1,0 +1,669 @@
+Imports System.Collections.ObjectModel
+Imports System.Drawing.Graphics
+Imports System.IO
+
+Partial Public Class DivXManager
+    Inherits System.Windows.Forms.Form
+
+    Private pd_wait As New ProgressDialog("")
+
+    ''' <summary>
+    ''' These threads are only created here, and each Thread object can be started once.
+    ''' </summary>
+    Private thread_monitorFilmsAvailibility As New Threading.Thread(AddressOf MonitorFilmsAvailable)
+    Private thread_monitorNewNotifications As New Threading.Thread(AddressOf MonitorNewNotifications)
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+#Region "GESTION DES FILMS"
+
+    Private Sub AfficherLaFicheDeCeFilmSurAllocineToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        If Me.LV_Films.SelectedItems.Count = 0 Then Exit Sub
+        Dim wFilm As Film = GetFilmForListViewItem(Me.LV_Films.SelectedItems(0))
+
+        ' "inconnu" marks a film with no linked page. Any other value is handed to the shell as a
+        ' URL.
+        If wFilm.URLAllocine = "inconnu" Then
+            MessageBox.Show("Désolé, ce film n'est pas relié à une fiche Allocine." & vbCrLf & "Avez-vous recherché les informations sur ce film ?", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Else
+            Try
+                ' A failure to open the page is reported to the user instead of being thrown.
+                Process.Start(wFilm.URLAllocine)
+            Catch ex As Exception
+                MessageBox.Show("Impossible d'ouvir l'URL Allocine du film:" & vbCrLf & wFilm.URLAllocine, " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            End Try
+        End If
+    End Sub
+
+    Private Sub GérerMesGenresToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim wGestionnaireGenres As New GestionnaireGenres(Me)
+        wGestionnaireGenres.ShowDialog()
+    End Sub
+
+    Private Sub DivXCoverToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        ' All these menu actions refuse to run on an empty collection and warn instead.
+        If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
+
+        SetModeAffichageFilms_DivXCover_thread()
+    End Sub
+
+    Private Sub EtatDeLectureToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
+
+        SetModeAffichageFilms_EtatLecture()
+    End Sub
+
+#End Region
+
+#Region "MENU GAUCHE"
+
+    Private Sub OrganiserAutomatiquementMesFilmsEnSousdossiersDeGenreToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
+
+        Dim f As New OrganiserFilmsDossiersGenres(Me, False)
+        f.ShowDialog()
+
+        ' The collection is reloaded only when the dialog reports that files were moved.
+        If f.updateIsRequired = True Then
+            GetFilmsInAllCollections_thread()
+            Exit Sub
+        End If
+    End Sub
+
+    Private Sub AnnulerLaRechercheToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        If films.Count = 0 Then Exit Sub
+        DisplayAllFilmsInMainView_thread()
+    End Sub
+
+    Private Sub DivXBestofToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        ' Both the loaded films and the visible list must be non-empty before the best-of dialog
+        ' opens.
+        If films.Count = 0 Or Me.LV_Films.Items.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
+
+        Dim wDivxBestOf As New DivXBestOf
+        wDivxBestOf.ShowDialog()
+        ' An empty result leaves the current list unchanged.
+        If wDivxBestOf.filmsToDisplay.Count > 0 Then
+            DisplayTheseFilms(wDivxBestOf.filmsToDisplay)
+        End If
+
+
+    End Sub
+
+#End Region
+
+#Region "MENU DROITE"
+
+    Private Sub ExporterMaListeDesFilmsEnHTMLToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim GF As New GenererListeFilmHTML
+        GF.ShowDialog()
+    End Sub
+
+    Private Function GetIndexOfFilmInLVFilm(filmItemToSearch As ListViewItem) As Integer
+        If films.Count = 0 Then Return -1
+        ' List items are matched by ToolTipText. With duplicates, the first item wins; with no
+        ' match, the result is -1.
+        For i = 0 To Me.LV_Films.Items.Count - 1
+            If Me.LV_Films.Items(i).ToolTipText = filmItemToSearch.ToolTipText Then
+                Return i
+            End If
+        Next
+        Return -1
+    End Function
+
+    Private Sub P_JaquetteInfoRapideFilm_Click(sender As Object, e As EventArgs)
+        Try
+            ' A film with no list item throws here, and the click is then ignored.
+            Dim MonListViewItem As ListViewItem = GetListViewItemForFilm(filmInfoRapide)
+            MonListViewItem.EnsureVisible()
+            MonListViewItem.Selected = True
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub P_RabattreTreeView_Click(sender As Object, e As EventArgs)
+        If films.Count > 0 Then
+            ' The panel counts as collapsed once its Left is more than Width - 10 off screen. For
+            ' example, with Width 200 the limit is -190, so Left = -200 means collapsed and the
+            ' click expands it.
+            If Me.P_ContainerTreeView.Left < (0 - Me.P_ContainerTreeView.Width + 10) Then
+                ' The choice is saved before redrawing, so it survives a restart.
+                PM.display_TreeViewListeFilm = True
+                PM.WritePreferencesInDB()
+                DisplayPanneauTreeView(True)
+            Else
+                PM.display_TreeViewListeFilm = False
+                PM.WritePreferencesInDB()
+                DisplayPanneauTreeView(False)
+            End If
+        End If
+    End Sub
+
+    Private Sub AfficherMesFilmsFavorisToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
+
+        DisplayAllFilmsFavorisInMainView_thread()
+    End Sub
+
+    Private Sub OuiToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        If Me.LV_Films.SelectedItems.Count = 0 Then Exit Sub
+        ' Each selected film is saved on its own, so a failure on the tree icon does not undo the
+        ' saved flag.
+        For Each item As ListViewItem In Me.LV_Films.SelectedItems
+            Dim wFilm As Film = GetFilmForListViewItem(item)
+            wFilm.Favoris = True
+            wFilm.WriteInformationsInDB()
+
+            'MONTRER EN FAVORIS LE FILM
+            Try
+                ' A film with no tree node throws here. Only the icon update is skipped; the loop
+                ' goes on.
+                Dim nodeFound As TreeNode = TVM.FindTreeNode(wFilm.Path)
+                ' Icon 3 marks a favourite in the tree. The Non handler restores icon 2.
+                nodeFound.ImageIndex = 3
+            Catch ex As Exception
+
+            End Try
+        Next
+
+    End Sub
+
+    Private Sub NonToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        If Me.LV_Films.SelectedItems.Count = 0 Then Exit Sub
+        For Each item As ListViewItem In Me.LV_Films.SelectedItems
+            Dim wFilm As Film = GetFilmForListViewItem(item)
+            wFilm.Favoris = False
+            wFilm.WriteInformationsInDB()
+
+            'SUPPRIMER LE MODE FAVORIS AU FILM
+            Try
+                Dim nodeFound As TreeNode = TVM.FindTreeNode(wFilm.Path)
+                nodeFound.ImageIndex = 2
+            Catch ex As Exception
+
+            End Try
+
+        Next
+    End Sub
+
+    Private Sub L_AucunFilm_Click(sender As Object, e As EventArgs)
+        ' When the preference asks for it, a refused password stops the collection manager from
+        ' opening.
+        If PM.askPassword_StartGestionnaireCollection Then
+            If AskPasswordWindow() = False Then Exit Sub
+        End If
+
+        Dim wGestionnaireCollections As New GestionnaireCollections
+        wGestionnaireCollections.ShowDialog()
+        ' Films are reloaded only if the collection manager reports a change.
+        If CM.IsUpdateDBRequired() Then GetFilmsInAllCollections_thread()
+    End Sub
+
+#Region "PANEL MENU"
+
+    Private Sub P_MenuFilm_Click(sender As Object, e As EventArgs)
+        Me.FilmsToolStripMenuItem.ShowDropDown()
+    End Sub
+
+    Private Sub P_MenuRecherche_Click(sender As Object, e As EventArgs)
+        Me.RechercheToolStripMenuItem.ShowDropDown()
+    End Sub
+
+    Private Sub P_MenuUtilitaire_Click(sender As Object, e As EventArgs)
+        Me.UtilitairesToolStripMenuItem.ShowDropDown()
+    End Sub
+
+    Private Sub P_MenuAffichage_Click(sender As Object, e As EventArgs)
+        Me.AffichageToolStripMenuItem.ShowDropDown()
+    End Sub
+
+    Private Sub P_MenuCreation_Click(sender As Object, e As EventArgs)
+        Me.CréationToolStripMenuItem.ShowDropDown()
+    End Sub
+
+    Private Sub P_MenuAPropos_Click(sender As Object, e As EventArgs)
+        Me.AProposToolStripMenuItem.ShowDropDown()
+    End Sub
+
+#End Region
+
+    Private Sub RejoindreLaPageFacebookToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        MessageBox.Show("En rejoignant la page Facebook, vous serez tenu au courant des dernières nouveautés, et vous pourrez poser facilement toutes vos questions !", " ", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Try
+            Process.Start("https://social.example/pages/DivX-Manager")
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub CréerUneJaquetteDVDPersonnaliséeToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        MessageBox.Show("Cette fonction sera bientôt disponible :)", " ", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub OuvrirLeDossierToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Try
+            Dim path As String = TV_ArbreFilms.SelectedNode.ToolTipText
+            Dim dirPath As String = path
+            ' For a file node the containing folder is opened. For a folder node the path is used
+            ' as is.
+            If IO.File.Exists(path) Then
+                dirPath = My.Computer.FileSystem.GetParentPath(path)
+            End If
+            ' A missing folder, such as an unplugged disk, ends up in the message below with the
+            ' collection hint.
+            If Not IO.Directory.Exists(dirPath) Then Throw New Exception("Le répertoire n'est pas accessible.")
+            Process.Start(dirPath)
+        Catch ex As Exception
+            MessageBox.Show("Impossible d'ouvrir ce dossier:" & vbCrLf & ex.Message & vbCrLf & vbCrLf & "Veuillez vérifier que la collection est toujours disponible.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
+    End Sub
+
+    Private Sub TV_ArbreFilms_AfterSelect(sender As Object, e As TreeViewEventArgs)
+        Try
+            ' The tree keeps the film path in Tag. The loop selects the first film with that path.
+            Dim pathToShow As String = e.Node.Tag
+
+            ' Everything is deselected first, so only the matched film stays selected.
+            For Each lv As ListViewItem In LV_Films.Items
+                lv.Selected = False
+            Next
+
+            For Each wFilm As Film In films
+                If wFilm.Path = pathToShow Then
+                    Dim lv As ListViewItem = GetListViewItemForFilm(wFilm)
+                    lv.EnsureVisible()
+                    lv.Selected = True
+                    Exit Sub
+                End If
+            Next
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+#End Region
+
+#Region "MENU POPUP AFFICHAGE"
+
+    Private Sub DisplayPopupAffichage(display As Boolean)
+        If display = False Then
+            Me.P_PopupAffichage.Top = Me.P_TopStatusBar.Bottom - 2
+            ' The panel slides up one pixel per step, from 2 px below the status bar's bottom
+            ' until its own bottom meets it. Duration grows with panel height, and DoEvents lets
+            ' each step paint.
+            For i = Me.P_PopupAffichage.Top To Me.P_TopStatusBar.Bottom - Me.P_PopupAffichage.Height Step -1
+                Me.P_PopupAffichage.Top = i
+                Functions.Wait(3)
+                Application.DoEvents()
+            Next
+            Me.P_PopupAffichage.Visible = False
+        Else
+            Me.P_PopupAffichage.Top = Me.P_TopStatusBar.Bottom - Me.P_PopupAffichage.Height
+            Me.P_PopupAffichage.Visible = True
+            ' Opening runs the reverse path. The panel is made visible before sliding so the
+            ' motion is seen.
+            For i = Me.P_PopupAffichage.Top To Me.P_TopStatusBar.Bottom - 2 Step 1
+                Me.P_PopupAffichage.Top = i
+                Functions.Wait(3)
+                Application.DoEvents()
+            Next
+        End If
+    End Sub
+
+#End Region
+
+#Region "MENU POPUP SEARCH"
+
+#Region "ANIMATION"
+
+    Private Sub DisplayPopupSearch(display As Boolean)
+        If display = False Then
+            Me.P_PopupSearch.Top = Me.P_TopStatusBar.Bottom - 2
+            For i = Me.P_PopupSearch.Top To Me.P_TopStatusBar.Bottom - Me.P_PopupSearch.Height Step -1
+                Me.P_PopupSearch.Top = i
+                Functions.Wait(3)
+                Application.DoEvents()
+            Next
+            Me.P_PopupSearch.Visible = False
+        Else
+            ' The search box is cleared on every opening, and focus is given only after the slide
+            ' ends.
+            Me.TB_Search.Text = ""
+            Me.P_PopupSearch.Top = Me.P_TopStatusBar.Bottom - Me.P_PopupSearch.Height
+
+            Me.P_PopupSearch.Visible = True
+            For i = Me.P_PopupSearch.Top To Me.P_TopStatusBar.Bottom - 2 Step 1
+                Me.P_PopupSearch.Top = i
+                Functions.Wait(3)
+                Application.DoEvents()
+            Next
+            Me.TB_Search.Focus()
+        End If
+    End Sub
+
+#End Region
+
+#Region "RECHERCHE DE FILM"
+
+    Private Sub P_ShowPopupAffichage_Click(sender As Object, e As EventArgs)
+        If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
+
+        ' Only one popup is open at a time: the search popup closes before the display popup
+        ' toggles.
+        DisplayPopupSearch(False)
+        DisplayPopupAffichage(Not Me.P_PopupAffichage.Visible)
+    End Sub
+
+#End Region
+
+
+#End Region
+
+#Region "LISTE DES FILMS"
+
+
+    Private Sub LV_Films_KeyDown(sender As Object, e As KeyEventArgs)
+        If e.KeyCode = Keys.Escape Then
+            DisplayPopupAffichage(False)
+            DisplayPopupSearch(False)
+        End If
+    End Sub
+
+#End Region
+
+#Region "TREEVIEW"
+
+    Private Sub DisplayOnlyFilmOfSelectedFolder()
+        Try
+            ' The selected node may be a film or a folder. The collection root is taken from the
+            ' tree, not from the film.
+            Dim pathToShow As String = TV_ArbreFilms.SelectedNode.ToolTipText
+            Dim pathCollection As String = TVM.GetFirstNodeOfChild(TV_ArbreFilms.SelectedNode).ToolTipText
+            Dim displayedFilms As New Collection(Of Film)
+
+            Dim parentDirectorySelectedCollection As String = ""
+            Dim fileSelection As Boolean = False
+            For Each f As Film In films
+                If f.PathCollection = pathCollection Then
+                    If f.Path = pathToShow Then
+                        parentDirectorySelectedCollection = f.GetParentDirectoryPath
+                        Exit For
+                    End If
+                End If
+            Next
+
+            ' No film has the selected path, so the node is a folder and its own path is the
+            ' filter base.
+            If parentDirectorySelectedCollection = "" Then
+                parentDirectorySelectedCollection = pathToShow
+            End If
+            ' A trailing backslash on both sides keeps a folder from matching a sibling that
+            ' shares its prefix. For example, "C:\Films\Action\" is not contained in
+            ' "C:\Films\ActionX\", but it is contained in "C:\Films\Action\Vieux\", so subfolders
+            ' are included.
+            If Not parentDirectorySelectedCollection.EndsWith("\") Then parentDirectorySelectedCollection &= "\"
+            If Not pathCollection.EndsWith("\") Then pathCollection &= "\"
+
+            For Each f As Film In films
+                Dim filmParentDirectory As String = f.GetParentDirectoryPath
+                Dim filmCollection As String = f.PathCollection
+                If Not filmParentDirectory.EndsWith("\") Then filmParentDirectory &= "\"
+                If Not filmCollection.EndsWith("\") Then filmCollection &= "\"
+
+                ' Only films of the same collection are kept, so equal relative paths in another
+                ' collection do not show.
+                If filmCollection = pathCollection Then
+                    If filmParentDirectory.Contains(parentDirectorySelectedCollection) Then
+                        displayedFilms.Add(f)
+                    End If
+                End If
+            Next
+
+            DisplayTheseFilms(displayedFilms)
+
+            ' The worker waits until the modal dialog opened by the UI thread exists, so
+            ' ForceClose does not run before ShowDialog; a close sent earlier would be lost and
+            ' the dialog would stay open.
+            While Me.pd_wait Is Nothing Or Me.pd_wait.Created = False
+                Threading.Thread.Sleep(1)
+            End While
+
+            Me.pd_wait.ForceClose()
+        Catch ex As Exception
+            MessageBox.Show("Impossible d'afficher les films de ce dossier:" & vbCrLf & ex.Message, " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
+    End Sub
+
+    Private Sub NafficherQueCetteCollectionToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        ' The worker starts before the dialog is shown, because ShowDialog blocks this thread
+        ' until the worker calls ForceClose.
+        Dim thread_Display As New System.Threading.Thread(AddressOf DisplayOnlyFilmOfSelectedFolder)
+        thread_Display.Start()
+        pd_wait = New ProgressDialog("Chargement des films en cours...")
+        pd_wait.ShowDialog()
+    End Sub
+
+#End Region
+
+    Private Sub ParÉtatDeLectureToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
+
+        SetAffichageFilms_EtatLecture()
+    End Sub
+
+    Private Sub P_DisplaySearch_Click(sender As Object, e As EventArgs)
+        If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
+
+        DisplayPopupAffichage(False)
+        ' Mirror of the display popup: that one closes before this one toggles.
+        DisplayPopupSearch(Not Me.P_PopupSearch.Visible)
+    End Sub
+
+#Region "RECHERCHE DE FILM"
+
+    Private Sub TB_Search_KeyDown(sender As Object, e As KeyEventArgs)
+        ' Spaces are stripped before the emptiness test, so a term made only of spaces does not
+        ' start a search.
+        If e.KeyCode = Keys.Enter And TB_Search.Text.Replace(" ", "") <> "" Then
+            If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
+            searchFilms_thread()
+        ElseIf e.KeyCode = Keys.Escape Then
+            DisplayPopupSearch(False)
+        End If
+    End Sub
+
+    Private Sub searchFilms_thread()
+        Dim t As New Threading.Thread(AddressOf searchFilms)
+        ' The worker runs at the highest priority while the UI thread sits in the modal dialog.
+        t.Priority = Threading.ThreadPriority.Highest
+        t.Start()
+        pd_wait = New ProgressDialog("Recherche de films en cours...")
+        pd_wait.ShowDialog()
+    End Sub
+
+    Private Sub searchFilms()
+        Dim foundedFilms As New Collection(Of Film)
+        foundedFilms.Clear()
+
+        ' Case-insensitive substring match over six fields. The ElseIf chain adds each film at
+        ' most once, so a term found in both title and path adds the film once.
+        For Each f As Film In films
+            If f.NomAllocine.ToLower.Contains(TB_Search.Text.ToLower) Then 'NOM FILM
+                foundedFilms.Add(f)
+            ElseIf f.Path.ToLower.Contains(TB_Search.Text.ToLower) Then 'EMPLACEMENT
+                foundedFilms.Add(f)
+            ElseIf f.Genre.ToLower.Contains(TB_Search.Text.ToLower) Then 'GENRE
+                foundedFilms.Add(f)
+            ElseIf f.Acteurs.ToLower.Contains(TB_Search.Text.ToLower) Then 'ACTEUR
+                foundedFilms.Add(f)
+            ElseIf f.Realisateur.ToLower.Contains(TB_Search.Text.ToLower) Then 'REALISATEUR
+                foundedFilms.Add(f)
+            ElseIf f.Nationalite.ToLower.Contains(TB_Search.Text.ToLower) Then 'PAYS
+                foundedFilms.Add(f)
+            Else
+            End If
+        Next
+
+        ' With no match, the list keeps what it showed before and only the message below is shown.
+        If foundedFilms.Count > 0 Then DisplayTheseFilms(foundedFilms)
+
+        ' Same wait as for the folder view. The dialog must exist before it is closed, or it would
+        ' never close.
+        While Me.pd_wait Is Nothing Or Me.pd_wait.Created = False
+            Threading.Thread.Sleep(1)
+        End While
+
+        Me.pd_wait.ForceClose()
+
+        ' This runs on the worker thread, so the message is marshalled to the UI thread. It
+        ' appears only after the progress dialog has closed.
+        If foundedFilms.Count = 0 Then Me.Invoke(New MethodInvoker(AddressOf ShowMessage_NoResultsFound))
+    End Sub
+
+    Private Sub ShowMessage_NoResultsFound()
+        MessageBox.Show("DivX Manager n'a trouvé aucun film correpondant à votre recherche", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+    End Sub
+
+#End Region
+
+    Private Sub P_IconSearchedForNewFilms_Click(sender As Object, e As EventArgs)
+        If CM.IsDBHasBeenUpdated() Then
+            MessageBox.Show("La recherche de nouveaux films a bien été effectuée au moins une fois depuis le démarrage de DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            MessageBox.Show("La recherche de nouveaux films n'a jamais été faite depuis le démarrage de DivX Manager." & vbCrLf & "Allez dans le menu 'Films > Actualiser la liste de mes films' pour rechercher les nouveaux films.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End If
+    End Sub
+
+#Region "REPORT"
+
+    Private Sub generateReport_thread()
+        Dim t As New Threading.Thread(AddressOf generateReport)
+        t.Priority = Threading.ThreadPriority.Highest
+        t.Start()
+        pd_wait = New ProgressDialog("Génération du rapport en cours...")
+        pd_wait.ShowDialog()
+    End Sub
+
+    Private Sub generateReport()
+        Dim success As Boolean = ReportManager.GenerateReport()
+
+        ' Same wait: the report runs first, then the dialog is closed once it has surely been
+        ' created.
+        While Me.pd_wait Is Nothing Or Me.pd_wait.Created = False
+            Threading.Thread.Sleep(1)
+        End While
+
+        Me.pd_wait.ForceClose()
+
+        If success = False Then
+            Me.Invoke(New MethodInvoker(AddressOf ShowMessage_UnableToGenerateReport))
+        Else
+            Me.Invoke(New MethodInvoker(AddressOf ShowMessage_GenerateReportOK))
+        End If
+    End Sub
+
+    Private Sub ShowMessage_UnableToGenerateReport()
+        MessageBox.Show("Une erreur est survenue lors de la génération du rapport !", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+    End Sub
+
+    Private Sub ShowMessage_GenerateReportOK()
+        MessageBox.Show("Le rapport de DivX Manager à bien été généré sur votre Bureau." & vbCrLf & "Envoyez-moi ce fichier en cas de problème, par mail: support@mail.example", " ", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub GénérerUnRapportSurDivXManagerToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        generateReport_thread()
+    End Sub
+
+#End Region
+
+    Private Sub AfficherLesFilmsCachésDeCetteCollectionToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Try
+            ' Hidden films are listed for the collection that holds the selected node, whatever
+            ' depth it is at.
+            Dim path As String = TVM.GetFirstNodeOfChild(TV_ArbreFilms.SelectedNode).ToolTipText
+            DisplayGestionnaireFilmsCaches(path)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub TV_ArbreFilms_NodeMouseHover(sender As Object, e As TreeNodeMouseHoverEventArgs)
+        Try
+            Dim pathToFind As String = e.Node.ToolTipText
+            ' Disk information is shown only when the hovered node is a collection root. Other
+            ' nodes do nothing.
+            For Each cc As CollectionFilms In CM.GetCollections(False, False)
+                If cc.GetPath = pathToFind Then
+                    Dim ID As New InformationDisque(pathToFind)
+                    ID.Show()
+                    Exit For
+                End If
+            Next
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+#Region "HANDLE MOUSE OUT OF DIVX MANAGER LIST"
+
+    Private Sub P_PopupAffichage_PreviewKeyDown(sender As Object, e As PreviewKeyDownEventArgs)
+        If e.KeyCode = Keys.Escape Then
+            Me.DisplayPopupAffichage(False)
+            Me.DisplayPopupSearch(False)
+        End If
+    End Sub
+
+    Private Sub P_PopupSearch_PreviewKeyDown(sender As Object, e As PreviewKeyDownEventArgs)
+        If e.KeyCode = Keys.Escape Then
+            Me.DisplayPopupAffichage(False)
+            Me.DisplayPopupSearch(False)
+        End If
+    End Sub
+
+#End Region
+
+    Private Sub GérerMaBaseDeDonnéesToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim gdb As New GestionnaireBaseDeDonnee
+        gdb.ShowDialog()
+    End Sub
+
+#Region "INFO RAPIDE EVENTS"
+
+
+    Private Sub L_IR_Acteur1_MouseEnter(sender As Object, e As EventArgs)
+        If Not PD_showActor Is Nothing Then
+            PD_showActor = Nothing
+        End If
+        ' A new window is created on each enter, and MouseLeave closes the current one.
+        PD_showActor = New ShowActors(filmInfoRapide)
+        PD_showActor.Show()
+    End Sub
+
+    Private Sub L_IR_Acteur1_MouseLeave(sender As Object, e As EventArgs)
+        PD_showActor.Close()
+    End Sub
+
+    Private Sub L_IR_PlusInfos_Click(sender As Object, e As EventArgs)
+        Try
+            Dim fu As ListViewItem = GetListViewItemForFilm(filmInfoRapide)
+            Dim infFilm As New InformationFilm(Me, fu)
+            infFilm.ShowDialog()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub P_AR_TypeGenre_Click(sender As Object, e As EventArgs)
+        If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
+
+        SetAffichageFilms_Genre()
+    End Sub
+
+#End Region
+
+
+End Class
