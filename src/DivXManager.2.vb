@@ -181,7 +181,7 @@ Partial Public Class DivXManager
         End If
 
         'Update Image
-        If MODE_AFFICHAGE = DisplayMode.PLAIN_TEXT Then Exit Sub
+        If MODE_AFFICHAGE = MODE_AFFICHAGE_ETAT_LECTURE Then Exit Sub
         ' The percentage scales the film-strip resource. For example, 50 gives 0.5, so a 200×300
         ' strip becomes 100×150.
         Dim coefSizeImage As Double = PM.display_SizePelliculePercent / 100
@@ -206,17 +206,17 @@ Partial Public Class DivXManager
         Dim GroupName As String = filmToSearch.Genre
 
         Select Case TYPE_AFFICHAGE
-            Case TypeAffichage.DATE_DE_SORTIE
+            Case TYPE_AFFICHAGE_DATE_DE_SORTIE
                 GroupName = filmToSearch.DateDeSortie
-            Case TypeAffichage.DATE_IMPORTATION
+            Case TYPE_AFFICHAGE_DATE_IMPORTATION
                 GroupName = filmToSearch.GetDateImportation_HumanReadable
-            Case TypeAffichage.TOUS_MES_FILMS
+            Case TYPE_AFFICHAGE_LISTE_ALPHABETIQUE
                 GroupName = filmToSearch.Genre
-            Case TypeAffichage.GENRE
+            Case TYPE_AFFICHAGE_GENRE
                 GroupName = filmToSearch.Genre
-            Case TypeAffichage.NOTE_SPECTATEUR
+            Case TYPE_AFFICHAGE_NOTATION
                 GroupName = filmToSearch.GetNotation_HumanReadable()
-            Case TypeAffichage.REALISATEUR
+            Case TYPE_AFFICHAGE_REALISATEUR
                 GroupName = filmToSearch.Realisateur
         End Select
 
@@ -343,15 +343,15 @@ Partial Public Class DivXManager
             AfficheNote_Etoile(fi.NoteUser)
         End If
 
-        ' Unknown reading states are drawn grey, like ARRETEE.
+        ' Unknown reading states are drawn grey, like JAMAIS_VU.
         Select Case fi.EtatLecture
-            Case Film.FilmEtatLecture.NON_VU
+            Case Film.ETAT_LECTURE_A_REVOIR
                 P_EtatLecture.BackgroundImage = New Bitmap(My.Resources.BouttonBlue)
-            Case Film.FilmEtatLecture.COMMENCEE
+            Case Film.ETAT_LECTURE_COMMENCE
                 P_EtatLecture.BackgroundImage = New Bitmap(My.Resources.BouttonOrange)
-            Case Film.FilmEtatLecture.ARRETEE
+            Case Film.ETAT_LECTURE_JAMAIS_VU
                 P_EtatLecture.BackgroundImage = New Bitmap(My.Resources.BouttonGray)
-            Case Film.FilmEtatLecture.VU
+            Case Film.ETAT_LECTURE_VU
                 P_EtatLecture.BackgroundImage = New Bitmap(My.Resources.BouttonGreen)
             Case Else
                 P_EtatLecture.BackgroundImage = New Bitmap(My.Resources.BouttonGray)

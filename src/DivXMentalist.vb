@@ -66,7 +66,7 @@ Public Class DivXMentalist
             If Not IsGenreValid(f) Then Continue For
             ' Only films that pass IsGenreValid count as watched or unwatched, and both counts
             ' must be non-zero to go on.
-            If f.EtatLecture = Film.etatLectures.Vu Then
+            If f.EtatLecture = Film.ETAT_LECTURE_VU Then
                 filmVuCount = filmVuCount + 1
             Else
                 filmNonVUCount = filmNonVUCount + 1
@@ -96,7 +96,7 @@ Public Class DivXMentalist
         For Each f As Film In allFilms
 
             If Not IsGenreValid(f) Then Continue For
-            If f.EtatLecture <> Film.etatLectures.Vu Then Continue For
+            If f.EtatLecture <> Film.ETAT_LECTURE_VU Then Continue For
 
 
             If Not genresArray.Contains(f.Genre) Then
@@ -109,7 +109,7 @@ Public Class DivXMentalist
         Dim outilsvaleur(genresArray.Count - 1) As Integer
         For Each f As Film In allFilms
             If Not IsGenreValid(f) Then Continue For
-            If f.EtatLecture <> Film.etatLectures.Vu Then Continue For
+            If f.EtatLecture <> Film.ETAT_LECTURE_VU Then Continue For
 
             outilsvaleur(Array.IndexOf(genresArray.ToArray, f.Genre)) = outilsvaleur(Array.IndexOf(genresArray.ToArray, f.Genre)) + 1
         Next
@@ -131,7 +131,7 @@ Public Class DivXMentalist
 
         For Each f As Film In allFilms
             If Not IsGenreValid(f) Then Continue For
-            If f.EtatLecture <> Film.etatLectures.Vu Then Continue For
+            If f.EtatLecture <> Film.ETAT_LECTURE_VU Then Continue For
             ' Directors marked "inconnu" are not learned. Dates and actors marked "inconnu" are
             ' skipped the same way.
             If f.Realisateur = "inconnu" Then Continue For
@@ -142,7 +142,7 @@ Public Class DivXMentalist
         Dim enoaRealisateur(realisateurArray.Count - 1) As Integer
         For Each f As Film In allFilms
             If Not IsGenreValid(f) Then Continue For
-            If f.EtatLecture <> Film.etatLectures.Vu Then Continue For
+            If f.EtatLecture <> Film.ETAT_LECTURE_VU Then Continue For
             If f.Realisateur = "inconnu" Then Continue For
 
             enoaRealisateur(Array.IndexOf(realisateurArray.ToArray, f.Realisateur)) = enoaRealisateur(Array.IndexOf(realisateurArray.ToArray, f.Realisateur)) + 1
@@ -168,7 +168,7 @@ Public Class DivXMentalist
 
         For Each f As Film In allFilms
             If Not IsGenreValid(f) Then Continue For
-            If f.EtatLecture <> Film.etatLectures.Vu Then Continue For
+            If f.EtatLecture <> Film.ETAT_LECTURE_VU Then Continue For
             If f.Acteurs = "inconnu" Then Continue For
 
             For Each a As String In f.Acteurs.Split(","c)
@@ -181,7 +181,7 @@ Public Class DivXMentalist
         Dim enoaActeur(acteurArray.Count - 1) As Integer
         For Each f As Film In allFilms
             If Not IsGenreValid(f) Then Continue For
-            If f.EtatLecture <> Film.etatLectures.Vu Then Continue For
+            If f.EtatLecture <> Film.ETAT_LECTURE_VU Then Continue For
             If f.Acteurs = "inconnu" Then Continue For
 
             For Each a As String In f.Acteurs.Split(","c)
@@ -206,7 +206,7 @@ Public Class DivXMentalist
         'find all dates possible:
         For Each f As Film In allFilms
             If Not IsGenreValid(f) Then Continue For
-            If f.EtatLecture <> Film.etatLectures.Vu Then Continue For
+            If f.EtatLecture <> Film.ETAT_LECTURE_VU Then Continue For
             If f.DateDeSortie = "inconnu" Then Continue For
             If dateArray.Contains(f.DateDeSortie) Then Continue For
             dateArray.Add(f.DateDeSortie)
@@ -217,7 +217,7 @@ Public Class DivXMentalist
         'find value for date
         For Each f As Film In allFilms
             If Not IsGenreValid(f) Then Continue For
-            If f.EtatLecture <> Film.etatLectures.Vu Then Continue For
+            If f.EtatLecture <> Film.ETAT_LECTURE_VU Then Continue For
             If f.DateDeSortie = "inconnu" Then Continue For
 
             en(Array.IndexOf(dateArray.ToArray, f.DateDeSortie)) = en(Array.IndexOf(dateArray.ToArray, f.DateDeSortie)) + 1
@@ -242,7 +242,7 @@ Public Class DivXMentalist
         'conclusions des résultats des préférences apprises des films
         For Each f As Film In allFilms
             If Not IsGenreValid(f) Then Continue For
-            If f.EtatLecture = Film.etatLectures.Vu Then Continue For
+            If f.EtatLecture = Film.ETAT_LECTURE_VU Then Continue For
 
             Dim raisonJaiAime As String = ""
             Dim totalPoint As Double = 0

@@ -18,7 +18,7 @@ Public Class Functions
         Return HttpUtility.HtmlDecode(Phrase)
     End Function
     Public Shared Function MajusculeDebut(ByVal PhraseMot As String) As String
-        Return UCase(Left(Trim(PhraseMot), 1)) & Mid(Trim(PhraseMot), 2)
+        Return UCase(Strings.Left(Trim(PhraseMot), 1)) & Mid(Trim(PhraseMot), 2)
     End Function
 
     Public Shared Function GetSizeOfFolderInMB(ByVal pathFolder As String) As Integer

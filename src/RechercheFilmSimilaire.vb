@@ -233,7 +233,7 @@ Public Class RechercheFilmSimilaire
             ' The unfinished bonus applies only once some other criterion has scored. An
             ' unfinished film with nothing else in common stays at 0.
             If noteSimilitude > 0 Then
-                If film.EtatLecture <> Status.Termine Then noteSimilitude += 1
+                If film.EtatLecture <> Film.ETAT_LECTURE_VU Then noteSimilitude += 1
             End If
 
             If noteSimilitude > 0 Then

@@ -1,0 +1,49 @@
+Public Class ProgressDialog
+
+    ''' <summary>
+    ''' Only ForceClose may close this dialog: the user cannot close it while the work runs.
+    ''' </summary>
+    Dim autorizedExit As Boolean = False
+
+    Public Sub New(ByVal message As String)
+        InitializeComponent()
+        L_Message.Text = message
+    End Sub
+
+    ''' <summary>
+    ''' Shows the dialog modally; once closed it is disposed, so Created reads False again and a
+    ''' worker that polls Created does not take it for the next dialog.
+    ''' </summary>
+    Public Shadows Function ShowDialog() As DialogResult
+        ShowDialog = MyBase.ShowDialog()
+        Me.Dispose()
+    End Function
+
+    ''' <summary>
+    ''' Called from the worker thread: the text is changed on the dialog's own thread.
+    ''' </summary>
+    Public Sub SetMessage(ByVal message As String)
+        If Me.InvokeRequired Then
+            Me.Invoke(New Action(Of String)(AddressOf SetMessage), message)
+        Else
+            L_Message.Text = message
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Called from the worker thread once its work is done: closes the dialog on its own thread.
+    ''' </summary>
+    Public Sub ForceClose()
+        If Me.InvokeRequired Then
+            Me.Invoke(New MethodInvoker(AddressOf ForceClose))
+        Else
+            autorizedExit = True
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub ProgressDialog_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If autorizedExit = False Then e.Cancel = True
+    End Sub
+
+End Class
