@@ -401,9 +401,9 @@ Public Class Film
         Dim pathActeur3 As String = Var.DIRECTORY_DB_IMAGES & "\" & Me.UUID_CF & "\" & Me.UUID & ".acteur3.png"
 
         Try
-            If photosActeurs(0) IsNot Nothing Then photosActeurs(0).Save(pathActeur1)
-            If photosActeurs(1) IsNot Nothing Then photosActeurs(1).Save(pathActeur2)
-            If photosActeurs(2) IsNot Nothing Then photosActeurs(2).Save(pathActeur3)
+            If photosActeurs(0) IsNot Nothing Then photosActeurs(0).Save(pathActeur1.Replace("\", IO.Path.DirectorySeparatorChar))
+            If photosActeurs(1) IsNot Nothing Then photosActeurs(1).Save(pathActeur2.Replace("\", IO.Path.DirectorySeparatorChar))
+            If photosActeurs(2) IsNot Nothing Then photosActeurs(2).Save(pathActeur3.Replace("\", IO.Path.DirectorySeparatorChar))
         Catch ex As Exception
 
         End Try
@@ -413,7 +413,7 @@ Public Class Film
         Dim pathAffiche As String = Var.DIRECTORY_DB_IMAGES & "\" & Me.UUID_CF & "\" & Me.UUID & ".affiche.png"
 
         Try
-            If afficheFilm IsNot Nothing Then afficheFilm.Save(pathAffiche)
+            If afficheFilm IsNot Nothing Then afficheFilm.Save(pathAffiche.Replace("\", IO.Path.DirectorySeparatorChar))
         Catch ex As Exception
 
         End Try
@@ -456,7 +456,7 @@ Public Class Film
     Sub WriteJaquette(ByVal jaquette As System.Drawing.Bitmap)
         Dim pathPochette As String = Var.DIRECTORY_DB_JAQUETTES & "\" & Me.UUID_CF & "\" & Me.UUID & ".png"
         ' Save errors are not caught here and reach the caller.
-        jaquette.Save(pathPochette)
+        jaquette.Save(pathPochette.Replace("\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Public Function Rename(ByVal name As String) As Boolean
@@ -958,7 +958,7 @@ Public Class Film
 
             temp = SourceAllocine
 
-            If temp.Contains(">Actrices et acteurs<") = False And temp.Contains("") = False Then Throw New Exception()
+            If temp.Contains(">Actrices et acteurs<") = False And temp.Contains(">Casting<") = False Then Throw New Exception()
 
             If temp.Contains(">Actrices et acteurs<") Then
                 temp = temp.Remove(0, temp.IndexOf(">Actrices et acteurs<") + ">Actrices et acteurs<".Length)

@@ -332,14 +332,14 @@ Public Class GenererListeFilmHTML
 
             ' These file names must match the Images/ paths written by getHTMLHeader and
             ' getFilmHTML.
-            My.Resources.DMLogoHTML.Save(repertoireImages & "\DMLogo.png")
-            My.Resources.Etoile.Save(repertoireImages & "\Etoile.png")
-            My.Resources.Etoile1.Save(repertoireImages & "\Etoile1.png")
+            My.Resources.DMLogoHTML.Save((repertoireImages & "\DMLogo.png").Replace("\", IO.Path.DirectorySeparatorChar))
+            My.Resources.Etoile.Save((repertoireImages & "\Etoile.png").Replace("\", IO.Path.DirectorySeparatorChar))
+            My.Resources.Etoile1.Save((repertoireImages & "\Etoile1.png").Replace("\", IO.Path.DirectorySeparatorChar))
 
             'On exporte la jaquette de chaque film:
             For Each film As Film In filmsCollection
                 ' Each cover is saved as UUID.png, the name getFilmHTML uses for the cover's src.
-                film.GetJaquette.Save(repertoireCollections & "\" & film.UUID & ".png")
+                film.GetJaquette.Save((repertoireCollections & "\" & film.UUID & ".png").Replace("\", IO.Path.DirectorySeparatorChar))
             Next
 
             'En-tete:

@@ -96,7 +96,7 @@ Public Class GestionnaireCollections
             If LVI_collection.Checked Then
                 LVI_collection.ForeColor = Color.Orange
             Else
-                Me.LV_Collections.ForeColor = Color.Gray
+                LVI_collection.ForeColor = Color.Gray
             End If
 
             Me.LV_Collections.Items.Add(LVI_collection)

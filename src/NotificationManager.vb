@@ -2,7 +2,7 @@ Public Class NotificationManager
     Dim defaultWindowSize As Size
 
     Private Sub NotificationManager_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-
+        defaultWindowSize = Me.Size
     End Sub
     Private Sub AutoSizeMe()
         Me.Size = defaultWindowSize

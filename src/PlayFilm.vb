@@ -333,9 +333,9 @@ Public Class PlayFilm
         Try
             If DivXManager.MODE_AFFICHAGE = 1 Then
                 For Each itemListView As ListViewItem In DivXManager.LV_Films.Items
-                    If itemListView.ToolTipText = Me.filmToPlay.Path Then
+                    If itemListView.ToolTipText = Me.filmToPlay.UUID Then
                         ' The reading state is used directly as the image index. Items are matched
-                        ' on the film path stored in their tooltip.
+                        ' on the film UUID stored in their tooltip.
                         itemListView.ImageIndex = filmToPlay.EtatLecture : Exit For
                     End If
                 Next

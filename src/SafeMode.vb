@@ -64,10 +64,10 @@ Public Class SafeMode
 
         If sauvegardeOK = False Then
 
-            My.Forms.DivXManager.startInSafeMode = False
+            ' This runs on the worker thread, so the main window and this form are reached through
+            ' Invoke on the UI thread.
+            Me.Invoke(New MethodInvoker(Sub() My.Forms.DivXManager.startInSafeMode = False))
             Me.closeDM = False
-            ' This runs on the worker thread, so closing the form goes through Invoke on the UI
-            ' thread.
             Me.Invoke(New MethodInvoker(AddressOf Me.Close))
 
         Else
