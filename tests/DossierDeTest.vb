@@ -1,18 +1,19 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Base of every test class. The test host runs with HOME set by test.runsettings, so the
-''' program's data (<home>\DM4) never lands in the real home folder; it is emptied once per run.
+''' Base of every test class. The test host runs with its own HOME under the temporary folder
+''' (test.runsettings), so the program's data (<home>\DM4) never lands in the real home folder;
+''' that folder is emptied once per run.
 ''' </summary>
 Public MustInherit Class DossierDeTest
 
-    Public Const HOME_TEST As String = "/tmp/DivXManager.Tests.home"
+    Public Shared ReadOnly HOME_TEST As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
 
     Private Shared ReadOnly homeVide As Boolean = ViderHome()
 
     Private Shared Function ViderHome() As Boolean
-        If Environment.GetFolderPath(Environment.SpecialFolder.Personal) <> HOME_TEST Then
-            Throw New InvalidOperationException("Les tests doivent tourner avec HOME=" & HOME_TEST & " (test.runsettings).")
+        If Not HOME_TEST.StartsWith(Path.GetTempPath()) Then
+            Throw New InvalidOperationException("Les tests doivent tourner avec un HOME temporaire (test.runsettings), pas " & HOME_TEST)
         End If
         If Directory.Exists(HOME_TEST) Then Directory.Delete(HOME_TEST, True)
         Directory.CreateDirectory(HOME_TEST)
