@@ -43,6 +43,26 @@ Public Class RechercheInformationsInternetTests
     End Sub
 
     <Fact>
+    Public Sub UnePageSansActeursNeDonneAucunePhotoDActeur()
+        DivXManager.CM = New CollectionManager()
+        DivXManager.PM = New PreferenceManager()
+        Dim cf As New CollectionFilms("Disque dur", True, HOME_TEST & "\SansActeurs")
+        DivXManager.CM.AddNewCollectionDB(cf)
+        Film.CreateNewFilmDB(HOME_TEST & "\SansActeurs\Lac.avi", cf)
+        Dim fiche As String = Directory.GetFiles(Var.DIRECTORY_DB_FILMS & "\" & cf.GetUUID)(0)
+        ' A film page with its poster but no actors heading ("Actrices et acteurs" or "Casting").
+        Dim page As String = Path.Combine(HOME_TEST, "sans_acteurs.html")
+        File.WriteAllText(page, "<div id=""title""><span itemprop=""name"">La Maison du lac</span></div>" &
+                          "<div class=""poster""><img src=""http://www.allocine.fr/img/102_jaquette.jpg"" alt=""""></div>")
+
+        Dim leFilm As New Film(fiche)
+        leFilm.UpdateInformations_WithAlloCine(New Uri(page).AbsoluteUri, True, Nothing)
+
+        Assert.Equal("La Maison du lac", New Film(fiche).NomAllocine)
+        Assert.False(File.Exists(Var.DIRECTORY_DB_IMAGES & "\" & cf.GetUUID & "\" & leFilm.UUID & ".acteur1.png"))
+    End Sub
+
+    <Fact>
     Public Sub LaRechercheTrouvePlusieursFichesOuAucune()
         Dim plusieurs = InfoFilmAPI.GetURLsAllocineForFilm("la maison")
         Assert.Equal({"http://www.allocine.fr/film/fichefilm_gen_cfilm=102.html", "http://www.allocine.fr/film/fichefilm_gen_cfilm=103.html"}, plusieurs)
