@@ -9,13 +9,14 @@ Public Class PreferencesEtSecuriteTests
     Public Sub LesPreferencesEcritesSontRelues()
         Dim pm As New PreferenceManager()
         pm.display_SizePelliculePercent = 60
-        pm.extensionsFilm = ".avi .mkv"
+        pm.extensionsFilm.Remove(".wmv")
         pm.askPassword_DeleteFilm = True
         pm.WritePreferencesInDB()
 
         Dim relu As New PreferenceManager()
         Assert.Equal(60, relu.display_SizePelliculePercent)
-        Assert.Equal(".avi .mkv", relu.extensionsFilm)
+        Assert.DoesNotContain(".wmv", relu.extensionsFilm)
+        Assert.Contains(".mkv", relu.extensionsFilm)
         Assert.True(relu.askPassword_DeleteFilm)
     End Sub
 
@@ -59,7 +60,7 @@ Public Class PreferencesEtSecuriteTests
 
         f.NoteUser = 4
         f.Favoris = True
-        f.Synopsis = "Un cargo." & vbNewLine & "Un monstre."
+        f.SetSynopsis("Un cargo." & vbNewLine & "Un monstre.")
         f.WriteInformationsInDB()
         Dim relu As New Film(fiche)
         Assert.Equal(4, relu.NoteUser)
