@@ -107,6 +107,120 @@ Partial Public Class DivXManager
 
     End Sub
 
+    ''' <summary>
+    ''' Also called from worker threads (deleting films): the wait dialog is then opened on the UI
+    ''' thread through Invoke. The dialog is created before the worker starts, so the worker never
+    ''' waits on the previous one.
+    ''' </summary>
+    Public Sub GetFilmsInAllCollections_thread()
+        If Me.InvokeRequired Then
+            Me.Invoke(New MethodInvoker(AddressOf GetFilmsInAllCollections_thread))
+            Exit Sub
+        End If
+        pd_wait = New ProgressDialog("Chargement de la liste de vos films en cours...")
+        Dim t As New Thread(AddressOf GetFilmsInAllCollections)
+        t.Start()
+        pd_wait.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' With no film, the "aucun film" label stays in place of the list and the side panels stay
+    ''' folded.
+    ''' </summary>
+    Private Sub DisplayAllFilms()
+        DisplayTheseFilms(films)
+        If films.Count = 0 Then Exit Sub
+        DisplayPanneauInformationRapideFilm(PM.display_PanneauInfoRapideFilm)
+        DisplayPanneauTreeView(PM.display_TreeViewListeFilm)
+    End Sub
+
+    ''' <summary>
+    ''' Rebuilds the list with these films. In DivX Cover mode image k is the cover of film k; in
+    ''' reading-state mode the four images are indexed by EtatLecture. Called from workers too: the
+    ''' covers are read on the caller's thread, the list is filled on the UI thread (under Mono a
+    ''' control changed from a worker can hang the display). It does not touch pd_wait.
+    ''' </summary>
+    Public Sub DisplayTheseFilms(ByVal filmsToDisplay As Collections.ObjectModel.Collection(Of Film))
+        Dim images As New ImageList
+        images.ColorDepth = ColorDepth.Depth32Bit
+        If MODE_AFFICHAGE = MODE_AFFICHAGE_ETAT_LECTURE Then
+            images.ImageSize = My.Resources.BouttonBlue.Size
+            images.Images.AddRange(New Image() {My.Resources.BouttonBlue, My.Resources.BouttonGreen, My.Resources.BouttonOrange, My.Resources.BouttonGray})
+        Else
+            Dim coefSizeImage As Double = PM.display_SizePelliculePercent / 100
+            images.ImageSize = New Size(CInt(My.Resources.Pelicule.Width * coefSizeImage), CInt(My.Resources.Pelicule.Height * coefSizeImage))
+            For Each f As Film In filmsToDisplay
+                images.Images.Add(New Bitmap(f.GetJaquette(), images.ImageSize))
+            Next
+        End If
+        Me.Invoke(New Action(Of Collections.ObjectModel.Collection(Of Film), ImageList)(AddressOf FillListViewFilms), filmsToDisplay, images)
+    End Sub
+
+    Private Sub FillListViewFilms(ByVal filmsToDisplay As Collections.ObjectModel.Collection(Of Film), ByVal images As ImageList)
+        LV_Films.BeginUpdate()
+        LV_Films.Items.Clear()
+        LV_Films.Groups.Clear()
+        LV_Films.View = If(MODE_AFFICHAGE = MODE_AFFICHAGE_ETAT_LECTURE, View.Tile, View.LargeIcon)
+        LV_Films.LargeImageList = images
+
+        For k As Integer = 0 To filmsToDisplay.Count - 1
+            Dim f As Film = filmsToDisplay(k)
+            Dim item As New ListViewItem(GetNomAffichageFilm(f))
+            item.ToolTipText = f.UUID
+            item.Group = GetListViewGroupeForFilm(f)
+            If MODE_AFFICHAGE = MODE_AFFICHAGE_ETAT_LECTURE Then
+                ' Unknown reading states are drawn grey, like JAMAIS_VU.
+                item.ImageIndex = If(f.EtatLecture >= 0 And f.EtatLecture <= 3, f.EtatLecture, Film.ETAT_LECTURE_JAMAIS_VU)
+            Else
+                item.ImageIndex = k
+            End If
+            LV_Films.Items.Add(item)
+        Next
+        LV_Films.ShowGroups = (TYPE_AFFICHAGE <> TYPE_AFFICHAGE_LISTE_ALPHABETIQUE)
+        LV_Films.EndUpdate()
+
+        L_AucunFilm.Visible = (filmsToDisplay.Count = 0)
+        LV_Films.Visible = Not L_AucunFilm.Visible
+        SetBoutonsPopupAffichage()
+        If LV_Films.Items.Count > 0 Then UpdatePanneauInformationRapideFilm(True)
+    End Sub
+
+    Private Sub ShowChargementTreeViewFilms()
+        Me.Invoke(New MethodInvoker(Sub() L_ChargementTreeViewFilms.Visible = True))
+    End Sub
+
+    ''' <summary>
+    ''' The tree is filled on the UI thread once the worker has let go of it, so the wait dialog can
+    ''' close first; the label shows the progress meanwhile. (TreeViewManager expands its nodes
+    ''' directly, which under Mono a worker must not do.)
+    ''' </summary>
+    Private Sub LoadFilmsInTreeView_thread()
+        Me.BeginInvoke(New MethodInvoker(AddressOf LoadFilmsInTreeView))
+    End Sub
+
+    Private Sub LoadFilmsInTreeView()
+        TVM.ListMyFilms(films)
+        L_ChargementTreeViewFilms.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Suggestions of the quick search: the known titles, genres, directors, actors and
+    ''' countries of the films, the fields searchFilms looks in.
+    ''' </summary>
+    Public Sub UpdateRapideSearchCompletion()
+        Dim mots As New HashSet(Of String)
+        For Each f As Film In films
+            mots.UnionWith(New String() {f.NomAllocine, f.Genre, f.Realisateur, f.Nationalite})
+            mots.UnionWith(f.Acteurs.Split(New String() {", "}, StringSplitOptions.RemoveEmptyEntries))
+        Next
+        mots.Remove("inconnu")
+        mots.Remove(Nothing)
+
+        autoCompletitionListSearchRapide = New AutoCompleteStringCollection
+        autoCompletitionListSearchRapide.AddRange(mots.ToArray())
+        TB_Search.AutoCompleteCustomSource = autoCompletitionListSearchRapide
+    End Sub
+
     Private Sub ShowMessage_SafeModeUnableToLoadFilms()
         MessageBox.Show("Impossible de charger la liste de vos films:" + vbCrLf + "DivX Manager est actuellement en mode sans échec, car il s'est fermé de façon anormale. Pour quitter le mode sans échec, merci de redémarrer DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
     End Sub
@@ -155,18 +269,7 @@ Partial Public Class DivXManager
         ' A film absent from the list is left unchanged.
         If filmItem Is Nothing Then Exit Sub
 
-        ' "inconnu" marks an unknown Allociné name or CD number. Without a known name, the file
-        ' name is shown. A known CD number is appended in parentheses.
-        If PM.display_NameOfFilmByRealName = True And filmToProcess.NomAllocine <> "inconnu" Then
-            Dim numCD As String = filmToProcess.GetMultipartCDNumber()
-            If numCD <> "inconnu" Then
-                filmItem.Text = filmToProcess.NomAllocine + " (" + numCD + ")"
-            Else
-                filmItem.Text = filmToProcess.NomAllocine
-            End If
-        Else
-            filmItem.Text = filmToProcess.NomFichier
-        End If
+        filmItem.Text = GetNomAffichageFilm(filmToProcess)
 
         ' The UUID in ToolTipText is the only link between a list item and its Film.
         ' GetListViewItemForFilm and GetFilmForListViewItem both match on it, so it must always
@@ -188,9 +291,25 @@ Partial Public Class DivXManager
         Dim largeurImage As Integer = CInt(My.Resources.Pelicule.Width * coefSizeImage)
         Dim hauteurImage As Integer = CInt(My.Resources.Pelicule.Height * coefSizeImage)
 
-        ' Replaces the cover at the index GetIndexOfFilmInLVFilm gives for this item.
-        LV_Films.LargeImageList.Images(GetIndexOfFilmInLVFilm(filmItem)) = New Bitmap(filmToProcess.GetJaquette(), largeurImage, hauteurImage)
+        ' Replaces the item's own cover. Its position in the list cannot be used, because the list
+        ' sorts items by text.
+        LV_Films.LargeImageList.Images(filmItem.ImageIndex) = New Bitmap(filmToProcess.GetJaquette(), largeurImage, hauteurImage)
     End Sub
+
+    Private Function GetNomAffichageFilm(ByVal filmToProcess As Film) As String
+        ' "inconnu" marks an unknown Allociné name or CD number. Without a known name, the file
+        ' name is shown. A known CD number is appended in parentheses.
+        If PM.display_NameOfFilmByRealName = True And filmToProcess.NomAllocine <> "inconnu" Then
+            Dim numCD As String = filmToProcess.GetMultipartCDNumber()
+            If numCD <> "inconnu" Then
+                Return filmToProcess.NomAllocine + " (" + numCD + ")"
+            Else
+                Return filmToProcess.NomAllocine
+            End If
+        Else
+            Return filmToProcess.NomFichier
+        End If
+    End Function
 
     Private Sub ShowMessage_NoInternetConnexion()
         MessageBox.Show("Impossible d'effectuer cette opération:" + vbCrLf + vbCrLf + "- Vous n'êtes pas connecté à internet" + vbCrLf + "- Votre débit internet est trop faible.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -218,6 +337,11 @@ Partial Public Class DivXManager
                 GroupName = filmToSearch.GetNotation_HumanReadable()
             Case TYPE_AFFICHAGE_REALISATEUR
                 GroupName = filmToSearch.Realisateur
+            Case TYPE_AFFICHAGE_ETAT_DE_LECTURE
+                ' The groups are named like the reading-state menu items; an unknown state counts
+                ' as JAMAIS_VU.
+                Dim etats() As ToolStripMenuItem = {ARevoirToolStripMenuItem, DéjàVuToolStripMenuItem, CommencéToolStripMenuItem, JamaisVuToolStripMenuItem}
+                GroupName = etats(If(filmToSearch.EtatLecture >= 0 And filmToSearch.EtatLecture <= 3, filmToSearch.EtatLecture, Film.ETAT_LECTURE_JAMAIS_VU)).Text
         End Select
 
         If LV_Films.Groups.Contains(New ListViewGroup(GroupName, GroupName)) = False Then
@@ -227,7 +351,7 @@ Partial Public Class DivXManager
         Return LV_Films.Groups.Item(GroupName)
     End Function
 
-    Private Sub RechercherLesInformationsSurMesFilmsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RechercherLesInformationsSurMesFilmsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RechercherLesInformationsSurMesFilmsToolStripMenuItem.Click
 
         If films.Count = 0 Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -407,7 +531,7 @@ Partial Public Class DivXManager
         End Select
     End Sub
 
-    Private Sub LV_Films_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LV_Films_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LV_Films.SelectedIndexChanged
         UpdatePanneauInformationRapideFilm(False)
         SelectFilmInTreeView()
     End Sub
@@ -416,11 +540,11 @@ Partial Public Class DivXManager
 
 #Region "Menu Films"
 
-    Private Sub ActualiserLaListeDeMesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ActualiserLaListeDeMesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActualiserLaListeDeMesFilmsToolStripMenuItem.Click
         GetFilmsInAllCollections_thread()
     End Sub
 
-    Private Sub InformationsSurCeFilmToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InformationsSurCeFilmToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InformationsSurCeFilmToolStripMenuItem.Click
         If LV_Films.SelectedItems.Count = 0 Then Exit Sub
 
         Dim infoFilm As New InformationFilm(Me, LV_Films.SelectedItems(0))
@@ -432,7 +556,7 @@ Partial Public Class DivXManager
         playWindow.ShowDialog()
     End Sub
 
-    Private Sub LireCeFilmToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LireCeFilmToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LireCeFilmToolStripMenuItem.Click
         If LV_Films.SelectedItems.Count = 0 Then Exit Sub
 
         Dim fi As Film = GetFilmForListViewItem(LV_Films.SelectedItems(0))
@@ -474,7 +598,7 @@ Partial Public Class DivXManager
         Return Not SM.loginFailed
     End Function
 
-    Private Sub OuvrirLaCollectionContenantCeFilmToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OuvrirLaCollectionContenantCeFilmToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OuvrirLaCollectionContenantCeFilmToolStripMenuItem.Click
         If LV_Films.SelectedItems.Count = 0 Then Exit Sub
         Dim fi As Film = Nothing
 
@@ -493,7 +617,7 @@ Partial Public Class DivXManager
         End Try
     End Sub
 
-    Private Sub CB_AccordParentalFilm_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_AccordParentalFilm_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_AccordParentalFilm.SelectedIndexChanged
         If LV_Films.SelectedItems.Count = 0 Then Exit Sub
 
         ' Index 0 removes the parental restriction, so only that choice asks for the password.
@@ -536,7 +660,7 @@ Partial Public Class DivXManager
         UpdatePanneauInformationRapideFilm(False)
     End Sub
 
-    Private Sub SelectionnerTousLesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectionnerTousLesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectionnerTousLesFilmsToolStripMenuItem.Click
         If films.Count = 0 Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
@@ -547,7 +671,7 @@ Partial Public Class DivXManager
         Next
     End Sub
 
-    Private Sub RechercherAvancéeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RechercherAvancéeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechercherAvancéeToolStripMenuItem.Click
         If films.Count = 0 Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
@@ -556,7 +680,7 @@ Partial Public Class DivXManager
         searchAdvancedWindow.ShowDialog()
     End Sub
 
-    Private Sub OuvrirLaCollectionContenantCeFilmToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OuvrirLaCollectionContenantCeFilmToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OuvrirLaCollectionContenantCeFilmToolStripMenuItem1.Click
         If LV_Films.SelectedItems.Count = 0 Then Exit Sub
         Dim fi As Film = Nothing
 
@@ -572,7 +696,7 @@ Partial Public Class DivXManager
         End Try
     End Sub
 
-    Private Sub AfficherTousMesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AfficherTousMesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AfficherTousMesFilmsToolStripMenuItem.Click
         If films.Count = 0 Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
@@ -637,37 +761,37 @@ Partial Public Class DivXManager
     ''' Needs filmInfoRapide to be set by UpdatePanneauInformationRapideFilm first. The rating is
     ''' stored in the database before the stars are redrawn.
     ''' </summary>
-    Private Sub P_Note1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub P_Note1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P_Note1.Click
         filmInfoRapide.NoteUser = 1
         filmInfoRapide.WriteInformationsInDB()
         AfficheNote_Etoile(filmInfoRapide.NoteUser)
     End Sub
 
-    Private Sub P_Note2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub P_Note2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P_Note2.Click
         filmInfoRapide.NoteUser = 2
         filmInfoRapide.WriteInformationsInDB()
         AfficheNote_Etoile(filmInfoRapide.NoteUser)
     End Sub
 
-    Private Sub P_Note3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub P_Note3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P_Note3.Click
         filmInfoRapide.NoteUser = 3
         filmInfoRapide.WriteInformationsInDB()
         AfficheNote_Etoile(filmInfoRapide.NoteUser)
     End Sub
 
-    Private Sub P_Note4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub P_Note4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P_Note4.Click
         filmInfoRapide.NoteUser = 4
         filmInfoRapide.WriteInformationsInDB()
         AfficheNote_Etoile(filmInfoRapide.NoteUser)
     End Sub
 
-    Private Sub P_Note5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub P_Note5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P_Note5.Click
         filmInfoRapide.NoteUser = 5
         filmInfoRapide.WriteInformationsInDB()
         AfficheNote_Etoile(filmInfoRapide.NoteUser)
     End Sub
 
-    Private Sub PréférencesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PréférencesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PréférencesToolStripMenuItem.Click
         Dim pr As New Preferences()
         pr.ShowDialog()
 
@@ -678,7 +802,7 @@ Partial Public Class DivXManager
         End If
     End Sub
 
-    Private Sub ModifierLesInformationsSurCeFilmToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ModifierLesInformationsSurCeFilmToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModifierLesInformationsSurCeFilmToolStripMenuItem.Click
         If LV_Films.SelectedItems.Count = 0 Then Exit Sub
         ' Editing asks for the password only when that option is on.
         If PM.askPassword_EditionFilm = True Then
@@ -700,7 +824,7 @@ Partial Public Class DivXManager
 
     End Sub
 
-    Private Sub ParGenreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ParGenreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ParGenreToolStripMenuItem.Click
         If films.Count = 0 Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub

@@ -24,7 +24,7 @@ Partial Public Class DivXManager
 #Region "Menu Fichier"
 
 
-    Private Sub EnListeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EnListeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnListeToolStripMenuItem.Click
         If (DivXManager.films.Count = 0) Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
@@ -33,7 +33,7 @@ Partial Public Class DivXManager
         SetAffichageFilms_ListeAlphabetique()
     End Sub
 
-    Private Sub RechercherUnFilmSurAllocineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RechercherUnFilmSurAllocineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechercherUnFilmSurAllocineToolStripMenuItem.Click
         Dim recherche As New RechercheFilmAllocine
         recherche.ShowDialog()
     End Sub
@@ -41,7 +41,7 @@ Partial Public Class DivXManager
 #End Region
 
 #Region "Modification etat lecture des films"
-    Private Sub ARevoirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ARevoirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ARevoirToolStripMenuItem.Click
         If (LV_Films.SelectedItems.Count = 0) Then Exit Sub
 
         For Each item As ListViewItem In LV_Films.SelectedItems
@@ -57,7 +57,7 @@ Partial Public Class DivXManager
         UpdatePanneauInformationRapideFilm(False)
     End Sub
 
-    Private Sub DéjàVuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DéjàVuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DéjàVuToolStripMenuItem.Click
         If (LV_Films.SelectedItems.Count = 0) Then Exit Sub
 
         For Each item As ListViewItem In LV_Films.SelectedItems
@@ -71,7 +71,7 @@ Partial Public Class DivXManager
         UpdatePanneauInformationRapideFilm(False)
     End Sub
 
-    Private Sub CommencéToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CommencéToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommencéToolStripMenuItem.Click
         If (LV_Films.SelectedItems.Count = 0) Then Exit Sub
 
         For Each item As ListViewItem In LV_Films.SelectedItems
@@ -85,7 +85,7 @@ Partial Public Class DivXManager
         UpdatePanneauInformationRapideFilm(False)
     End Sub
 
-    Private Sub JamaisVuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JamaisVuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JamaisVuToolStripMenuItem.Click
         If (LV_Films.SelectedItems.Count = 0) Then Exit Sub
 
         For Each item As ListViewItem In LV_Films.SelectedItems
@@ -101,7 +101,7 @@ Partial Public Class DivXManager
 #End Region
 
     ' Changer genre film
-    Private Sub CB_ChangerGenreFilms_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_ChangerGenreFilms_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_ChangerGenreFilms.SelectedIndexChanged
         If (LV_Films.SelectedItems.Count = 0) Then Exit Sub
 
         ' The password is asked once, before any film changes, so cancelling leaves every selected
@@ -143,7 +143,7 @@ Partial Public Class DivXManager
         GetFilmsInAllCollections_thread()
     End Sub
 
-    Private Sub SupprimerCesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SupprimerCesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SupprimerCesFilmsToolStripMenuItem.Click
         If (LV_Films.SelectedItems.Count = 0) Then Exit Sub
 
         ' Button2 makes "No" the default, so pressing Enter does not delete.
@@ -173,7 +173,7 @@ Partial Public Class DivXManager
 
     ' Ouverture fenêtre DivX TV
 
-    Private Sub DivXCinemaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DivXCinemaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DivXCinemaToolStripMenuItem.Click
         If (DivXManager.films.Count = 0) Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
@@ -223,7 +223,7 @@ Partial Public Class DivXManager
 
     ' Affichage des informations en survolant P_InformationDivXManager
 
-    Private Sub P_InformationDivXManager_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub P_InformationDivXManager_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P_InformationDivXManager.MouseEnter
         Try
             ' Each mouse enter creates a new window. MouseLeave closes only the one referenced
             ' last.
@@ -234,7 +234,7 @@ Partial Public Class DivXManager
         End Try
     End Sub
 
-    Private Sub P_InformationDivXManager_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub P_InformationDivXManager_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P_InformationDivXManager.MouseLeave
         Try
             ' Fails silently if the mouse leaves before any window was created.
             informationsDivXManager.Close()
@@ -244,7 +244,7 @@ Partial Public Class DivXManager
     End Sub
 
 
-    Private Sub LV_Films_ItemMouseHover(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ListViewItemMouseHoverEventArgs)
+    Private Sub LV_Films_ItemMouseHover(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ListViewItemMouseHoverEventArgs) Handles LV_Films.ItemMouseHover
         ' Affichage information complémentaire film
         If (PM.display_InformationRapideFilmWhenMouseIsOver = False) Then Exit Sub
         Dim InfoComplementaire As New InformationRapideFilm(GetFilmForListViewItem(e.Item))
@@ -252,7 +252,7 @@ Partial Public Class DivXManager
     End Sub
 
     ' Cacher des films
-    Private Sub CacherLesFilmsSélectionnésToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CacherLesFilmsSélectionnésToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CacherLesFilmsSélectionnésToolStripMenuItem.Click
         If (LV_Films.SelectedItems.Count = 0) Then Exit Sub
 
         ' Demande ou non de cacher les films également dans l'explorateur
@@ -294,14 +294,14 @@ Partial Public Class DivXManager
         End If
     End Sub
 
-    Private Sub GérerMesFilmsCachésToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GérerMesFilmsCachésToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GérerMesFilmsCachésToolStripMenuItem.Click
         DisplayGestionnaireFilmsCaches("")
     End Sub
 
 
 #Region "Doubleclick"
 
-    Private Sub LV_Films_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LV_Films_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles LV_Films.DoubleClick
 
         If (LV_Films.SelectedItems.Count = 0) Then Exit Sub
 
@@ -315,7 +315,7 @@ Partial Public Class DivXManager
     End Sub
 #End Region
 
-    Private Sub StatistiquesSurMesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StatistiquesSurMesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatistiquesSurMesFilmsToolStripMenuItem.Click
         If (DivXManager.films.Count = 0) Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
@@ -336,7 +336,7 @@ Partial Public Class DivXManager
     End Sub
 
 
-    Private Sub RechercherLesFilmsAyantDesInformationsManquantesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RechercherLesFilmsAyantDesInformationsManquantesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechercherLesFilmsAyantDesInformationsManquantesToolStripMenuItem.Click
         If (DivXManager.films.Count = 0) Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
@@ -348,7 +348,7 @@ Partial Public Class DivXManager
         If (recherche.searchFilmsResults.Count > 0) Then DisplayTheseFilms(recherche.searchFilmsResults)
     End Sub
 
-    Private Sub RechercherLesFilmsEnDoubleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RechercherLesFilmsEnDoubleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechercherLesFilmsEnDoubleToolStripMenuItem.Click
         If (DivXManager.films.Count = 0) Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
@@ -368,12 +368,12 @@ Partial Public Class DivXManager
     End Sub
 
     ' Display message collection unavailable
-    Private Sub P_IconWarningCollectionUnavailable_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub P_IconWarningCollectionUnavailable_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles P_IconWarningCollectionUnavailable.Click
         ShowMessage_SomeCollectionAreUnavailable()
     End Sub
 
 
-    Private Sub CopierCesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopierCesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopierCesFilmsToolStripMenuItem.Click
         If (LV_Films.SelectedItems.Count = 0) Then Exit Sub
 
         ' Create StringCollection To Put In File List
@@ -443,7 +443,7 @@ Partial Public Class DivXManager
     End Sub
 
 #Region "Renommer"
-    Private Sub RenommerCesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RenommerCesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RenommerCesFilmsToolStripMenuItem.Click
         If (LV_Films.SelectedItems.Count = 0) Then Exit Sub
 
         If (PM.askPassword_EditionFilm = True) Then
@@ -494,7 +494,7 @@ Partial Public Class DivXManager
 
 #End Region
 
-    Private Sub DivXChooserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DivXChooserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DivXChooserToolStripMenuItem.Click
         ' Vérification pour lancer la recherche
         If (DivXManager.films.Count = 0) Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -508,7 +508,7 @@ Partial Public Class DivXManager
     End Sub
 
 #Region "Affichage ListView selon menu contextuel"
-    Private Sub ParDateDeSortieToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ParDateDeSortieToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ParDateDeSortieToolStripMenuItem.Click
         If (DivXManager.films.Count = 0) Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
@@ -539,7 +539,7 @@ Partial Public Class DivXManager
 
     End Sub
 
-    Private Sub ParRéalisateursToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ParRéalisateursToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ParRéalisateursToolStripMenuItem.Click
         If (DivXManager.films.Count = 0) Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
@@ -548,7 +548,7 @@ Partial Public Class DivXManager
         SetAffichageFilms_Realisateurs()
     End Sub
 
-    Private Sub ParNotationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ParNotationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ParNotationToolStripMenuItem.Click
         If (DivXManager.films.Count = 0) Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
@@ -557,7 +557,7 @@ Partial Public Class DivXManager
         SetAffichageFilms_Notation()
     End Sub
 
-    Private Sub ParDateDimportationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ParDateDimportationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ParDateDimportationToolStripMenuItem.Click
         If (DivXManager.films.Count = 0) Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
@@ -566,7 +566,7 @@ Partial Public Class DivXManager
         SetAffichageFilms_DateImportation_thread()
     End Sub
 
-    Private Sub LV_Films_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LV_Films_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LV_Films.Click
         If (LV_Films.SelectedItems.Count = 0) Then Exit Sub
 
         ' Ouvrir la fenêtre uniquement si la touche Alt est enfoncée
@@ -581,7 +581,7 @@ Partial Public Class DivXManager
 
 
 #Region "Suppression des informations"
-    Private Sub SupprimerLesInformationsSurCesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SupprimerLesInformationsSurCesFilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SupprimerLesInformationsSurCesFilmsToolStripMenuItem.Click
         If (LV_Films.SelectedItems.Count = 0) Then Exit Sub
 
 
@@ -612,7 +612,7 @@ Partial Public Class DivXManager
     End Sub
 #End Region
 
-    Private Sub InformationsDétailléesSurCeFilmToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InformationsDétailléesSurCeFilmToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InformationsDétailléesSurCeFilmToolStripMenuItem.Click
         If (LV_Films.SelectedItems.Count = 0) Then Exit Sub
 
         ' Récupération du film
@@ -630,7 +630,7 @@ Partial Public Class DivXManager
 
     End Sub
 
-    Private Sub RenommerAutomatiquementMesFilmsAvecLeursVraisNomsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RenommerAutomatiquementMesFilmsAvecLeursVraisNomsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RenommerAutomatiquementMesFilmsAvecLeursVraisNomsToolStripMenuItem.Click
         If (DivXManager.films.Count = 0) Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
@@ -642,7 +642,7 @@ Partial Public Class DivXManager
         If (renommage.UpdateIsRequired = True) Then Me.GetFilmsInAllCollections_thread()
     End Sub
 
-    Private Sub RechercheManuelleDinformationsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RechercheManuelleDinformationsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechercheManuelleDinformationsToolStripMenuItem.Click
         If (LV_Films.SelectedItems.Count = 0) Then Exit Sub
 
         Dim itemSelected As ListViewItem = LV_Films.SelectedItems(0)
@@ -660,7 +660,7 @@ Partial Public Class DivXManager
 
     End Sub
 
-    Private Sub LireUnFilmAuHasardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LireUnFilmAuHasardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LireUnFilmAuHasardToolStripMenuItem.Click
         ' Or evaluates both sides. The same "no films" message appears when the library has films
         ' but the current view is empty.
         If (DivXManager.films.Count = 0 Or LV_Films.Items.Count = 0) Then
@@ -684,7 +684,7 @@ Partial Public Class DivXManager
     End Sub
 
 
-    Private Sub DivXMentalistToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DivXMentalistToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DivXMentalistToolStripMenuItem.Click
         ' Same condition as the random pick: the current view must also hold at least one film.
         If (DivXManager.films.Count = 0 Or LV_Films.Items.Count = 0) Then
             MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -699,17 +699,17 @@ Partial Public Class DivXManager
         If (mentalist.searchFilmsResults.Count > 0) Then DisplayTheseFilms(mentalist.searchFilmsResults)
     End Sub
 
-    Private Sub AProposDeDivXManagerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AProposDeDivXManagerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AProposDeDivXManagerToolStripMenuItem.Click
         Dim apropos As New APropos
         apropos.ShowDialog()
     End Sub
 
-    Private Sub JeVousSoutiensFaireUnDonToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JeVousSoutiensFaireUnDonToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JeVousSoutiensFaireUnDonToolStripMenuItem.Click
         Dim don As New Don(True)
         don.ShowDialog()
     End Sub
 
-    Private Sub TrouverDesFilmsSimilairesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrouverDesFilmsSimilairesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrouverDesFilmsSimilairesToolStripMenuItem.Click
         If (LV_Films.SelectedItems.Count = 0) Then Exit Sub
 
         ' Récupérer Film
@@ -720,12 +720,12 @@ Partial Public Class DivXManager
 
     End Sub
 
-    Private Sub RechercherLesMeilleursFilmsSurInternetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RechercherLesMeilleursFilmsSurInternetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechercherLesMeilleursFilmsSurInternetToolStripMenuItem.Click
         Dim tops As New RechercherMeilleurFilmsInternet
         tops.ShowDialog()
     End Sub
 
-    Private Sub RechercherUneJaquetteDVDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RechercherUneJaquetteDVDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechercherUneJaquetteDVDToolStripMenuItem.Click
         Dim jaquette As New RechercherJaquetteDVD
         jaquette.ShowDialog()
     End Sub

@@ -17,9 +17,117 @@ Partial Public Class DivXManager
         InitializeComponent()
     End Sub
 
+#Region "DEMARRAGE"
+
+    Private Sub DivXManager_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' The workers write to the controls directly.
+        Control.CheckForIllegalCrossThreadCalls = False
+        If films Is Nothing Then films = New Collection(Of Film)
+
+        ' Startup.dll is deleted on a normal close: found here, the last run did not end well.
+        ' Preferences.dll missing means DivX Manager has never been started.
+        Dim arretAnormal As Boolean = File.Exists(Var.FILE_STARTUP)
+        Dim premierDemarrage As Boolean = Not File.Exists(Var.FILE_PREFERENCE_DIVXMANAGER)
+
+        ' The managers close the window when they fail, so they are created here, not in New.
+        CM = New CollectionManager()
+        PM = New PreferenceManager()
+        SM = New SecurityManager()
+        If Me.IsDisposed Then Exit Sub
+
+        If arretAnormal Then
+            startInSafeMode = True
+            Dim modeSansEchec As New SafeMode()
+            ' Closing it without a choice closes DivX Manager.
+            modeSansEchec.ShowDialog()
+            If Me.IsDisposed Then Exit Sub
+        End If
+        File.WriteAllText(Var.FILE_STARTUP, "")
+
+        If PM.askPassword_StartDivXManager = True Then
+            If AskPasswordWindow() = False Then
+                Me.Close()
+                Exit Sub
+            End If
+        End If
+
+        If premierDemarrage Then
+            Dim assistant As New Wizard()
+            assistant.ShowDialog()
+        End If
+
+        TVM = New TreeViewManager(TV_ArbreFilms)
+        ' Read after the wizard, which may change the default mode.
+        TYPE_AFFICHAGE = PM.display_TypeAffichageOfFilmByDefault
+        MODE_AFFICHAGE = PM.display_ModeAffichageOfFilmByDefault
+        LoadGenres()
+        MAJ = New MiseAJour()
+        T_Hour_Tick(Nothing, Nothing)
+    End Sub
+
+    Private Sub DivXManager_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        ' Under Mono, Shown still comes after Load has closed the window (password refused).
+        If Me.IsDisposed Then Exit Sub
+        Me.Refresh()
+        ' Background threads, so a sleeping monitor does not keep the program alive.
+        thread_monitorFilmsAvailibility.IsBackground = True
+        thread_monitorFilmsAvailibility.Start()
+        thread_monitorNewNotifications.IsBackground = True
+        thread_monitorNewNotifications.Start()
+
+        isFirstLoad = True
+        GetFilmsInAllCollections_thread()
+    End Sub
+
+    Private Sub T_Hour_Tick(sender As Object, e As EventArgs) Handles T_Hour.Tick
+        L_Hour.Text = Now.ToString("HH:mm")
+    End Sub
+
+    ''' <summary>
+    ''' DivX Manager has no source of notifications (NotificationManager is never given any), so
+    ''' this monitor ends at once.
+    ''' </summary>
+    Private Sub MonitorNewNotifications()
+    End Sub
+
+#End Region
+
+#Region "GENRES"
+
+    ''' <summary>
+    ''' Every genre DivX Manager knows: the built-in ones of Film, then the user's own, one per line
+    ''' of the genres file. Shared, so the other windows read it from any thread; its order is the
+    ''' order of the groups in those windows.
+    ''' </summary>
+    Public Shared groupesOfFilms As New List(Of String)
+
+    Private Sub LoadGenres()
+        If Not File.Exists(Var.FILE_PREFERENCE_GROUPE_FILM) Then File.WriteAllText(Var.FILE_PREFERENCE_GROUPE_FILM, "")
+        Dim genres As New List(Of String)(Film.AllGenreFilms)
+        For Each genre As String In File.ReadAllLines(Var.FILE_PREFERENCE_GROUPE_FILM)
+            If genre.Trim() <> "" And Not genres.Contains(genre) Then genres.Add(genre)
+        Next
+        groupesOfFilms = genres
+
+        ' Refilling the combo changes its selection: that must not change the selected films' genre.
+        RemoveHandler CB_ChangerGenreFilms.SelectedIndexChanged, AddressOf CB_ChangerGenreFilms_SelectedIndexChanged
+        CB_ChangerGenreFilms.Items.Clear()
+        CB_ChangerGenreFilms.Items.AddRange(genres.ToArray())
+        AddHandler CB_ChangerGenreFilms.SelectedIndexChanged, AddressOf CB_ChangerGenreFilms_SelectedIndexChanged
+    End Sub
+
+    ''' <summary>
+    ''' Called from the worker of GestionnaireGenres, which closes its own wait dialog afterwards.
+    ''' </summary>
+    Public Sub AGenreHasBeenAddedOrRemoved()
+        Me.Invoke(New MethodInvoker(AddressOf LoadGenres))
+    End Sub
+
+#End Region
+
 #Region "GESTION DES FILMS"
 
-    Private Sub AfficherLaFicheDeCeFilmSurAllocineToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AfficherLaFicheDeCeFilmSurAllocineToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AfficherLaFicheDeCeFilmSurAllocineToolStripMenuItem.Click
         If Me.LV_Films.SelectedItems.Count = 0 Then Exit Sub
         Dim wFilm As Film = GetFilmForListViewItem(Me.LV_Films.SelectedItems(0))
 
@@ -37,19 +145,19 @@ Partial Public Class DivXManager
         End If
     End Sub
 
-    Private Sub GérerMesGenresToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub GérerMesGenresToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GérerMesGenresToolStripMenuItem.Click
         Dim wGestionnaireGenres As New GestionnaireGenres(Me)
         wGestionnaireGenres.ShowDialog()
     End Sub
 
-    Private Sub DivXCoverToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DivXCoverToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DivXCoverToolStripMenuItem.Click
         ' All these menu actions refuse to run on an empty collection and warn instead.
         If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
 
         SetModeAffichageFilms_DivXCover_thread()
     End Sub
 
-    Private Sub EtatDeLectureToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub EtatDeLectureToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EtatDeLectureToolStripMenuItem.Click
         If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
 
         SetModeAffichageFilms_EtatLecture()
@@ -59,7 +167,7 @@ Partial Public Class DivXManager
 
 #Region "MENU GAUCHE"
 
-    Private Sub OrganiserAutomatiquementMesFilmsEnSousdossiersDeGenreToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub OrganiserAutomatiquementMesFilmsEnSousdossiersDeGenreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OrganiserAutomatiquementMesFilmsEnSousdossiersDeGenreToolStripMenuItem.Click
         If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
 
         Dim f As New OrganiserFilmsDossiersGenres(Me, False)
@@ -72,12 +180,12 @@ Partial Public Class DivXManager
         End If
     End Sub
 
-    Private Sub AnnulerLaRechercheToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AnnulerLaRechercheToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AnnulerLaRechercheToolStripMenuItem.Click
         If films.Count = 0 Then Exit Sub
         DisplayAllFilmsInMainView_thread()
     End Sub
 
-    Private Sub DivXBestofToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DivXBestofToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DivXBestofToolStripMenuItem.Click
         ' Both the loaded films and the visible list must be non-empty before the best-of dialog
         ' opens.
         If films.Count = 0 Or Me.LV_Films.Items.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
@@ -96,7 +204,7 @@ Partial Public Class DivXManager
 
 #Region "MENU DROITE"
 
-    Private Sub ExporterMaListeDesFilmsEnHTMLToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ExporterMaListeDesFilmsEnHTMLToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExporterMaListeDesFilmsEnHTMLToolStripMenuItem.Click
         Dim GF As New GenererListeFilmHTML
         GF.ShowDialog()
     End Sub
@@ -113,7 +221,7 @@ Partial Public Class DivXManager
         Return -1
     End Function
 
-    Private Sub P_JaquetteInfoRapideFilm_Click(sender As Object, e As EventArgs)
+    Private Sub P_JaquetteInfoRapideFilm_Click(sender As Object, e As EventArgs) Handles P_JaquetteInfoRapideFilm.Click
         Try
             ' A film with no list item throws here, and the click is then ignored.
             Dim MonListViewItem As ListViewItem = GetListViewItemForFilm(filmInfoRapide)
@@ -124,7 +232,7 @@ Partial Public Class DivXManager
         End Try
     End Sub
 
-    Private Sub P_RabattreTreeView_Click(sender As Object, e As EventArgs)
+    Private Sub P_RabattreTreeView_Click(sender As Object, e As EventArgs) Handles P_RabattreTreeView.Click
         If films.Count > 0 Then
             ' The panel counts as collapsed once its Left is more than Width - 10 off screen. For
             ' example, with Width 200 the limit is -190, so Left = -200 means collapsed and the
@@ -142,13 +250,43 @@ Partial Public Class DivXManager
         End If
     End Sub
 
-    Private Sub AfficherMesFilmsFavorisToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub P_RabattreInfo_Click(sender As Object, e As EventArgs) Handles P_RabattreInfo.Click
+        If films.Count > 0 Then
+            ' Same as the tree panel: folded once less than 10 px of it are left in the window.
+            PM.display_PanneauInfoRapideFilm = (Me.P_ContainerInfoRapide.Left > Me.ClientSize.Width - 10)
+            PM.WritePreferencesInDB()
+            DisplayPanneauInformationRapideFilm(PM.display_PanneauInfoRapideFilm)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Folds the tree panel off the left edge, or brings it back; the list takes the freed room.
+    ''' Moved on the UI thread: under Mono a move made from a worker is not seen at once.
+    ''' </summary>
+    Private Sub DisplayPanneauTreeView(display As Boolean)
+        If Me.InvokeRequired Then Me.Invoke(New Action(Of Boolean)(AddressOf DisplayPanneauTreeView), display) : Exit Sub
+        Dim droiteListe As Integer = Me.LV_Films.Right
+        Me.P_ContainerTreeView.Left = If(display, -1, -Me.P_ContainerTreeView.Width)
+        Me.LV_Films.Left = Me.P_ContainerTreeView.Right + 9
+        Me.LV_Films.Width = droiteListe - Me.LV_Films.Left
+    End Sub
+
+    ''' <summary>
+    ''' Folds the quick-information panel off the right edge, or brings it back.
+    ''' </summary>
+    Private Sub DisplayPanneauInformationRapideFilm(display As Boolean)
+        If Me.InvokeRequired Then Me.Invoke(New Action(Of Boolean)(AddressOf DisplayPanneauInformationRapideFilm), display) : Exit Sub
+        Me.P_ContainerInfoRapide.Left = If(display, Me.ClientSize.Width - Me.P_ContainerInfoRapide.Width + 1, Me.ClientSize.Width)
+        Me.LV_Films.Width = Me.P_ContainerInfoRapide.Left - 1 - Me.LV_Films.Left
+    End Sub
+
+    Private Sub AfficherMesFilmsFavorisToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AfficherMesFilmsFavorisToolStripMenuItem.Click
         If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
 
         DisplayAllFilmsFavorisInMainView_thread()
     End Sub
 
-    Private Sub OuiToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub OuiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OuiToolStripMenuItem.Click
         If Me.LV_Films.SelectedItems.Count = 0 Then Exit Sub
         ' Each selected film is saved on its own, so a failure on the tree icon does not undo the
         ' saved flag.
@@ -171,7 +309,7 @@ Partial Public Class DivXManager
 
     End Sub
 
-    Private Sub NonToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub NonToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NonToolStripMenuItem.Click
         If Me.LV_Films.SelectedItems.Count = 0 Then Exit Sub
         For Each item As ListViewItem In Me.LV_Films.SelectedItems
             Dim wFilm As Film = GetFilmForListViewItem(item)
@@ -189,7 +327,7 @@ Partial Public Class DivXManager
         Next
     End Sub
 
-    Private Sub L_AucunFilm_Click(sender As Object, e As EventArgs)
+    Private Sub L_AucunFilm_Click(sender As Object, e As EventArgs) Handles L_AucunFilm.Click, ImporterUneCollectionDeFilmsToolStripMenuItem.Click
         ' When the preference asks for it, a refused password stops the collection manager from
         ' opening.
         If PM.askPassword_StartGestionnaireCollection Then
@@ -204,33 +342,33 @@ Partial Public Class DivXManager
 
 #Region "PANEL MENU"
 
-    Private Sub P_MenuFilm_Click(sender As Object, e As EventArgs)
+    Private Sub P_MenuFilm_Click(sender As Object, e As EventArgs) Handles P_MenuFilm.Click
         Me.FilmsToolStripMenuItem.ShowDropDown()
     End Sub
 
-    Private Sub P_MenuRecherche_Click(sender As Object, e As EventArgs)
+    Private Sub P_MenuRecherche_Click(sender As Object, e As EventArgs) Handles P_MenuRecherche.Click
         Me.RechercheToolStripMenuItem.ShowDropDown()
     End Sub
 
-    Private Sub P_MenuUtilitaire_Click(sender As Object, e As EventArgs)
+    Private Sub P_MenuUtilitaire_Click(sender As Object, e As EventArgs) Handles P_MenuUtilitaire.Click
         Me.UtilitairesToolStripMenuItem.ShowDropDown()
     End Sub
 
-    Private Sub P_MenuAffichage_Click(sender As Object, e As EventArgs)
+    Private Sub P_MenuAffichage_Click(sender As Object, e As EventArgs) Handles P_MenuAffichage.Click
         Me.AffichageToolStripMenuItem.ShowDropDown()
     End Sub
 
-    Private Sub P_MenuCreation_Click(sender As Object, e As EventArgs)
+    Private Sub P_MenuCreation_Click(sender As Object, e As EventArgs) Handles P_MenuCreation.Click
         Me.CréationToolStripMenuItem.ShowDropDown()
     End Sub
 
-    Private Sub P_MenuAPropos_Click(sender As Object, e As EventArgs)
+    Private Sub P_MenuAPropos_Click(sender As Object, e As EventArgs) Handles P_MenuAPropos.Click
         Me.AProposToolStripMenuItem.ShowDropDown()
     End Sub
 
 #End Region
 
-    Private Sub RejoindreLaPageFacebookToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub RejoindreLaPageFacebookToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RejoindreLaPageFacebookToolStripMenuItem.Click
         MessageBox.Show("En rejoignant la page Facebook, vous serez tenu au courant des dernières nouveautés, et vous pourrez poser facilement toutes vos questions !", " ", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Try
             Process.Start("https://social.example/pages/DivX-Manager")
@@ -239,11 +377,11 @@ Partial Public Class DivXManager
         End Try
     End Sub
 
-    Private Sub CréerUneJaquetteDVDPersonnaliséeToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CréerUneJaquetteDVDPersonnaliséeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CréerUneJaquetteDVDPersonnaliséeToolStripMenuItem.Click
         MessageBox.Show("Cette fonction sera bientôt disponible :)", " ", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
-    Private Sub OuvrirLeDossierToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub OuvrirLeDossierToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OuvrirLeDossierToolStripMenuItem.Click
         Try
             Dim path As String = TV_ArbreFilms.SelectedNode.ToolTipText
             Dim dirPath As String = path
@@ -261,7 +399,7 @@ Partial Public Class DivXManager
         End Try
     End Sub
 
-    Private Sub TV_ArbreFilms_AfterSelect(sender As Object, e As TreeViewEventArgs)
+    Private Sub TV_ArbreFilms_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles TV_ArbreFilms.AfterSelect
         Try
             ' The tree keeps the film path in Tag. The loop selects the first film with that path.
             Dim pathToShow As String = e.Node.Tag
@@ -349,7 +487,7 @@ Partial Public Class DivXManager
 
 #Region "RECHERCHE DE FILM"
 
-    Private Sub P_ShowPopupAffichage_Click(sender As Object, e As EventArgs)
+    Private Sub P_ShowPopupAffichage_Click(sender As Object, e As EventArgs) Handles P_ShowPopupAffichage.Click
         If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
 
         ' Only one popup is open at a time: the search popup closes before the display popup
@@ -366,7 +504,7 @@ Partial Public Class DivXManager
 #Region "LISTE DES FILMS"
 
 
-    Private Sub LV_Films_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub LV_Films_KeyDown(sender As Object, e As KeyEventArgs) Handles LV_Films.KeyDown
         If e.KeyCode = Keys.Escape Then
             DisplayPopupAffichage(False)
             DisplayPopupSearch(False)
@@ -438,7 +576,7 @@ Partial Public Class DivXManager
         End Try
     End Sub
 
-    Private Sub NafficherQueCetteCollectionToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub NafficherQueCetteCollectionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NafficherQueCetteCollectionToolStripMenuItem.Click
         ' The worker starts before the dialog is shown, because ShowDialog blocks this thread
         ' until the worker calls ForceClose.
         Dim thread_Display As New System.Threading.Thread(AddressOf DisplayOnlyFilmOfSelectedFolder)
@@ -449,13 +587,13 @@ Partial Public Class DivXManager
 
 #End Region
 
-    Private Sub ParÉtatDeLectureToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ParÉtatDeLectureToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ParÉtatDeLectureToolStripMenuItem.Click
         If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
 
         SetAffichageFilms_EtatLecture()
     End Sub
 
-    Private Sub P_DisplaySearch_Click(sender As Object, e As EventArgs)
+    Private Sub P_DisplaySearch_Click(sender As Object, e As EventArgs) Handles P_DisplaySearch.Click
         If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
 
         DisplayPopupAffichage(False)
@@ -465,7 +603,7 @@ Partial Public Class DivXManager
 
 #Region "RECHERCHE DE FILM"
 
-    Private Sub TB_Search_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub TB_Search_KeyDown(sender As Object, e As KeyEventArgs) Handles TB_Search.KeyDown
         ' Spaces are stripped before the emptiness test, so a term made only of spaces does not
         ' start a search.
         If e.KeyCode = Keys.Enter And TB_Search.Text.Replace(" ", "") <> "" Then
@@ -530,7 +668,7 @@ Partial Public Class DivXManager
 
 #End Region
 
-    Private Sub P_IconSearchedForNewFilms_Click(sender As Object, e As EventArgs)
+    Private Sub P_IconSearchedForNewFilms_Click(sender As Object, e As EventArgs) Handles P_IconSearchedForNewFilms.Click
         If CM.IsDBHasBeenUpdated() Then
             MessageBox.Show("La recherche de nouveaux films a bien été effectuée au moins une fois depuis le démarrage de DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
@@ -574,13 +712,13 @@ Partial Public Class DivXManager
         MessageBox.Show("Le rapport de DivX Manager à bien été généré sur votre Bureau." & vbCrLf & "Envoyez-moi ce fichier en cas de problème, par mail: support@mail.example", " ", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
-    Private Sub GénérerUnRapportSurDivXManagerToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub GénérerUnRapportSurDivXManagerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GénérerUnRapportSurDivXManagerToolStripMenuItem.Click
         generateReport_thread()
     End Sub
 
 #End Region
 
-    Private Sub AfficherLesFilmsCachésDeCetteCollectionToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AfficherLesFilmsCachésDeCetteCollectionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AfficherLesFilmsCachésDeCetteCollectionToolStripMenuItem.Click
         Try
             ' Hidden films are listed for the collection that holds the selected node, whatever
             ' depth it is at.
@@ -591,7 +729,7 @@ Partial Public Class DivXManager
         End Try
     End Sub
 
-    Private Sub TV_ArbreFilms_NodeMouseHover(sender As Object, e As TreeNodeMouseHoverEventArgs)
+    Private Sub TV_ArbreFilms_NodeMouseHover(sender As Object, e As TreeNodeMouseHoverEventArgs) Handles TV_ArbreFilms.NodeMouseHover
         Try
             Dim pathToFind As String = e.Node.ToolTipText
             ' Disk information is shown only when the hovered node is a collection root. Other
@@ -610,14 +748,14 @@ Partial Public Class DivXManager
 
 #Region "HANDLE MOUSE OUT OF DIVX MANAGER LIST"
 
-    Private Sub P_PopupAffichage_PreviewKeyDown(sender As Object, e As PreviewKeyDownEventArgs)
+    Private Sub P_PopupAffichage_PreviewKeyDown(sender As Object, e As PreviewKeyDownEventArgs) Handles P_PopupAffichage.PreviewKeyDown
         If e.KeyCode = Keys.Escape Then
             Me.DisplayPopupAffichage(False)
             Me.DisplayPopupSearch(False)
         End If
     End Sub
 
-    Private Sub P_PopupSearch_PreviewKeyDown(sender As Object, e As PreviewKeyDownEventArgs)
+    Private Sub P_PopupSearch_PreviewKeyDown(sender As Object, e As PreviewKeyDownEventArgs) Handles P_PopupSearch.PreviewKeyDown
         If e.KeyCode = Keys.Escape Then
             Me.DisplayPopupAffichage(False)
             Me.DisplayPopupSearch(False)
@@ -626,7 +764,7 @@ Partial Public Class DivXManager
 
 #End Region
 
-    Private Sub GérerMaBaseDeDonnéesToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub GérerMaBaseDeDonnéesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GérerMaBaseDeDonnéesToolStripMenuItem.Click
         Dim gdb As New GestionnaireBaseDeDonnee
         gdb.ShowDialog()
     End Sub
@@ -634,7 +772,7 @@ Partial Public Class DivXManager
 #Region "INFO RAPIDE EVENTS"
 
 
-    Private Sub L_IR_Acteur1_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub L_IR_Acteur1_MouseEnter(sender As Object, e As EventArgs) Handles L_IR_Acteur1.MouseEnter
         If Not PD_showActor Is Nothing Then
             PD_showActor = Nothing
         End If
@@ -643,11 +781,11 @@ Partial Public Class DivXManager
         PD_showActor.Show()
     End Sub
 
-    Private Sub L_IR_Acteur1_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub L_IR_Acteur1_MouseLeave(sender As Object, e As EventArgs) Handles L_IR_Acteur1.MouseLeave
         PD_showActor.Close()
     End Sub
 
-    Private Sub L_IR_PlusInfos_Click(sender As Object, e As EventArgs)
+    Private Sub L_IR_PlusInfos_Click(sender As Object, e As EventArgs) Handles L_IR_PlusInfos.Click
         Try
             Dim fu As ListViewItem = GetListViewItemForFilm(filmInfoRapide)
             Dim infFilm As New InformationFilm(Me, fu)
@@ -657,7 +795,7 @@ Partial Public Class DivXManager
         End Try
     End Sub
 
-    Private Sub P_AR_TypeGenre_Click(sender As Object, e As EventArgs)
+    Private Sub P_AR_TypeGenre_Click(sender As Object, e As EventArgs) Handles P_AR_TypeGenre.Click
         If films.Count = 0 Then MessageBox.Show("Vous n'avez aucun film dans DivX Manager.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
 
         SetAffichageFilms_Genre()
