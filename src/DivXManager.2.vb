@@ -344,7 +344,7 @@ Partial Public Class DivXManager
                 GroupName = etats(If(filmToSearch.EtatLecture >= 0 And filmToSearch.EtatLecture <= 3, filmToSearch.EtatLecture, Film.ETAT_LECTURE_JAMAIS_VU)).Text
         End Select
 
-        If LV_Films.Groups.Contains(New ListViewGroup(GroupName, GroupName)) = False Then
+        If LV_Films.Groups.Item(GroupName) Is Nothing Then
             LV_Films.Groups.Add(GroupName, GroupName)
         End If
 

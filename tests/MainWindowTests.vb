@@ -31,6 +31,7 @@ Public Class MainWindowTests
         ' Not a first start (no wizard), no scan of the folders, no message box.
         Dim pm As New PreferenceManager()
         pm.askPassword_StartDivXManager = False
+        pm.display_NameOfFilmByRealName = True
         pm.searchNewFilmsAtStartup = False
         pm.display_MessageIfACollectionIsUnavailable = False
         pm.display_TypeAffichageOfFilmByDefault = DivXManager.TYPE_AFFICHAGE_GENRE
@@ -97,6 +98,8 @@ Public Class MainWindowTests
                    For Each menu In attendus
                        Controle(Of ToolStripMenuItem)(fenetre, menu.Key).PerformClick()
                        Assert.Equal(menu.Value, Item(fenetre, "Alien").Group.Header)
+                       ' One group per name, however many films it holds.
+                       Assert.Equal(fenetre.LV_Films.Groups.Cast(Of ListViewGroup)().Select(Function(g) g.Header).Distinct().Count(), fenetre.LV_Films.Groups.Count)
                        Assert.True(fenetre.LV_Films.ShowGroups)
                    Next
                    Controle(Of ToolStripMenuItem)(fenetre, "EnListeToolStripMenuItem").PerformClick()

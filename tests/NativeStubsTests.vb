@@ -20,6 +20,8 @@ Public Class NativeStubsTests
         For Each fichier As String In {"a.avi", "notes.txt", "Sous-dossier/b.MKV", "1/2/3/4/5/c.avi", "1/2/3/4/5/6/trop profond.avi"}
             File.WriteAllText(Path.Combine(dossier, fichier), "")
         Next
+        ' From an up-to-date database, whatever the other tests registered.
+        DivXManager.CM.UpdateFilmsDB()
         Dim cf As New CollectionFilms("Disques Durs", True, dossier)
         DivXManager.CM.AddNewCollectionDB(cf)
 
