@@ -52,6 +52,14 @@ Public Class TreeViewManager
         filmsToProcess.Clear()
     End Sub
 
+    ''' <summary>
+    ''' The parent folder, cut at the last "\" as the film paths are joined, so that it compares
+    ''' with the collection paths whatever separator the system itself uses.
+    ''' </summary>
+    Private Function GetParentPath(ByVal path As String) As String
+        Return path.Substring(0, path.LastIndexOf("\"c))
+    End Function
+
     Private Function GetFileSystemEntries(ByVal path As String) As ArrayList
         Dim str As New ArrayList
         If path.Contains("COLLECTION|") Then
@@ -61,7 +69,7 @@ Public Class TreeViewManager
 
         For Each film As Film In filmsToProcess
 
-            Dim file As String = My.Computer.FileSystem.GetParentPath(film.Path)
+            Dim file As String = GetParentPath(film.Path)
             If file = path Then
                 str.Add("FILE|" & film.Path & "|" & film.Favoris.ToString)
             ElseIf Functions.isPathIsASubfolder(path, file) Then
@@ -71,7 +79,7 @@ Public Class TreeViewManager
                 If path.EndsWith("\") Then length = 0
                 While Not Functions.CountThisChar(path, "\", False) + length = Functions.CountThisChar(tmppath, "\", False)
                     If Not Functions.isPathIsASubfolder(path, tmppath) Then Exit While
-                    tmppath = My.Computer.FileSystem.GetParentPath(tmppath)
+                    tmppath = GetParentPath(tmppath)
                 End While
                 If Not str.Contains("DIR|" & tmppath & "|False") Then str.Add("DIR|" & tmppath & "|False")
             End If
