@@ -39,6 +39,49 @@ Public Class GestionnaireFilmsCaches
 
     End Sub
 
+    ''' <summary>
+    ''' Lists the hidden films of every collection, or of pathCollectionToDisplay, that match the
+    ''' search box, as the main window's search does. Runs on the worker thread.
+    ''' </summary>
+    Private Sub GetAllFilmsHided()
+        Dim allFilms As Collections.ObjectModel.Collection(Of Film)
+        If Me.pathCollectionToDisplay = "" Then
+            allFilms = CM.GetAllFilmsInDBForEveryCollections(False, False, False)
+        Else
+            allFilms = CM.GetAllFilmsInDBForACollection(CM.GetCollection(Me.pathCollectionToDisplay), False)
+        End If
+
+        Dim isThereFilmsHided As Boolean = False
+        Dim search As String = TB_Search.Text.ToLower
+        films.Clear()
+        LV_Films.Items.Clear()
+        autoCompletitionListSearchRapide = New AutoCompleteStringCollection
+
+        For Each f As Film In allFilms
+            If Not f.Hide Then Continue For
+            isThereFilmsHided = True
+            Dim nom As String = f.NomAllocine
+            If nom = Film.VALUE_UNKNOWN Then nom = f.NomFichier
+            autoCompletitionListSearchRapide.Add(nom)
+
+            If Not (nom.ToLower.Contains(search) Or f.Path.ToLower.Contains(search) Or f.Genre.ToLower.Contains(search) _
+                    Or f.Acteurs.ToLower.Contains(search) Or f.Realisateur.ToLower.Contains(search) Or f.Nationalite.ToLower.Contains(search)) Then Continue For
+            films.Add(f)
+            ' The path in the tooltip is what GetFilmForListViewItem matches on.
+            Dim lvi As New ListViewItem(nom, 0, GetListViewGroupForFilm(f.Genre))
+            lvi.ToolTipText = f.Path
+            LV_Films.Items.Add(lvi)
+        Next
+        Me.Invoke(New MethodInvoker(AddressOf ApplyCompletionOnRapideSearch))
+
+        While pd_wait Is Nothing Or Not pd_wait.Created
+            Thread.Sleep(1)
+        End While
+        pd_wait.ForceClose()
+
+        If Not isThereFilmsHided Then Me.Invoke(New MethodInvoker(AddressOf ShowMessageNoFilmsHideFoundAndExit))
+    End Sub
+
     Private Function GetListViewGroupForFilm(ByVal filmGenre As String) As ListViewGroup
         Try
             ' An unknown genre gives IndexOf = -1, and Groups(-1) throws, so it falls back to the
@@ -133,6 +176,10 @@ Public Class GestionnaireFilmsCaches
         If e.KeyCode = Keys.Enter Then
             GetAllFilmsHided_thread()
         End If
+    End Sub
+
+    Private Sub P_DisplaySearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P_DisplaySearch.Click
+        GetAllFilmsHided_thread()
     End Sub
 
 

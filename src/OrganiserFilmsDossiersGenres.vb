@@ -94,6 +94,27 @@ Public Class OrganiserFilmsDossiersGenres
         pd_wait.ShowDialog()
     End Sub
 
+    ' The preview: each film's path before and after the reorganisation.
+    Private Sub ApercuOrganiseFilms()
+        Dim items As New List(Of ListViewItem)
+        For Each currentFilm As Film In filmsToOrganize
+            Dim lvi As New ListViewItem(currentFilm.Path, 0)
+            lvi.SubItems.Add(GetOrganizedPathForFilm(currentFilm))
+            items.Add(lvi)
+        Next
+        ' The list and the panel are changed on the window's own thread.
+        Me.Invoke(New MethodInvoker(Sub()
+                                        LV_OrganisationFilm.Items.Clear()
+                                        LV_OrganisationFilm.Items.AddRange(items.ToArray())
+                                        Me.P_ApercuOrganiseFilm.Visible = True
+                                    End Sub))
+
+        While pd_wait Is Nothing Or Not pd_wait.Created 'wait that thread is totally loaded
+            Thread.Sleep(1)
+        End While
+        pd_wait.ForceClose()
+    End Sub
+
     Private Sub OrganiserFilmsDossiersGenres_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         ' Lets the worker thread read controls such as CB_DeplacerFilmRacine in
         ' GetOrganizedPathForFilm.

@@ -38,7 +38,9 @@ Public Class ProgressDialog
             Me.Invoke(New MethodInvoker(AddressOf ForceClose))
         Else
             autorizedExit = True
-            Me.Close()
+            ' Ending the modal loop through DialogResult closes it even where a window manager
+            ' keeps a plain Close from reaching a dialog shown over another one.
+            Me.DialogResult = DialogResult.OK
         End If
     End Sub
 
