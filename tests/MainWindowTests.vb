@@ -69,8 +69,14 @@ Public Class MainWindowTests
         Return fenetre.LV_Films.Items.Cast(Of ListViewItem)().SingleOrDefault(Function(i) i.ToolTipText = Path.GetFileNameWithoutExtension(fiches(nom)))
     End Function
 
+    ''' <summary>The window as the start opens it: the default instance, My.Forms.DivXManager.</summary>
+    Private Shared Function InstanceParDefaut() As DivXManager
+        Dim forms As Object = GetType(DivXManager).Assembly.GetType("DivX_Manager.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing, Nothing)
+        Return CType(forms.GetType().GetProperty("DivXManager").GetValue(forms, Nothing), DivXManager)
+    End Function
+
     Private Shared Sub Lancer(test As Action(Of DivXManager))
-        Dim fenetre As New DivXManager()
+        Dim fenetre As DivXManager = InstanceParDefaut()
         fenetre.Show()
         Attendre(Function() fenetre.LV_Films.Items.Count >= 2 AndAlso Not Controle(Of Label)(fenetre, "L_ChargementTreeViewFilms").Visible)
         Try
@@ -124,6 +130,17 @@ Public Class MainWindowTests
                    Assert.Equal(Film.ETAT_LECTURE_COMMENCE, New Film(fiches("Heat")).EtatLecture)
                    Assert.Equal(Film.ETAT_LECTURE_COMMENCE, Item(fenetre, "Heat").ImageIndex)
                    Assert.Equal(Film.ETAT_LECTURE_VU, New Film(fiches("Alien")).EtatLecture)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LEtatDeLectureChoisiApresLaLectureChangeLImageDuFilmDansLaListe()
+        Lancer(Sub(fenetre)
+                   Dim lecture As New PlayFilm(New Film(fiches("Heat")))
+                   GetType(PlayFilm).GetField("_CB_EtatLecture", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(lecture).SelectedIndex = 0
+                   GetType(PlayFilm).GetMethod("Bt_Valider_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(lecture, {Nothing, EventArgs.Empty})
+                   Assert.Equal(Film.ETAT_LECTURE_VU, New Film(fiches("Heat")).EtatLecture)
+                   Assert.Equal(Film.ETAT_LECTURE_VU, Item(fenetre, "Heat").ImageIndex)
                End Sub)
     End Sub
 
