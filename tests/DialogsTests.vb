@@ -178,4 +178,29 @@ Public Class DialogsTests
         Assert.Equal("Science fiction", groupe)
     End Sub
 
+    <Fact>
+    Public Sub SeuleLaCollectionDesactiveeEstGrisee()
+        Dim active As CollectionFilms = Collection(Path.Combine(HOME_TEST, "Active"), "a.avi")
+        Dim desactivee As CollectionFilms = Collection(Path.Combine(HOME_TEST, "Desactivee"), "b.avi")
+        DivXManager.CM.EnableCollection(desactivee.GetPath(), False)
+        Dim gestionnaire As New GestionnaireCollections()
+        Montrer(gestionnaire, Sub()
+                                  Dim liste As ListView = Ctl(Of ListView)(gestionnaire, "LV_Collections")
+                                  Assert.NotEqual(Drawing.Color.Gray, liste.ForeColor)
+                                  Assert.Equal(Drawing.Color.Gray, liste.Items.Cast(Of ListViewItem)().Single(Function(i) i.ToolTipText = desactivee.GetPath()).ForeColor)
+                                  gestionnaire.Close()
+                              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UneNotificationGardeSaTaille()
+        Dim notification As New NotificationManager()
+        notification.SetNotificationToShow("3 nouveaux films")
+        Dim taille As Drawing.Size = notification.Size
+        Montrer(notification, Sub()
+                                  Assert.Equal(taille, notification.Size)
+                                  notification.Close()
+                              End Sub)
+    End Sub
+
 End Class
