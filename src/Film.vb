@@ -462,7 +462,7 @@ Public Class Film
     Public Function Rename(ByVal name As String) As Boolean
         Try
             Dim ext As String = Functions.GetFileExtension(Me.Path, False)
-            Dim pathFolder As String = My.Computer.FileSystem.GetParentPath(Me.Path) & "\"
+            Dim pathFolder As String = Functions.GetParentPath(Me.Path) & "\"
 
             Dim newName As String = name & ext
 
@@ -481,7 +481,7 @@ Public Class Film
             End If
 
             Me.NomFichier = newName
-            Me.Path = My.Computer.FileSystem.GetParentPath(Me.Path) & "\" & Me.NomFichier ' Pour mettre à jour la propriété "PATH"
+            Me.Path = Functions.GetParentPath(Me.Path) & "\" & Me.NomFichier ' Pour mettre à jour la propriété "PATH"
             Me.WriteInformationsInDB()
 
             Return True
@@ -1164,7 +1164,7 @@ Public Class Film
 
     Public Function GetParentDirectoryPath() As String
         Try
-            Return My.Computer.FileSystem.GetParentPath(Me.Path)
+            Return Functions.GetParentPath(Me.Path)
         Catch ex As Exception
             ' Returns an empty string when Path has no parent.
             Return ""

@@ -301,6 +301,15 @@ Public Class Functions
         Return NbTimes
     End Function
 
+    ''' <summary>
+    ''' The parent folder of a film or folder path, cut at its last separator: a path joined with
+    ''' "\" keeps its own form, so that it still compares with the collection and film paths
+    ''' where the system itself uses "/".
+    ''' </summary>
+    Public Shared Function GetParentPath(ByVal path As String) As String
+        Return path.Substring(0, path.LastIndexOfAny(New Char() {"\"c, "/"c}))
+    End Function
+
     'Fonction permettant de récupérer le nom d'un dossier parent
     Public Shared Function GetParentDirectoryName(ByVal PathFile As String) As String
         Try

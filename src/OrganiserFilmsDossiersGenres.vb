@@ -136,7 +136,7 @@ Public Class OrganiserFilmsDossiersGenres
         If CB_DeplacerFilmRacine.Checked = True Then ' Déplacer à la racine des collections
             collectionWhereFilmWillBeMoved = filmToProcess.PathCollection
         Else
-            collectionWhereFilmWillBeMoved = My.Computer.FileSystem.GetParentPath(filmToProcess.Path)
+            collectionWhereFilmWillBeMoved = Functions.GetParentPath(filmToProcess.Path)
         End If
 
         oldgenre = My.Computer.FileSystem.GetName(collectionWhereFilmWillBeMoved)
@@ -153,7 +153,7 @@ Public Class OrganiserFilmsDossiersGenres
         If Not genreWhereFilmWillBeMoved.ToLower = oldgenre And Not collectionWhereFilmWillBeMoved = collectionOfTheFilm Then
             For Each genre As String In Film.AllGenreFilms
                 If oldgenre.ToLower = genre.ToLower Then
-                    collectionWhereFilmWillBeMoved = My.Computer.FileSystem.GetParentPath(collectionWhereFilmWillBeMoved)
+                    collectionWhereFilmWillBeMoved = Functions.GetParentPath(collectionWhereFilmWillBeMoved)
                     Exit For
                 End If
             Next

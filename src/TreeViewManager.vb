@@ -52,14 +52,6 @@ Public Class TreeViewManager
         filmsToProcess.Clear()
     End Sub
 
-    ''' <summary>
-    ''' The parent folder, cut at the last "\" as the film paths are joined, so that it compares
-    ''' with the collection paths whatever separator the system itself uses.
-    ''' </summary>
-    Private Function GetParentPath(ByVal path As String) As String
-        Return path.Substring(0, path.LastIndexOf("\"c))
-    End Function
-
     Private Function GetFileSystemEntries(ByVal path As String) As ArrayList
         Dim str As New ArrayList
         If path.Contains("COLLECTION|") Then

@@ -99,7 +99,8 @@ Public Class DialogsTests
     <Fact>
     Public Sub LesFilmsSontRenommesAvecLeurVraiNom()
         Dim dossier As String = HOME_TEST & "\renommage"
-        Dim cf As CollectionFilms = Collection(dossier, "phare.FRENCH.avi", "orbite_cd2.avi", "sans.nom.avi")
+        Directory.CreateDirectory(dossier & "\VO")
+        Dim cf As CollectionFilms = Collection(dossier, "VO\phare.FRENCH.avi", "orbite_cd2.avi", "sans.nom.avi")
         DivXManager.films = DivXManager.CM.GetAllFilmsInDBForACollection(cf, True)
         For Each f As Film In DivXManager.films
             If f.NomFichier = "phare.FRENCH.avi" Then f.NomAllocine = "Le Phare: des brumes"
@@ -113,10 +114,13 @@ Public Class DialogsTests
                      End Sub)
 
         Assert.True(dlg.UpdateIsRequired)
-        Assert.True(File.Exists(dossier & "\Le Phare des brumes.avi"))
+        Assert.True(File.Exists(dossier & "\VO\Le Phare des brumes.avi"))
         Assert.True(File.Exists(dossier & "\Orbite basse (CD n°2).avi"))
         Assert.True(File.Exists(dossier & "\sans.nom.avi"))
         Assert.Contains(DivXManager.CM.GetAllFilmsInDBForACollection(cf, True), Function(f) f.NomFichier = "Le Phare des brumes.avi" And File.Exists(f.Path))
+        ' The renamed records keep the form of the scanned paths: a new scan adds no film.
+        DivXManager.CM.UpdateFilmsDB()
+        Assert.Equal(3, DivXManager.CM.GetAllFilmsInDBForACollection(cf, True).Count)
     End Sub
 
     <Fact>
