@@ -562,18 +562,18 @@ Partial Public Class DivXManager
             Next
 
             DisplayTheseFilms(displayedFilms)
+
+            ' The worker waits until the modal dialog opened by the UI thread exists, so
+            ' ForceClose does not run before ShowDialog; a close sent earlier would be lost and
+            ' the dialog would stay open.
+            While Me.pd_wait Is Nothing Or Me.pd_wait.Created = False
+                Threading.Thread.Sleep(1)
+            End While
+
+            Me.pd_wait.ForceClose()
         Catch ex As Exception
             MessageBox.Show("Impossible d'afficher les films de ce dossier:" & vbCrLf & ex.Message, " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
-
-        ' The worker waits until the modal dialog opened by the UI thread exists, so
-        ' ForceClose does not run before ShowDialog; a close sent earlier would be lost and
-        ' the dialog would stay open. It is closed whether the films could be shown or not.
-        While Me.pd_wait Is Nothing Or Me.pd_wait.Created = False
-            Threading.Thread.Sleep(1)
-        End While
-
-        Me.pd_wait.ForceClose()
     End Sub
 
     Private Sub NafficherQueCetteCollectionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NafficherQueCetteCollectionToolStripMenuItem.Click
