@@ -77,7 +77,7 @@ Public Class InformationDivXManager
                     ' A film whose file length cannot be read adds nothing to the size, yet is
                     ' still counted in SelectedItems.Count below.
                     Try
-                        Dim film_current As Film = CType(LV_FILM.FindForm(), DivXManager).GetFilmForListViewItem(ListViewItem_current)
+                        Dim film_current As Film = DivXManager.GetFilmForListViewItem(ListViewItem_current)
                         items_taille += FileSystem.FileLen(film_current.Path)
                     Catch ex As Exception
                     End Try
