@@ -49,7 +49,7 @@ Public Class RechercherJaquetteDVD
 
         Try
             If My.Computer.Network.Ping("www.google.fr") = False Then
-                MessageBox.Show("Impossible de rechercher une jaquette DVD:" & vbCrLf & "- vous n'êtes pas connecté à internet" & vbCrLf & "- et/ou votre débit est trop faible.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                MessageBox.Show("Impossible de rechercher les meilleurs films:" & vbCrLf & "- vous n'êtes pas connecté à internet" & vbCrLf & "- et/ou votre débit est trop faible.", " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Try
             End If
 
