@@ -5,6 +5,11 @@ Public Class ProgressDialog
     ''' </summary>
     Dim autorizedExit As Boolean = False
 
+    ''' <summary>
+    ''' Set once the dialog is on screen, in its modal loop, and cleared when it closes.
+    ''' </summary>
+    Dim estAffiche As Boolean = False
+
     Public Sub New(ByVal message As String)
         InitializeComponent()
         L_Message.Text = message
@@ -16,8 +21,23 @@ Public Class ProgressDialog
     ''' </summary>
     Public Shadows Function ShowDialog() As DialogResult
         ShowDialog = MyBase.ShowDialog()
+        estAffiche = False
         Me.Dispose()
     End Function
+
+    ''' <summary>
+    ''' What the workers poll before ForceClose: True only once the dialog is shown, so that the
+    ''' close reaches its modal loop and is not handled while the window is still being created.
+    ''' </summary>
+    Public Shadows ReadOnly Property Created() As Boolean
+        Get
+            Return estAffiche
+        End Get
+    End Property
+
+    Private Sub ProgressDialog_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        estAffiche = True
+    End Sub
 
     ''' <summary>
     ''' Called from the worker thread: the text is changed on the dialog's own thread.
