@@ -137,10 +137,11 @@ Partial Public Class DivXManager
     ''' <summary>
     ''' Rebuilds the list with these films. In DivX Cover mode image k is the cover of film k; in
     ''' reading-state mode the four images are indexed by EtatLecture. Called from workers too: the
-    ''' covers are read on the caller's thread, the list is filled on the UI thread (under Mono a
-    ''' control changed from a worker can hang the display). It does not touch pd_wait.
+    ''' images and the list are made on the UI thread (under Mono, a control changed or images
+    ''' drawn from a worker can hang or crash the display). It does not touch pd_wait.
     ''' </summary>
     Public Sub DisplayTheseFilms(ByVal filmsToDisplay As Collections.ObjectModel.Collection(Of Film))
+        If Me.InvokeRequired Then Me.Invoke(New Action(Of Collections.ObjectModel.Collection(Of Film))(AddressOf DisplayTheseFilms), filmsToDisplay) : Exit Sub
         Dim images As New ImageList
         images.ColorDepth = ColorDepth.Depth32Bit
         If MODE_AFFICHAGE = MODE_AFFICHAGE_ETAT_LECTURE Then
@@ -208,6 +209,7 @@ Partial Public Class DivXManager
     ''' countries of the films, the fields searchFilms looks in.
     ''' </summary>
     Public Sub UpdateRapideSearchCompletion()
+        If Me.InvokeRequired Then Me.Invoke(New MethodInvoker(AddressOf UpdateRapideSearchCompletion)) : Exit Sub
         Dim mots As New HashSet(Of String)
         For Each f As Film In films
             mots.UnionWith(New String() {f.NomAllocine, f.Genre, f.Realisateur, f.Nationalite})

@@ -428,6 +428,8 @@ Partial Public Class DivXManager
 #Region "MENU POPUP AFFICHAGE"
 
     Private Sub DisplayPopupAffichage(display As Boolean)
+        ' Called from the loading worker too: the slide and its DoEvents run on the UI thread.
+        If Me.InvokeRequired Then Me.Invoke(New Action(Of Boolean)(AddressOf DisplayPopupAffichage), display) : Exit Sub
         If display = False Then
             Me.P_PopupAffichage.Top = Me.P_TopStatusBar.Bottom - 2
             ' The panel slides up one pixel per step, from 2 px below the status bar's bottom
@@ -459,6 +461,7 @@ Partial Public Class DivXManager
 #Region "ANIMATION"
 
     Private Sub DisplayPopupSearch(display As Boolean)
+        If Me.InvokeRequired Then Me.Invoke(New Action(Of Boolean)(AddressOf DisplayPopupSearch), display) : Exit Sub
         If display = False Then
             Me.P_PopupSearch.Top = Me.P_TopStatusBar.Bottom - 2
             For i = Me.P_PopupSearch.Top To Me.P_TopStatusBar.Bottom - Me.P_PopupSearch.Height Step -1
