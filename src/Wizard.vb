@@ -5,10 +5,10 @@ Public Class Wizard
     ' ----- Empêche l'utilisateur de quitter sans l'avoir termine
     Private canExit As Boolean
     ' ----- Hauteurs des différentes étapes
-    Private HEIGHT_BIENVENUE As Integer = 280
-    Private HEIGHT_ETAPE1 As Integer = 255
-    Private HEIGHT_ETAPE2 As Integer = 225
-    Private HEIGHT_ETAPE3 As Integer = 250
+    Private HEIGHT_BIENVENUE As Integer = 350
+    Private HEIGHT_ETAPE1 As Integer = 319
+    Private HEIGHT_ETAPE2 As Integer = 281
+    Private HEIGHT_ETAPE3 As Integer = 313
 
 #End Region
 
