@@ -29,6 +29,12 @@ Partial Public Class DivXManager
         Dim arretAnormal As Boolean = File.Exists(Var.FILE_STARTUP)
         Dim premierDemarrage As Boolean = Not File.Exists(Var.FILE_PREFERENCE_DIVXMANAGER)
 
+        ' A restore chosen in the database manager is applied before the managers read DM4 (the
+        ' Startup.dll of a backup made while running tells nothing of the last run).
+        Using restauration As New RestaurationBaseDeDonne()
+            restauration.ProcessRestaurationBaseDeDonne()
+        End Using
+
         ' The managers close the window when they fail, so they are created here, not in New.
         CM = New CollectionManager()
         PM = New PreferenceManager()
@@ -40,6 +46,7 @@ Partial Public Class DivXManager
             Dim modeSansEchec As New SafeMode()
             ' Closing it without a choice closes DivX Manager.
             modeSansEchec.ShowDialog()
+            modeSansEchec.Dispose()
             If Me.IsDisposed Then Exit Sub
         End If
         File.WriteAllText(Var.FILE_STARTUP, "")

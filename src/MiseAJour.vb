@@ -143,6 +143,8 @@ Public Class MiseAJour
             Environment.Exit(0)
             Application.Exit()
         Catch ex As Exception
+            operationInProgress = False
+            Me.Invoke(New MethodInvoker(AddressOf HidePanelInfoDownloadMAJ))
             Me.Invoke(New MethodInvoker(AddressOf ShowMessage_UnableToInstallMAJ))
         End Try
     End Sub
