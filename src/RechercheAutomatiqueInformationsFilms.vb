@@ -42,7 +42,7 @@ Public Class RechercheAutomatiqueInformationsFilms
     Private Sub prepareFilmsToSearch()
         If Functions.IsInternetAccessAvailable() = False Then
             ' The form is made invisible before the message box, and it closes afterwards.
-            Me.Opacity = 0
+            Me.Invoke(New MethodInvoker(Sub() Me.Opacity = 0))
 
             CloseProgressDialogWait()
 
@@ -68,7 +68,7 @@ Public Class RechercheAutomatiqueInformationsFilms
         Next
 
         If filmsToSearch.Count = 0 Then
-            Me.Opacity = 0
+            Me.Invoke(New MethodInvoker(Sub() Me.Opacity = 0))
 
             CloseProgressDialogWait()
 
@@ -76,6 +76,9 @@ Public Class RechercheAutomatiqueInformationsFilms
             Exit Sub
         End If
 
+        ' The form and its list are sized and filled on the UI thread (under Mono, controls changed
+        ' from a worker can hang or crash the display).
+        Me.Invoke(New MethodInvoker(Sub()
         Dim maxHeightOfScreen As Integer = Functions.GetScreenSize().Height
         ' The base height is 349. Each film after the first adds HEIGHT_ONE_FILM, at most four
         ' times, while the form still fits the screen. For example, 3 films give 349 + 2*169 =
@@ -133,6 +136,7 @@ Public Class RechercheAutomatiqueInformationsFilms
 
         LV_Films.LargeImageList = il
         LV_Films.EndUpdate()
+                                    End Sub))
 
         CloseProgressDialogWait()
 
@@ -185,8 +189,11 @@ Public Class RechercheAutomatiqueInformationsFilms
     Private Sub SearchInformationsOfFilm()
         ' The main list stays hidden and frozen for the whole loop, and it is restored after it,
         ' including when the loop stops early.
-        dm.LV_Films.Visible = False
-        dm.LV_Films.BeginUpdate()
+        ' The main window's controls are changed on its UI thread.
+        dm.Invoke(New MethodInvoker(Sub()
+                                        dm.LV_Films.Visible = False
+                                        dm.LV_Films.BeginUpdate()
+                                    End Sub))
 
         Me.isSearchEnd = False
         dontAskAgainIfSeveralFilmsFound = False
@@ -226,15 +233,19 @@ Public Class RechercheAutomatiqueInformationsFilms
             ' gives 100%.
             UpdateGUIWithFilmFound(film1, Math.Ceiling(i / filmsToSearch.Count * 100))
 
-            dm.UpdateFilmInListView(film1, True, True)
-            dm.EnsureFilmVisibleInListView(film1)
+            dm.Invoke(New MethodInvoker(Sub()
+                                            dm.UpdateFilmInListView(film1, True, True)
+                                            dm.EnsureFilmVisibleInListView(film1)
+                                        End Sub))
         Next
 
-        dm.UpdatePanneauInformationRapideFilm(Not searchInformationsFilms_onlySelected)
-        dm.UpdateRapideSearchCompletion()
+        dm.Invoke(New MethodInvoker(Sub()
+                                        dm.UpdatePanneauInformationRapideFilm(Not searchInformationsFilms_onlySelected)
+                                        dm.UpdateRapideSearchCompletion()
 
-        dm.LV_Films.EndUpdate()
-        dm.LV_Films.Visible = True
+                                        dm.LV_Films.EndUpdate()
+                                        dm.LV_Films.Visible = True
+                                    End Sub))
 
         ' SetSearchEnd runs on the UI thread. Setting isSearchEnd afterwards ends the animation
         ' loop and lets the Close below pass FormClosing without a prompt.
@@ -299,6 +310,7 @@ Public Class RechercheAutomatiqueInformationsFilms
     End Function
 
     Private Sub UpdateGUIWithFilmToFind(ByVal filmSearch As Film)
+        If Me.InvokeRequired Then Me.Invoke(New Action(Of Film)(AddressOf UpdateGUIWithFilmToFind), filmSearch) : Exit Sub
         Dim filmItem As ListViewItem = GetFilmItemWithFilm(filmSearch)
         filmItem.StateImageIndex = 1
 
@@ -306,6 +318,7 @@ Public Class RechercheAutomatiqueInformationsFilms
     End Sub
 
     Private Sub UpdateGUIWithFilmFound(ByVal filmFound As Film, ByVal progressPercent As Integer)
+        If Me.InvokeRequired Then Me.Invoke(New Action(Of Film, Integer)(AddressOf UpdateGUIWithFilmFound), filmFound, progressPercent) : Exit Sub
         Dim filmItem As ListViewItem = GetFilmItemWithFilm(filmFound)
 
         Try
@@ -415,8 +428,10 @@ Public Class RechercheAutomatiqueInformationsFilms
 
                         ' A separate copy is handed to the picture box because Earth is disposed
                         ' on the next frame.
-                        Me.PB_ImageRecherche.Image = New Bitmap(Earth)
-                        Me.PB_ImageRecherche.Refresh()
+                        Me.Invoke(New MethodInvoker(Sub()
+                                                        Me.PB_ImageRecherche.Image = New Bitmap(Earth)
+                                                        Me.PB_ImageRecherche.Refresh()
+                                                    End Sub))
 
                         System.Threading.Thread.Sleep(10)
                     Catch ex As Exception

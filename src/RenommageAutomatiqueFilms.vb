@@ -24,8 +24,6 @@ Public Class RenommageAutomatiqueFilms
             Thread.Sleep(1)
         End While
         pd_wait.ForceClose()
-
-        Me.Invoke(New MethodInvoker(AddressOf Close))
     End Sub
 
     Private Sub RenommerFilms_thread()
@@ -34,6 +32,9 @@ Public Class RenommageAutomatiqueFilms
         t.Start()
         pd_wait = New ProgressDialog("DivX Manager renomme vos films...")
         pd_wait.ShowDialog()
+        ' Closed once the wait dialog is gone: under Mono, a close handled while that dialog still
+        ' runs its modal loop is lost.
+        Me.Close()
     End Sub
 
     ''' <summary>
