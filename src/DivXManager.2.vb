@@ -24,7 +24,7 @@ Partial Public Class DivXManager
             Exit Sub
         End If
 
-        LV_Films.Visible = False
+        Me.Invoke(New MethodInvoker(Sub() LV_Films.Visible = False))
         DisplayPanneauInformationRapideFilm(False)
         DisplayPanneauTreeView(False)
         DisplayPopupAffichage(False)
@@ -41,7 +41,7 @@ Partial Public Class DivXManager
             Catch
             End Try
             CM.UpdateFilmsDB()
-            P_IconSearchedForNewFilms.BackgroundImage = My.Resources.carre_green_small
+            Me.Invoke(New MethodInvoker(Sub() P_IconSearchedForNewFilms.BackgroundImage = My.Resources.carre_green_small))
         End If
 
         ' This is cleared after the rescan decision, so the startup preference applies to the

@@ -120,12 +120,14 @@ Public Class GestionnaireExtensions
         'remove all the extensions in preferences
         PM.extensionsFilm.Clear()
 
-        'Write the new extensions in preferences
+        'Write the new extensions in preferences (the list is read on the UI thread)
+        Me.Invoke(New MethodInvoker(Sub()
         For Each lv As ListViewItem In LV_ExtensionsAjouter.Items
             ' The remaining list items, not extensionToDelete, are the source of the new
             ' preference set.
             PM.extensionsFilm.Add(lv.Text)
         Next
+                                    End Sub))
 
         'save preferences in the file DB
         PM.WritePreferencesInDB()
@@ -133,7 +135,7 @@ Public Class GestionnaireExtensions
         'remove all the related films in the collection
         CM.RemoveAllFilmsInDBForThisExtension(extensionToDelete)
 
-        displayExtensions()
+        Me.Invoke(New MethodInvoker(AddressOf displayExtensions))
 
         'Close the wait pd
         While pd_wait Is Nothing Or Not pd_wait.Created

@@ -42,8 +42,11 @@ Public Class RechercherJaquetteDVD
 
     Private Sub RechercherJaquette()
 
-        Me.Height = HEIGHT_SMALL
-        CenterToScreen()
+        ' The form is sized on its UI thread (under Mono, a worker's change can be lost or hang).
+        Me.Invoke(New MethodInvoker(Sub()
+                                        Me.Height = HEIGHT_SMALL
+                                        CenterToScreen()
+                                    End Sub))
 
         Dim isFound As Boolean = False
 
@@ -112,8 +115,10 @@ Public Class RechercherJaquetteDVD
         If (isFound) Then
             ' Save and print buttons lie below HEIGHT_SMALL, so they only show once a cover is
             ' found.
-            Me.Height = HEIGHT_BIG
-            CenterToScreen()
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Me.Height = HEIGHT_BIG
+                                            CenterToScreen()
+                                        End Sub))
         Else
             ' The message box is raised through Invoke so that it runs on the form's thread.
             Me.Invoke(New MethodInvoker(AddressOf ShowMessageNoJaquetteFound))
@@ -127,8 +132,8 @@ Public Class RechercherJaquetteDVD
     End Sub
 
     Private Sub RechercherJaquetteDVD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The worker thread sets labels, the panel image and the form height directly, so the
-        ' cross-thread check is switched off.
+        ' The worker thread sets labels and the panel image directly, so the cross-thread check
+        ' is switched off.
         Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
 
         Me.Height = HEIGHT_SMALL
