@@ -32,6 +32,7 @@ Public Class MiseAJour
             Dim stream_Version As Stream = wb_Version.OpenRead("http://downloads.example/Logiciels/DivX%20Manager/MAJ/Version.txt")
             Dim Reader_Version As New StreamReader(stream_Version, Encoding.Default)
             Dim versionTXT As String = Reader_Version.ReadToEnd()
+            Reader_Version.Close()
 
             ' download du fichier QuoiDeNeuf
             Dim stream_QuoiDeNeuf As Stream = wb_Version.OpenRead("http://downloads.example/Logiciels/DivX%20Manager/MAJ/QuoiDeNeuf.txt")
