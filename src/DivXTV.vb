@@ -9,8 +9,8 @@ Public Class DivXTV
 
     Private Sub DivXCinema_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' initAll runs on a worker thread and writes to controls directly; this turns off the
-        ' debugger check that would otherwise throw InvalidOperationException on those calls.
+        ' initAll runs on a worker thread; this turns off the debugger check that would otherwise
+        ' throw InvalidOperationException on calls it makes from there.
         System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
         ' The form stays invisible until initAll has filled the lists and then fades it in.
         Me.Opacity = 0.0
@@ -37,18 +37,21 @@ Public Class DivXTV
 
         ' Order matters: the image list must hold one poster per film, in allFilms order, before
         ' GetAllFilms sets ImageIndex = k. The groups must exist before GetListViewGroupForFilm
-        ' indexes them.
-        InitListViewFilms()
-        InitGroupeFilms()
-        GetAllFilms()
-        GetNewFilms()
-        UpdatePanneauInformationRapideFilm(True, LV_Films)
+        ' indexes them. The lists and panels are filled, and the form faded in, on the UI thread
+        ' (under Mono, controls changed from a worker can crash the display).
+        Me.Invoke(New MethodInvoker(Sub()
+                                        InitListViewFilms()
+                                        InitGroupeFilms()
+                                        GetAllFilms()
+                                        GetNewFilms()
+                                        UpdatePanneauInformationRapideFilm(True, LV_Films)
+                                    End Sub))
         Dim opacity As Single = 0.0F
 
         ' Opacity rises by 0.02 every 10 ms, so about 51 steps or roughly half a second.
         While opacity <= 1.0F
 
-            Me.Opacity = opacity
+            Me.Invoke(New MethodInvoker(Sub() Me.Opacity = opacity))
 
             Functions.Wait(10)
 
@@ -56,7 +59,7 @@ Public Class DivXTV
         End While
 
         ' Float rounding can end the loop just short of 1, so full opacity is set explicitly.
-        Me.Opacity = 1.0
+        Me.Invoke(New MethodInvoker(Sub() Me.Opacity = 1.0))
 
         ' This waits until the new progress dialog has been created, so ForceClose does not act on
         ' a window that is not open yet.

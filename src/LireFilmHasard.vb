@@ -118,8 +118,9 @@ Public Class LireFilmHasard
 
     Private Sub BW_ShowJaquette_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BW_ShowJaquette.DoWork
         ' The refresh button stays disabled for the whole reveal and is re-enabled even after a
-        ' failure.
-        Bt_ActualiseFilms.Enabled = False
+        ' failure. The controls are changed on the UI thread (under Mono, a worker drawing on them
+        ' can crash the display).
+        Me.Invoke(New MethodInvoker(Sub() Bt_ActualiseFilms.Enabled = False))
         Try
             Dim toBlank As New Bitmap(180, 180)
             toBlank.MakeTransparent()
@@ -143,8 +144,10 @@ Public Class LireFilmHasard
                 g.DrawImageUnscaledAndClipped(jFilm, New Rectangle(12, 12, jFilm.Width, i))
                 g.DrawImage(lazer, 0, i)
 
-                PB_JaquetteFilm.Image = New Bitmap(toBlank)
-                PB_JaquetteFilm.Refresh()
+                Me.Invoke(New MethodInvoker(Sub()
+                                                PB_JaquetteFilm.Image = New Bitmap(toBlank)
+                                                PB_JaquetteFilm.Refresh()
+                                            End Sub))
                 Functions.Wait(2)
 
                 'Ralentisseur
@@ -160,14 +163,16 @@ Public Class LireFilmHasard
             g = Graphics.FromImage(toBlank)
             g.DrawImageUnscaledAndClipped(jFilm, New Rectangle(12, 12, jFilm.Width, jFilm.Height))
 
-            PB_JaquetteFilm.Image = New Bitmap(toBlank)
-            PB_JaquetteFilm.Refresh()
+            Me.Invoke(New MethodInvoker(Sub()
+                                            PB_JaquetteFilm.Image = New Bitmap(toBlank)
+                                            PB_JaquetteFilm.Refresh()
+                                        End Sub))
 
         Catch ex As Exception
             ' On any failure the cover is shown at once, without the reveal.
-            PB_JaquetteFilm.Image = filmRandom.GetJaquette
+            Me.Invoke(New MethodInvoker(Sub() PB_JaquetteFilm.Image = filmRandom.GetJaquette))
         End Try
-        Bt_ActualiseFilms.Enabled = True
+        Me.Invoke(New MethodInvoker(Sub() Bt_ActualiseFilms.Enabled = True))
     End Sub
 
     Private Sub PB_JaquetteFilm_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PB_JaquetteFilm.MouseHover

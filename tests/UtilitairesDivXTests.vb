@@ -267,7 +267,7 @@ Public Class UtilitairesDivXTests
                End Sub)
     End Sub
 
-    <Fact(Skip:="LireFilmHasard.vb:119-170: the cover's reveal (BW_ShowJaquette_DoWork) sets PB_JaquetteFilm.Image, calls its Refresh and sets Bt_ActualiseFilms.Enabled from its worker thread; under Mono the test host crashes (SIGSEGV, GDI+ InvalidParameter) in about two runs out of five")>
+    <Fact>
     Public Sub LeFilmAuHasardEstTireParmiLesFilmsAffiches()
         Lancer(Sub(fenetre)
                    Chercher(fenetre, "glacier")
@@ -289,7 +289,7 @@ Public Class UtilitairesDivXTests
                End Sub)
     End Sub
 
-    <Fact(Skip:="DivXTV.vb:36-66: initAll fills the lists, sets Opacity and, through UpdatePanneauInformationRapideFilm (:297, :339), disposes and replaces the panels' background images from its worker thread while the UI thread paints them; under Mono the test host crashes (SIGSEGV in GdipDrawImageRectI) in one run out of four or so")>
+    <Fact>
     Public Sub DivXTVRangeLesFilmsParGenreEtMontreLesSixNouveautes()
         Lancer(Sub(fenetre)
                    Chercher(fenetre, "utilitaires")
