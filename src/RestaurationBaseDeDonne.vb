@@ -111,8 +111,9 @@ Public Class RestaurationBaseDeDonne
 
         RestoreDonne_thread()
         ' ShowDialog keeps this thread pumping messages so the worker's Invoke calls can run; it
-        ' returns once the worker invokes Close.
-        Me.ShowDialog()
+        ' returns once the worker invokes Close. That Close may be handled while the progress
+        ' dialog still runs: the form is then closed (and disposed) before it is shown.
+        If Not Me.IsDisposed Then Me.ShowDialog()
         Return True
     End Function
 
