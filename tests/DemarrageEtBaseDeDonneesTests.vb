@@ -29,29 +29,9 @@ Public Class DemarrageEtBaseDeDonneesTests
         DivXManager.PM.WritePreferencesInDB()
     End Sub
 
-    Private Shared Function Collection(dossier As String, ParamArray noms() As String) As CollectionFilms
-        Directory.CreateDirectory(dossier)
-        Dim cf As New CollectionFilms("Disques Durs", True, dossier)
-        DivXManager.CM.AddNewCollectionDB(cf)
-        For Each nom As String In noms
-            File.WriteAllText(dossier & "\" & nom, "")
-            Film.CreateNewFilmDB(dossier & "\" & nom, cf)
-        Next
-        Return cf
-    End Function
-
     Private Shared Function Ctl(Of T As Control)(f As Form, nom As String) As T
         Return CType(f.Controls.Find(nom, True)(0), T)
     End Function
-
-    Private Shared Sub Attendre(condition As Func(Of Boolean), Optional secondes As Integer = 60)
-        Dim limite As Date = Now.AddSeconds(secondes)
-        While Not condition() AndAlso Now < limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-        Assert.True(condition())
-    End Sub
 
     ''' <summary>
     ''' Runs action while each window that opens is answered once shown: a message box is noted and
@@ -89,12 +69,6 @@ Public Class DemarrageEtBaseDeDonneesTests
         dlg.ShowDialog()
     End Sub
 
-    ''' <summary>The window as the start opens it: the default instance, My.Forms.DivXManager.</summary>
-    Private Shared Function InstanceParDefaut() As DivXManager
-        Dim forms As Object = GetType(DivXManager).Assembly.GetType("DivX_Manager.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing, Nothing)
-        Return CType(forms.GetType().GetProperty("DivXManager").GetValue(forms, Nothing), DivXManager)
-    End Function
-
     ''' <summary>
     ''' Starts DivX Manager (Load, then Shown and the first load of the films) and waits until that
     ''' load is over, answering the dialogs of the start with repondre.
@@ -104,7 +78,7 @@ Public Class DemarrageEtBaseDeDonneesTests
         AvecReponses(Sub()
                          fenetre.Show()
                          Dim chargement As Label = Ctl(Of Label)(fenetre, "L_ChargementTreeViewFilms")
-                         Attendre(Function() Not chargement.Visible AndAlso Not Application.OpenForms.OfType(Of ProgressDialog)().Any())
+                         Attendre(Function() Not chargement.Visible AndAlso Not Application.OpenForms.OfType(Of ProgressDialog)().Any(), 60)
                          ' The loading worker's last calls to the window.
                          Dim fin As Date = Now.AddMilliseconds(300)
                          While Now < fin
@@ -250,7 +224,7 @@ Public Class DemarrageEtBaseDeDonneesTests
             ' A check that finds a new version shows itself, with the version and its news.
             Dim montrees As New Dictionary(Of Form, String())
             ' The check waits 20 seconds before reading the web.
-            AvecReponses(Sub() Attendre(Function() montrees.ContainsKey(nouvelle) AndAlso aJour.MiseAJourStatus <> MiseAJour.MISE_A_JOUR_SEARCHING),
+            AvecReponses(Sub() Attendre(Function() montrees.ContainsKey(nouvelle) AndAlso aJour.MiseAJourStatus <> MiseAJour.MISE_A_JOUR_SEARCHING, 60),
                          Sub(f)
                              montrees(f) = {Ctl(Of Label)(f, "L_NouvelleVersionNumber").Text}.Concat(Ctl(Of TreeView)(f, "TV_ChangeLog").Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text.Trim())).ToArray()
                              f.Close()

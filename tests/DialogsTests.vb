@@ -25,20 +25,6 @@ Public Class DialogsTests
     End Function
 
     ''' <summary>
-    ''' A collection holding one empty file per name, each with its record in the database.
-    ''' </summary>
-    Private Shared Function Collection(ByVal dossier As String, ByVal ParamArray noms() As String) As CollectionFilms
-        Directory.CreateDirectory(dossier)
-        Dim cf As New CollectionFilms("Disques Durs", True, dossier)
-        DivXManager.CM.AddNewCollectionDB(cf)
-        For Each nom As String In noms
-            File.WriteAllText(dossier & "\" & nom, "")
-            Film.CreateNewFilmDB(dossier & "\" & nom, cf)
-        Next
-        Return cf
-    End Function
-
-    ''' <summary>
     ''' SM.loginFailed once the dialog is closed, starting from an earlier success; Nothing closes
     ''' the dialog without validating.
     ''' </summary>

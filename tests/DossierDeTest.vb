@@ -24,4 +24,34 @@ Public MustInherit Class DossierDeTest
         If Not homeVide Then Throw New InvalidOperationException()
     End Sub
 
+    ''' <summary>
+    ''' A collection holding one empty file per name, each with its record in the database.
+    ''' </summary>
+    Protected Shared Function Collection(ByVal dossier As String, ByVal ParamArray noms() As String) As CollectionFilms
+        Directory.CreateDirectory(dossier)
+        Dim cf As New CollectionFilms("Disques Durs", True, dossier)
+        DivXManager.CM.AddNewCollectionDB(cf)
+        For Each nom As String In noms
+            File.WriteAllText(dossier & "\" & nom, "")
+            Film.CreateNewFilmDB(dossier & "\" & nom, cf)
+        Next
+        Return cf
+    End Function
+
+    ''' <summary>Lets the windows work until the condition holds, for that many seconds at most.</summary>
+    Protected Shared Sub Attendre(ByVal condition As Func(Of Boolean), Optional ByVal secondes As Integer = 30)
+        Dim limite As Date = Now.AddSeconds(secondes)
+        While Not condition() AndAlso Now < limite
+            System.Windows.Forms.Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Assert.True(condition())
+    End Sub
+
+    ''' <summary>The main window as the start opens it: the default instance, My.Forms.DivXManager.</summary>
+    Protected Shared Function InstanceParDefaut() As DivXManager
+        Dim forms As Object = GetType(DivXManager).Assembly.GetType("DivX_Manager.My.MyProject").GetProperty("Forms", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).GetValue(Nothing, Nothing)
+        Return CType(forms.GetType().GetProperty("DivXManager").GetValue(forms, Nothing), DivXManager)
+    End Function
+
 End Class

@@ -59,17 +59,6 @@ Public Class GestionnairesEtActionsFilmTests
         Next
     End Sub
 
-    Private Shared Function Collection(ByVal dossier As String, ByVal ParamArray noms() As String) As CollectionFilms
-        Directory.CreateDirectory(dossier)
-        Dim cf As New CollectionFilms("Disques Durs", True, dossier)
-        DivXManager.CM.AddNewCollectionDB(cf)
-        For Each nom As String In noms
-            File.WriteAllText(dossier & "\" & nom, "")
-            Film.CreateNewFilmDB(dossier & "\" & nom, cf)
-        Next
-        Return cf
-    End Function
-
     ''' <summary>A control or menu item of a window, by its name (Friend members included).</summary>
     Private Shared Function Membre(Of T)(ByVal fenetre As Object, ByVal nom As String) As T
         Return CType(fenetre.GetType().GetProperty(nom, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(fenetre, Nothing), T)
@@ -155,15 +144,6 @@ Public Class GestionnairesEtActionsFilmTests
         Verifier()
     End Sub
 
-    Private Shared Sub Attendre(ByVal condition As Func(Of Boolean))
-        Dim limite As Date = Now.AddSeconds(30)
-        While Not condition() AndAlso Now < limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-        Assert.True(condition())
-    End Sub
-
     ''' <summary>The list item of a film, found by the UUID of its record.</summary>
     Private Function Item(ByVal fenetre As DivXManager, ByVal nom As String) As ListViewItem
         Return fenetre.LV_Films.Items.Cast(Of ListViewItem)().SingleOrDefault(Function(i) i.ToolTipText = Path.GetFileNameWithoutExtension(fiches(nom)))
@@ -171,8 +151,7 @@ Public Class GestionnairesEtActionsFilmTests
 
     ''' <summary>The main window as the start opens it: the default instance, My.Forms.DivXManager.</summary>
     Private Sub Lancer(ByVal test As Action(Of DivXManager))
-        Dim forms As Object = GetType(DivXManager).Assembly.GetType("DivX_Manager.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing, Nothing)
-        Dim fenetre As DivXManager = CType(forms.GetType().GetProperty("DivXManager").GetValue(forms, Nothing), DivXManager)
+        Dim fenetre As DivXManager = InstanceParDefaut()
         fenetre.Show()
         Garder()
         Attendre(Function() Item(fenetre, "Heat.avi") IsNot Nothing AndAlso Not Membre(Of Label)(fenetre, "L_ChargementTreeViewFilms").Visible)

@@ -51,15 +51,6 @@ Public Class MainWindowTests
         f.WriteInformationsInDB()
     End Sub
 
-    Private Shared Sub Attendre(condition As Func(Of Boolean))
-        Dim limite As Date = Now.AddSeconds(30)
-        While Not condition() AndAlso Now < limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-        Assert.True(condition())
-    End Sub
-
     Private Shared Function Controle(Of T)(fenetre As DivXManager, nom As String) As T
         Return CType(GetType(DivXManager).GetProperty(nom, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(fenetre, Nothing), T)
     End Function
@@ -67,12 +58,6 @@ Public Class MainWindowTests
     ''' <summary>A list item holds its film's UUID, the name of its record.</summary>
     Private Shared Function Item(fenetre As DivXManager, nom As String) As ListViewItem
         Return fenetre.LV_Films.Items.Cast(Of ListViewItem)().SingleOrDefault(Function(i) i.ToolTipText = Path.GetFileNameWithoutExtension(fiches(nom)))
-    End Function
-
-    ''' <summary>The window as the start opens it: the default instance, My.Forms.DivXManager.</summary>
-    Private Shared Function InstanceParDefaut() As DivXManager
-        Dim forms As Object = GetType(DivXManager).Assembly.GetType("DivX_Manager.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing, Nothing)
-        Return CType(forms.GetType().GetProperty("DivXManager").GetValue(forms, Nothing), DivXManager)
     End Function
 
     Private Shared Sub Lancer(test As Action(Of DivXManager))

@@ -86,21 +86,6 @@ Public Class RecherchesEtStatistiquesTests
         Return CType(dlg.Controls.Find(nom, True)(0), T)
     End Function
 
-    Private Shared Sub Attendre(condition As Func(Of Boolean))
-        Dim limite As Date = Now.AddSeconds(30)
-        While Not condition() AndAlso Now < limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-        Assert.True(condition())
-    End Sub
-
-    ''' <summary>The window as the start opens it: the default instance, My.Forms.DivXManager.</summary>
-    Private Shared Function InstanceParDefaut() As DivXManager
-        Dim forms As Object = GetType(DivXManager).Assembly.GetType("DivX_Manager.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing, Nothing)
-        Return CType(forms.GetType().GetProperty("DivXManager").GetValue(forms, Nothing), DivXManager)
-    End Function
-
     ''' <summary>Opens the main window on the films of every collection; the test runs once it lists ours.</summary>
     Private Sub Lancer(test As Action(Of DivXManager))
         Dim pm As New PreferenceManager()

@@ -137,15 +137,6 @@ Public Class UtilitairesDivXTests
         Termine()
     End Sub
 
-    Private Shared Sub Attendre(condition As Func(Of Boolean))
-        Dim limite As Date = Now.AddSeconds(30)
-        While Not condition() AndAlso Now < limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-        Assert.True(condition())
-    End Sub
-
     ''' <summary>A control or menu item of a window, by its name.</summary>
     Private Shared Function Controle(Of T)(fenetre As Form, nom As String) As T
         Return CType(fenetre.GetType().GetProperty(nom, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(fenetre, Nothing), T)
@@ -157,8 +148,7 @@ Public Class UtilitairesDivXTests
 
     ''' <summary>The window as the start opens it: the default instance, My.Forms.DivXManager.</summary>
     Private Sub Lancer(test As Action(Of DivXManager))
-        Dim forms As Object = GetType(DivXManager).Assembly.GetType("DivX_Manager.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing, Nothing)
-        Dim fenetre As DivXManager = CType(forms.GetType().GetProperty("DivXManager").GetValue(forms, Nothing), DivXManager)
+        Dim fenetre As DivXManager = InstanceParDefaut()
         fenetre.Show()
         Attendre(Function() Affiches(fenetre).Count = fiches.Count AndAlso Not Controle(Of Label)(fenetre, "L_ChargementTreeViewFilms").Visible)
         Try
