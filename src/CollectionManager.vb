@@ -107,8 +107,9 @@ Public Class CollectionManager
     Public Function IsCollectionAlreadyImported(pathCollection As String) As String
 
         For Each collection As CollectionFilms In GetCollections(False, False)
-            Dim PathCol As String = collection.GetPath
-            Dim Pathselected As String = pathCollection
+            ' Both separators are compared as "\": the folder dialog may give "/" paths.
+            Dim PathCol As String = collection.GetPath.Replace("/", "\")
+            Dim Pathselected As String = pathCollection.Replace("/", "\")
 
             ' The trailing backslash keeps "D:\Films" from matching "D:\Films2".
             If Not PathCol.EndsWith("\") Then PathCol += "\"
@@ -116,9 +117,9 @@ Public Class CollectionManager
 
             If Not Pathselected.Contains(PathCol) Then Continue For
 
-            Dim dossierSouhaitéMin As Integer = collection.GetPath.Split("\"c).Count
+            Dim dossierSouhaitéMin As Integer = collection.GetPath.Split("\"c, "/"c).Count
             Dim dossierSouhaitéMax As Integer = dossierSouhaitéMin + MaxDossierAuthorized
-            Dim nbDossier As Integer = pathCollection.Split("\"c).Count
+            Dim nbDossier As Integer = pathCollection.Split("\"c, "/"c).Count
             If nbDossier >= dossierSouhaitéMin And nbDossier <= dossierSouhaitéMax Then
                 Return collection.GetPath
             End If

@@ -117,15 +117,17 @@ Public Class DivXBestOf
                 Me.Invoke(New MethodInvoker(AddressOf ShowMessage_NoFilmFound))
             Else
                 ' Modifie l'interface
-                P_ResultatMeilleursFilms.Visible = True
-                P_SearchInProgress.Visible = False
-                Bt_AfficherFilmsCoche.Visible = True
-                Me.Height = HEIGHT_BIG
-                Me.CenterToScreen()
+                Me.Invoke(New MethodInvoker(Sub()
+                                                P_ResultatMeilleursFilms.Visible = True
+                                                P_SearchInProgress.Visible = False
+                                                Bt_AfficherFilmsCoche.Visible = True
+                                                Me.Height = HEIGHT_BIG
+                                                Me.CenterToScreen()
+                                            End Sub))
             End If
 
             ' Affiche les items
-            LV_Films.EndUpdate()
+            Me.Invoke(New MethodInvoker(AddressOf LV_Films.EndUpdate))
         Catch
         End Try
 
@@ -217,11 +219,13 @@ Public Class DivXBestOf
 
         ' Must run before the search, which clears these image lists and looks up these groups.
         init_ListView()
+        ' Made small before the results panel is hidden: Mono does not resize a hidden anchored
+        ' panel with its form, and that panel then outgrew the big form by the difference.
+        Me.Height = HEIGHT_SMALL
+        Me.CenterToScreen()
         P_SearchInProgress.Visible = True
         P_ResultatMeilleursFilms.Visible = False
         Bt_AfficherFilmsCoche.Visible = False
-        Me.Height = HEIGHT_SMALL
-        Me.CenterToScreen()
 
         searchMeilleursFilms_thread() 'La recherche est fait dans un thread different
     End Sub

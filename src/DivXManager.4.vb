@@ -46,6 +46,9 @@ Partial Public Class DivXManager
             Dim modeSansEchec As New SafeMode()
             ' Closing it without a choice closes DivX Manager.
             modeSansEchec.ShowDialog()
+            ' Mono refuses a Close while a modal dialog is active, so the one SafeMode makes is
+            ' lost: it is made again here, once the dialog is gone.
+            If modeSansEchec.closeDM Then Me.Close()
             modeSansEchec.Dispose()
             If Me.IsDisposed Then Exit Sub
         End If

@@ -401,10 +401,15 @@ Public Class DivXMentalist
 
 
         ' la barre de progression disparait et la listview prend la place
-        P_SearchInProgress.Visible = False
-        Me.Height = 547
-        'je suis obligé de recentrer la form
-        CenterToScreen()
+        Try
+            Me.Invoke(New MethodInvoker(Sub()
+                                            P_SearchInProgress.Visible = False
+                                            Me.Height = 547
+                                            'je suis obligé de recentrer la form
+                                            CenterToScreen()
+                                        End Sub))
+        Catch ex As Exception
+        End Try
 
         ' This warning comes after the list is shown, so the results stay visible; it applies to
         ' fewer than 50 films counted as watched.
@@ -461,8 +466,8 @@ Public Class DivXMentalist
 
     Private Sub DivXMentalist_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' This lets GetGouts, running on its own thread, change LV_FilmsPourcentage,
-        ' P_SearchInProgress and Height directly without an exception.
+        ' This lets GetGouts, running on its own thread, change LV_FilmsPourcentage directly
+        ' without an exception.
         Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
 
         ' CREATION LISTE IMAGE:

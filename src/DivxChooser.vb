@@ -26,6 +26,9 @@ Public Class DivXChooser
         pd_wait = New ProgressDialog("DivX Chooser s'active à chercher vos films...")
         ' Blocks until the worker closes the wait dialog.
         pd_wait.ShowDialog()
+        ' Closed once the wait dialog is gone: under Mono, a close handled while that dialog still
+        ' runs its modal loop is lost.
+        If searchFilmsResults.Count > 0 Then Close()
     End Sub
 
     Private Sub RechercherFilm()
@@ -139,8 +142,6 @@ Public Class DivXChooser
         If searchFilmsResults.Count = 0 Then
             ' The message box is marshalled to the UI thread.
             Invoke(New MethodInvoker(AddressOf ShowMessage_NoFilmFound))
-        Else
-            Close()
         End If
     End Sub
 

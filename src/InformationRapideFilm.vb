@@ -1,8 +1,8 @@
 Public Class InformationRapideFilm
 
     Private Sub InformationRapideFilm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The background worker sets Opacity and TopMost and calls Close on this form from its own
-        ' thread. This turns off the check that would otherwise throw on those calls.
+        ' The background worker changes Opacity and TopMost and calls Close through Invoke, on the
+        ' UI thread.
         CheckForIllegalCrossThreadCalls = False
         ImClosed = False
     End Sub
@@ -171,27 +171,38 @@ Public Class InformationRapideFilm
 
     Private MousePositionAtLoad As Point
 
+    ''' <summary>
+    ''' Closes the form. Mono refuses a Close while a modal window, such as the duplicates window
+    ''' that opened this one, is active: the form is then disposed instead, without its fade-out.
+    ''' </summary>
+    Private Sub Fermer()
+        Me.Close()
+        If Not Me.IsDisposed Then Me.Dispose()
+    End Sub
+
     Private Sub BW_CloseWhenMouseMoves_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BW_CloseWhenMouseMoves.DoWork
-        Me.Refresh()
-        Me.TopMost = True
+        Me.Invoke(New MethodInvoker(Sub()
+                                        Me.Refresh()
+                                        Me.TopMost = True
+                                    End Sub))
         ' Wait half a second before fading in. If the pointer has already left by then, the form
         ' closes while its Opacity is still 0, so it never becomes visible.
         System.Threading.Thread.Sleep(500)
         If IsMouseHasMoved() Then
-            Me.Close()
+            Me.Invoke(New MethodInvoker(AddressOf Fermer))
         Else
             For trans As Single = 0 To 1 Step 0.02
-                Me.Opacity = trans
+                Me.Invoke(New MethodInvoker(Sub() Me.Opacity = trans))
                 Functions.Wait(5)
-                Application.DoEvents()
+                Me.Invoke(New MethodInvoker(AddressOf Application.DoEvents))
             Next
             ' The Single steps of 0.02 may stop just short of 1. This sets Opacity to exactly 1,
             ' which matters because FormClosing fades out only when Opacity equals 1.
-            Me.Opacity = 1
+            Me.Invoke(New MethodInvoker(Sub() Me.Opacity = 1))
             ' Check the pointer every 500 ms until FormClosing sets ImClosed.
             Do Until ImClosed
                 If IsMouseHasMoved() Then
-                    Me.Close()
+                    Me.Invoke(New MethodInvoker(AddressOf Fermer))
                     Exit Sub
                 Else
                     System.Threading.Thread.Sleep(500)

@@ -26,11 +26,14 @@ Public Class RechercherMeilleurFilmsInternet
 
     Private Sub RechercherFilms()
         ' The dialog stays small while searching and grows only when at least one film was found.
-        Me.Height = HEIGHT_SMALL
-        CenterToScreen()
+        ' Its size and its list are changed on the UI thread.
+        Me.Invoke(New MethodInvoker(Sub()
+                                        Me.Height = HEIGHT_SMALL
+                                        CenterToScreen()
+                                    End Sub))
 
         Try
-            Me.LV_MeilleursFilms.Items.Clear()
+            Me.Invoke(New MethodInvoker(AddressOf Me.LV_MeilleursFilms.Items.Clear))
 
             'Récupération des variables
             Dim NbFilms As Integer = Convert.ToInt32(NUD_NbFilmToSearch.Value)
@@ -78,7 +81,7 @@ Public Class RechercherMeilleurFilmsInternet
 
                     li.ImageIndex = 0
 
-                    Me.LV_MeilleursFilms.Items.Add(li)
+                    Me.Invoke(New MethodInvoker(Sub() Me.LV_MeilleursFilms.Items.Add(li)))
 
                     ' Stops at exactly the requested count and leaves both loops, even when the
                     ' last page holds more titles.
@@ -103,8 +106,10 @@ FixesFilms:
             Me.Invoke(New MethodInvoker(AddressOf ShowMessage_NoFilmFound))
         Else
             'Deplacement + remplissage checkboxes
-            Me.Height = HEIGHT_BIG
-            CenterToScreen()
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Me.Height = HEIGHT_BIG
+                                            CenterToScreen()
+                                        End Sub))
 
             ' Fewer films than requested means the pages ran out before the count was reached.
             If Me.LV_MeilleursFilms.Items.Count < NUD_NbFilmToSearch.Value Then

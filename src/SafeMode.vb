@@ -4,7 +4,7 @@ Public Class SafeMode
     ''' While True, closing this dialog also closes the main DivXManager form; only the safe-mode
     ''' button and the deletion path set it to False.
     ''' </summary>
-    Dim closeDM As Boolean = True
+    Friend closeDM As Boolean = True
     Dim pd_wait As New ProgressDialog("")
 
     Private Sub Bt_ContinueDemarrage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_ContinueDemarrage.Click

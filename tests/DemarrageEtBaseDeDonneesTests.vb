@@ -147,6 +147,24 @@ Public Class DemarrageEtBaseDeDonneesTests
     End Sub
 
     <Fact>
+    Public Sub LeModeSansEchecFermeSansChoixFermeDivXManager()
+        Preferences(False)
+        File.WriteAllText(Var.FILE_STARTUP, "")
+        Dim vues As New List(Of Form)
+        Dim fenetre As DivXManager = InstanceParDefaut()
+        Try
+            AvecReponses(Sub() fenetre.Show(), Sub(f)
+                                                   vues.Add(f)
+                                                   If TypeOf f Is SafeMode Then f.Close()
+                                               End Sub)
+            Assert.True(fenetre.IsDisposed)
+            Assert.IsType(Of SafeMode)(vues.Single())
+        Finally
+            If Not fenetre.IsDisposed Then fenetre.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LesNouveauxFilmsDUneCollectionSontComptesAuDemarrage()
         Preferences(True)
         Dim dossier As String = HOME_TEST & "\nouveaux"

@@ -192,6 +192,13 @@ Public Class GestionnairesEtActionsFilmTests
                                   Cliquer(Membre(Of Control)(gestionnaire, "P_AjouterCollection"))
                                   Assert.Equal(1, DivXManager.CM.GetCollections(False, False).Where(Function(c) c.GetPath() = dossier).Count())
 
+                                  ' A folder inside it, as the folder dialog gives it (with "/"): refused too.
+                                  Directory.CreateDirectory(dossier & "/Drames")
+                                  Membre(Of FolderBrowserDialog)(gestionnaire, "FBD_SearchFolder").SelectedPath = dossier & "/Drames"
+                                  Repondre(Bouton("OK"), Bouton("OK"))
+                                  Cliquer(Membre(Of Control)(gestionnaire, "P_AjouterCollection"))
+                                  Assert.Null(DivXManager.CM.GetCollection(dossier & "/Drames"))
+
                                   ' The main window's update makes the records; removing the collection takes them.
                                   DivXManager.CM.UpdateFilmsDB()
                                   Dim fichesCollection As String = Var.DIRECTORY_DB_FILMS & "\" & DivXManager.CM.GetCollection(dossier).GetUUID()

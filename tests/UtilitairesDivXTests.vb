@@ -202,9 +202,17 @@ Public Class UtilitairesDivXTests
                    Repondre(DialogResult.OK)
                    Quand(Of DivXMentalist)(Function(d) True,
                                            Sub(d)
-                                               For Each i As ListViewItem In Controle(Of ListView)(d, "LV_FilmsPourcentage").Items
+                                               Dim liste As ListView = Controle(Of ListView)(d, "LV_FilmsPourcentage")
+                                               For Each i As ListViewItem In liste.Items
                                                    proposes(i.SubItems(1).Text) = i.Text.Trim() & If(i.Checked, " coché", "")
                                                Next
+                                               ' A film's popup closes once the pointer leaves.
+                                               Cursor.Position = New Drawing.Point(500, 300)
+                                               GetType(ListView).GetMethod("OnItemMouseHover", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(liste, {New ListViewItemMouseHoverEventArgs(liste.Items(0))})
+                                               Dim popup As Form = Application.OpenForms.OfType(Of InformationRapideFilm)().Single()
+                                               Attendre(Function() popup.Opacity = 1)
+                                               Cursor.Position = New Drawing.Point(1200, 900)
+                                               Attendre(Function() popup.IsDisposed)
                                                d.Close()
                                            End Sub)
                    ' "Show the ticked films in DivX Manager?"
@@ -235,6 +243,8 @@ Public Class UtilitairesDivXTests
                    Dim resultats As Func(Of DivXBestOf, Boolean) = Function(d) Controle(Of Button)(d, "Bt_AfficherFilmsCoche").Visible
                    Quand(resultats, Sub(d)
                                         lire(d)
+                                        ' The whole list fits in the grown window.
+                                        Assert.True(Controle(Of Panel)(d, "P_ResultatMeilleursFilms").Bottom <= d.ClientSize.Height)
                                         Controle(Of Button)(d, "Bt_AfficherFilmsCoche").PerformClick()
                                     End Sub)
                    Ouvrir(fenetre, "DivXBestofToolStripMenuItem")
@@ -316,6 +326,8 @@ Public Class UtilitairesDivXTests
                          Controle(Of NumericUpDown)(dlg, "NUD_NbFilmToSearch").Value = 10
                          Controle(Of Button)(dlg, "Bt_Valider").PerformClick()
                          Attendre(Function() messages.Count = 1)
+                         ' Grown to show its list.
+                         Assert.Equal(514, dlg.Height)
                          dlg.Close()
                      End Sub)
 
