@@ -28,7 +28,11 @@ Public Class DivXChooser
         pd_wait.ShowDialog()
         ' Closed once the wait dialog is gone: under Mono, a close handled while that dialog still
         ' runs its modal loop is lost.
-        If searchFilmsResults.Count > 0 Then Close()
+        If searchFilmsResults.Count = 0 Then
+            ShowMessage_NoFilmFound()
+        Else
+            Close()
+        End If
     End Sub
 
     Private Sub RechercherFilm()
@@ -138,11 +142,6 @@ Public Class DivXChooser
             Threading.Thread.Sleep(1)
         End While
         pd_wait.ForceClose()
-
-        If searchFilmsResults.Count = 0 Then
-            ' The message box is marshalled to the UI thread.
-            Invoke(New MethodInvoker(AddressOf ShowMessage_NoFilmFound))
-        End If
     End Sub
 
     Private Sub ShowMessage_NoFilmFound()
