@@ -38,6 +38,22 @@ Public MustInherit Class DossierDeTest
         Return cf
     End Function
 
+    ''' <summary>
+    ''' Preferences of a start that is not the first one (no wizard), with no scan of the folders and
+    ''' no message box: the films by real name, grouped by genre, with their reading state.
+    ''' </summary>
+    Protected Shared Sub PreferencesSansQuestion()
+        Dim pm As New PreferenceManager()
+        pm.askPassword_StartDivXManager = False
+        pm.display_NameOfFilmByRealName = True
+        pm.searchNewFilmsAtStartup = False
+        pm.display_MessageIfACollectionIsUnavailable = False
+        pm.display_TypeAffichageOfFilmByDefault = DivXManager.TYPE_AFFICHAGE_GENRE
+        pm.display_ModeAffichageOfFilmByDefault = DivXManager.MODE_AFFICHAGE_ETAT_LECTURE
+        pm.WritePreferencesInDB()
+        File.Delete(Var.FILE_STARTUP)
+    End Sub
+
     ''' <summary>Lets the windows work until the condition holds, for that many seconds at most.</summary>
     Protected Shared Sub Attendre(ByVal condition As Func(Of Boolean), Optional ByVal secondes As Integer = 30)
         Dim limite As Date = Now.AddSeconds(secondes)

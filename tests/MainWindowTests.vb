@@ -28,16 +28,7 @@ Public Class MainWindowTests
         Ecrire("Alien", "Science fiction", "Ridley Scott", "1979", 4, Film.ETAT_LECTURE_VU)
         Ecrire("Heat", "Policier", "Michael Mann", "1995", 0, Film.ETAT_LECTURE_JAMAIS_VU)
 
-        ' Not a first start (no wizard), no scan of the folders, no message box.
-        Dim pm As New PreferenceManager()
-        pm.askPassword_StartDivXManager = False
-        pm.display_NameOfFilmByRealName = True
-        pm.searchNewFilmsAtStartup = False
-        pm.display_MessageIfACollectionIsUnavailable = False
-        pm.display_TypeAffichageOfFilmByDefault = DivXManager.TYPE_AFFICHAGE_GENRE
-        pm.display_ModeAffichageOfFilmByDefault = DivXManager.MODE_AFFICHAGE_ETAT_LECTURE
-        pm.WritePreferencesInDB()
-        File.Delete(Var.FILE_STARTUP)
+        PreferencesSansQuestion()
     End Sub
 
     Private Shared Sub Ecrire(nom As String, genre As String, realisateur As String, sortie As String, note As Integer, etat As Integer)

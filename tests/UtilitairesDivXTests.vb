@@ -39,16 +39,7 @@ Public Class UtilitairesDivXTests
         Ecrire("puits", "Le Puits", "Drame", "Paul Simon", CStr(Now.Year - 1), Film.ETAT_LECTURE_JAMAIS_VU, 4)
         Ecrire("vieux fort", "Le Vieux Fort", "Science fiction", "Jon Berg", "1979", Film.ETAT_LECTURE_JAMAIS_VU, 5)
 
-        ' Not a first start (no wizard), no scan of the folders, no message box.
-        Dim pm As New PreferenceManager()
-        pm.askPassword_StartDivXManager = False
-        pm.display_NameOfFilmByRealName = True
-        pm.searchNewFilmsAtStartup = False
-        pm.display_MessageIfACollectionIsUnavailable = False
-        pm.display_TypeAffichageOfFilmByDefault = DivXManager.TYPE_AFFICHAGE_GENRE
-        pm.display_ModeAffichageOfFilmByDefault = DivXManager.MODE_AFFICHAGE_ETAT_LECTURE
-        pm.WritePreferencesInDB()
-        File.Delete(Var.FILE_STARTUP)
+        PreferencesSansQuestion()
         minuteur.Start()
     End Sub
 
