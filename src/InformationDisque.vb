@@ -69,26 +69,31 @@ Public Class InformationDisque
     End Sub
     Private Sub GetInformations()
         Try
-            P_ContainerInfo.Top = 0
-            Me.Refresh()
+            Me.Invoke(New MethodInvoker(Sub()
+                                            P_ContainerInfo.Top = 0
+                                            Me.Refresh()
+                                        End Sub))
 
             For op As Single = 0 To 1 Step 0.02
                 Functions.Wait(5)
-                Opacity = op
+                Me.Invoke(New MethodInvoker(Sub() Opacity = op))
             Next
 
 
-            Opacity = 1
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Opacity = 1
 
-            If GetInfoOnDisque() = True Then
-                ' P_InfoDisque sits at Y 222 inside the container, so this offset brings the drive
-                ' details into the 126-px-high window.
-                P_ContainerInfo.Top = -224
-            Else
-                ' Brings P_CollectionIndisponible (at Y 111) into view when the folder cannot be
-                ' reached.
-                P_ContainerInfo.Top = -112
-            End If
+                                            If GetInfoOnDisque() = True Then
+                                                ' P_InfoDisque sits at Y 222 inside the container, so
+                                                ' this offset brings the drive details into the
+                                                ' 126-px-high window.
+                                                P_ContainerInfo.Top = -224
+                                            Else
+                                                ' Brings P_CollectionIndisponible (at Y 111) into view
+                                                ' when the folder cannot be reached.
+                                                P_ContainerInfo.Top = -112
+                                            End If
+                                        End Sub))
         Catch ex As Exception
 
         End Try
@@ -109,19 +114,31 @@ Public Class InformationDisque
 
             For op As Single = CSng(Me.Opacity) To 0 Step -0.02
                 Functions.Wait(5)
-                Opacity = op
+                Me.Invoke(New MethodInvoker(Sub() Opacity = op))
             Next
 
-            Opacity = 0
-            Me.Close()
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Opacity = 0
+                                            Fermer()
+                                        End Sub))
         Catch ex As Exception
 
         End Try
 
     End Sub
 
+    ''' <summary>
+    ''' Closes the form. Mono refuses a Close while a modal window, such as the collections manager
+    ''' that opened this one, is active: the form is then disposed instead.
+    ''' </summary>
+    Private Sub Fermer()
+        Me.Close()
+        If Not Me.IsDisposed Then Me.Dispose()
+    End Sub
+
     Private Sub InformationDisque_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The worker threads below set Opacity and the labels directly.
+        ' The worker threads below change Opacity and the labels and close the form through Invoke, on
+        ' the UI thread.
         Control.CheckForIllegalCrossThreadCalls = False
 
         Me.Height = 126

@@ -42,11 +42,11 @@ Public Class RechercheAutomatiqueInformationsFilms
     Private Sub prepareFilmsToSearch()
         If Functions.IsInternetAccessAvailable() = False Then
             ' The form is made invisible before the message box, and it closes afterwards.
-            Me.Invoke(New MethodInvoker(Sub() Me.Opacity = 0))
+            dm.Invoke(New MethodInvoker(Sub() Me.Opacity = 0))
 
             CloseProgressDialogWait()
 
-            Me.Invoke(New MethodInvoker(AddressOf ShowMessage_NoInternetConnexionAndExit))
+            dm.Invoke(New MethodInvoker(AddressOf ShowMessage_NoInternetConnexionAndExit))
             Exit Sub
         End If
 
@@ -68,17 +68,19 @@ Public Class RechercheAutomatiqueInformationsFilms
         Next
 
         If filmsToSearch.Count = 0 Then
-            Me.Invoke(New MethodInvoker(Sub() Me.Opacity = 0))
+            dm.Invoke(New MethodInvoker(Sub() Me.Opacity = 0))
 
             CloseProgressDialogWait()
 
-            Me.Invoke(New MethodInvoker(AddressOf ShowMessage_AllFilmsHasBeenSearchedAndExit))
+            dm.Invoke(New MethodInvoker(AddressOf ShowMessage_AllFilmsHasBeenSearchedAndExit))
             Exit Sub
         End If
 
         ' The form and its list are sized and filled on the UI thread (under Mono, controls changed
-        ' from a worker can hang or crash the display).
-        Me.Invoke(New MethodInvoker(Sub()
+        ' from a worker can hang or crash the display). This thread works while Load is still
+        ' running, when Mono's Invoke on this form runs the call on the calling thread: the calls go
+        ' through the main window, whose UI thread is the same.
+        dm.Invoke(New MethodInvoker(Sub()
         Dim maxHeightOfScreen As Integer = Functions.GetScreenSize().Height
         ' The base height is 349. Each film after the first adds HEIGHT_ONE_FILM, at most four
         ' times, while the form still fits the screen. For example, 3 films give 349 + 2*169 =

@@ -187,6 +187,20 @@ Public Class GestionnairesEtActionsFilmTests
                                   Assert.True(DivXManager.CM.IsUpdateDBRequired())
                                   Attendre(Function() liste.Items.Cast(Of ListViewItem)().Any(Function(i) i.ToolTipText = dossier AndAlso i.Text.Contains("(2 films)")))
 
+                                  ' Its drive's popup, filled and closed by the window's thread once the pointer leaves.
+                                  Dim fils As New List(Of Integer)
+                                  Cursor.Position = New Drawing.Point(500, 300)
+                                  GetType(ListView).GetMethod("OnItemMouseHover", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(liste, {New ListViewItemMouseHoverEventArgs(liste.Items.Cast(Of ListViewItem)().Single(Function(i) i.ToolTipText = dossier))})
+                                  Dim popup As Form = Application.OpenForms.OfType(Of InformationDisque)().Single()
+                                  Dim espace As Label = Membre(Of Label)(popup, "L_EspaceLibre")
+                                  AddHandler espace.TextChanged, Sub() fils.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+                                  AddHandler popup.FormClosed, Sub() fils.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+                                  Attendre(Function() fils.Count = 1)
+                                  Assert.EndsWith(" Go", espace.Text)
+                                  Cursor.Position = New Drawing.Point(1200, 900)
+                                  Attendre(Function() popup.IsDisposed)
+                                  Assert.Equal({Threading.Thread.CurrentThread.ManagedThreadId, Threading.Thread.CurrentThread.ManagedThreadId}, fils)
+
                                   ' The same folder again: the refusal.
                                   Repondre(Bouton("OK"), Bouton("OK"))
                                   Cliquer(Membre(Of Control)(gestionnaire, "P_AjouterCollection"))

@@ -132,4 +132,24 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub LaRechercheAutomatiqueDesFilmsChoisisOuvreUneFenetreASaMesure()
+        Lancer(Sub(fenetre)
+                   Item(fenetre, "Alien").Selected = True
+                   Item(fenetre, "Heat").Selected = True
+                   ' The pointer away from the window's films, whose hover opens their popups.
+                   Cursor.Position = New Drawing.Point(1200, 900)
+                   Dim recherche As New RechercheAutomatiqueInformationsFilms(fenetre, True)
+                   Dim hauteur As Integer
+                   AddHandler recherche.Shown, Sub()
+                                                   ' 349, and 169 for the second film.
+                                                   hauteur = recherche.Height
+                                                   Attendre(Function() CBool(GetType(RechercheAutomatiqueInformationsFilms).GetField("isSearchEnd", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(recherche)))
+                                                   recherche.Close()
+                                               End Sub
+                   recherche.ShowDialog()
+                   Assert.Equal(518, hauteur)
+               End Sub)
+    End Sub
+
 End Class
