@@ -64,6 +64,16 @@ Public MustInherit Class DossierDeTest
         Assert.True(condition())
     End Sub
 
+    ''' <summary>
+    ''' The popup of type T that a hover of the item opens, the pointer resting at (500, 300); the
+    ''' popup closes once the pointer leaves that point.
+    ''' </summary>
+    Protected Shared Function Survoler(Of T As System.Windows.Forms.Form)(ByVal liste As System.Windows.Forms.ListView, ByVal item As System.Windows.Forms.ListViewItem) As T
+        System.Windows.Forms.Cursor.Position = New Drawing.Point(500, 300)
+        GetType(System.Windows.Forms.ListView).GetMethod("OnItemMouseHover", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(liste, {New System.Windows.Forms.ListViewItemMouseHoverEventArgs(item)})
+        Return System.Windows.Forms.Application.OpenForms.OfType(Of T)().Single()
+    End Function
+
     ''' <summary>The main window as the start opens it: the default instance, My.Forms.DivXManager.</summary>
     Protected Shared Function InstanceParDefaut() As DivXManager
         Dim forms As Object = GetType(DivXManager).Assembly.GetType("DivX_Manager.My.MyProject").GetProperty("Forms", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).GetValue(Nothing, Nothing)

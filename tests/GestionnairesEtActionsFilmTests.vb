@@ -189,9 +189,7 @@ Public Class GestionnairesEtActionsFilmTests
 
                                   ' Its drive's popup, filled and closed by the window's thread once the pointer leaves.
                                   Dim fils As New List(Of Integer)
-                                  Cursor.Position = New Drawing.Point(500, 300)
-                                  GetType(ListView).GetMethod("OnItemMouseHover", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(liste, {New ListViewItemMouseHoverEventArgs(liste.Items.Cast(Of ListViewItem)().Single(Function(i) i.ToolTipText = dossier))})
-                                  Dim popup As Form = Application.OpenForms.OfType(Of InformationDisque)().Single()
+                                  Dim popup As Form = Survoler(Of InformationDisque)(liste, liste.Items.Cast(Of ListViewItem)().Single(Function(i) i.ToolTipText = dossier))
                                   Dim espace As Label = Membre(Of Label)(popup, "L_EspaceLibre")
                                   AddHandler espace.TextChanged, Sub() fils.Add(Threading.Thread.CurrentThread.ManagedThreadId)
                                   AddHandler popup.FormClosed, Sub() fils.Add(Threading.Thread.CurrentThread.ManagedThreadId)

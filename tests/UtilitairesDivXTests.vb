@@ -198,9 +198,7 @@ Public Class UtilitairesDivXTests
                                                    proposes(i.SubItems(1).Text) = i.Text.Trim() & If(i.Checked, " coché", "")
                                                Next
                                                ' A film's popup closes once the pointer leaves.
-                                               Cursor.Position = New Drawing.Point(500, 300)
-                                               GetType(ListView).GetMethod("OnItemMouseHover", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(liste, {New ListViewItemMouseHoverEventArgs(liste.Items(0))})
-                                               Dim popup As Form = Application.OpenForms.OfType(Of InformationRapideFilm)().Single()
+                                               Dim popup As Form = Survoler(Of InformationRapideFilm)(liste, liste.Items(0))
                                                Attendre(Function() popup.Opacity = 1)
                                                Cursor.Position = New Drawing.Point(1200, 900)
                                                Attendre(Function() popup.IsDisposed)
