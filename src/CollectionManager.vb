@@ -274,6 +274,7 @@ Public Class CollectionManager
         UpdateDBIsRequired = True
 
         RemoveCollection(CFOld.GetPath, False)
+        If GetCollection(CFOld.GetPath) IsNot Nothing Then Exit Sub
         AddNewCollectionDB(CFNew)
 
 
@@ -357,6 +358,7 @@ Public Class CollectionManager
             For Each filmPath As String In listFilms
                 If listFilmsFound.IndexOf(filmPath.ToLower) = -1 Then
                     Film.CreateNewFilmDB(filmPath, collection)
+                    listFilmsFound.Add(filmPath.ToLower)
                     nbNewFilmFoundAfterUpdateDB += 1
                 End If
             Next
