@@ -79,9 +79,9 @@ Public Class DivXBestOf
 
                 ' Supprime les éventuels sous titres
                 If FilmAllocine.Contains(":") Then FilmAllocine = FilmAllocine.Remove(FilmAllocine.IndexOf(":"), FilmAllocine.Length - FilmAllocine.IndexOf(":"))
-                If line.Contains(":") Then line = line.Remove(line.IndexOf(":"), line.Length - line.IndexOf(":"))
+                If FilmAllocineIntern.Contains(":") Then FilmAllocineIntern = FilmAllocineIntern.Remove(FilmAllocineIntern.IndexOf(":"), FilmAllocineIntern.Length - FilmAllocineIntern.IndexOf(":"))
                 FilmAllocine = FilmAllocine.TrimEnd(" ").TrimStart(" ")
-                line = line.TrimEnd(" ").TrimStart(" ")
+                FilmAllocineIntern = FilmAllocineIntern.TrimEnd(" ").TrimStart(" ")
 
                 ' Case-insensitive containment in either direction, so a short title matches any
                 ' ranked title that contains it.
