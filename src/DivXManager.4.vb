@@ -585,6 +585,10 @@ Partial Public Class DivXManager
 
             Me.pd_wait.ForceClose()
         Catch ex As Exception
+            While Me.pd_wait Is Nothing Or Me.pd_wait.Created = False
+                Threading.Thread.Sleep(1)
+            End While
+            Me.pd_wait.ForceClose()
             MessageBox.Show("Impossible d'afficher les films de ce dossier:" & vbCrLf & ex.Message, " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
@@ -639,21 +643,22 @@ Partial Public Class DivXManager
     Private Sub searchFilms()
         Dim foundedFilms As New Collection(Of Film)
         foundedFilms.Clear()
+        Dim searchText As String = CStr(Me.Invoke(New Func(Of String)(Function() TB_Search.Text))).ToLower
 
         ' Case-insensitive substring match over six fields. The ElseIf chain adds each film at
         ' most once, so a term found in both title and path adds the film once.
         For Each f As Film In films
-            If f.NomAllocine.ToLower.Contains(TB_Search.Text.ToLower) Then 'NOM FILM
+            If f.NomAllocine.ToLower.Contains(searchText) Then 'NOM FILM
                 foundedFilms.Add(f)
-            ElseIf f.Path.ToLower.Contains(TB_Search.Text.ToLower) Then 'EMPLACEMENT
+            ElseIf f.Path.ToLower.Contains(searchText) Then 'EMPLACEMENT
                 foundedFilms.Add(f)
-            ElseIf f.Genre.ToLower.Contains(TB_Search.Text.ToLower) Then 'GENRE
+            ElseIf f.Genre.ToLower.Contains(searchText) Then 'GENRE
                 foundedFilms.Add(f)
-            ElseIf f.Acteurs.ToLower.Contains(TB_Search.Text.ToLower) Then 'ACTEUR
+            ElseIf f.Acteurs.ToLower.Contains(searchText) Then 'ACTEUR
                 foundedFilms.Add(f)
-            ElseIf f.Realisateur.ToLower.Contains(TB_Search.Text.ToLower) Then 'REALISATEUR
+            ElseIf f.Realisateur.ToLower.Contains(searchText) Then 'REALISATEUR
                 foundedFilms.Add(f)
-            ElseIf f.Nationalite.ToLower.Contains(TB_Search.Text.ToLower) Then 'PAYS
+            ElseIf f.Nationalite.ToLower.Contains(searchText) Then 'PAYS
                 foundedFilms.Add(f)
             Else
             End If
