@@ -283,6 +283,7 @@ Public Class DivXTV
         Me.L_Genre.Text = film.Genre
 
         'Etat de lecture
+        If Not Me.P_EtatLecture.BackgroundImage Is Nothing Then Me.P_EtatLecture.BackgroundImage.Dispose()
         Select Case film.EtatLecture
             Case 0
                 Me.P_EtatLecture.BackgroundImage = New Bitmap(My.Resources.BouttonBlue)
@@ -456,7 +457,12 @@ Public Class DivXTV
         PlayFilm.ShowDialog()
         ' After the player closes, this panel and the one in DivXManager are both refreshed from
         ' the film again.
-        UpdatePanneauInformationRapideFilm(False, Me.LV_FilmsNew)
+        Dim lvFilmCourant As New ListView
+        Dim itemCourant As New ListViewItem
+        itemCourant.ToolTipText = filmInfoRapide.Path
+        lvFilmCourant.Items.Add(itemCourant)
+        UpdatePanneauInformationRapideFilm(True, lvFilmCourant)
+        lvFilmCourant.Dispose()
         DM.UpdatePanneauInformationRapideFilm(False)
 
 
