@@ -121,7 +121,7 @@ Public Class DivXChooser
 
             ' The trailing comma makes the film genre match a whole entry of the list, so
             ' "Comédie" does not match "Comédie dramatique,".
-            If S_GenreSelect.Contains(S_GenreFilm & ",") Then
+            If Not String.IsNullOrEmpty(S_GenreFilm) AndAlso S_GenreSelect.Contains(S_GenreFilm & ",") Then
                 ' Years are inclusive for the bounded periods, but "very old" means strictly
                 ' before the lower bound. A film whose release date cannot be read gets -1, so it
                 ' passes only "any date" and "very old".
