@@ -40,9 +40,12 @@ Public Class Functions
     End Function
 
     Public Shared Function GetImageFromFile(pathFile As String) As Drawing.Bitmap
-        Dim stream As FileStream = New FileStream(pathFile, FileMode.Open, FileAccess.Read)
-        Dim b As Drawing.Bitmap = New Bitmap(System.Drawing.Image.FromStream(stream))
-        stream.Close()
+        Dim b As Drawing.Bitmap
+        Using stream As FileStream = New FileStream(pathFile, FileMode.Open, FileAccess.Read)
+            Using img As Drawing.Image = System.Drawing.Image.FromStream(stream)
+                b = New Bitmap(img)
+            End Using
+        End Using
         Return b
     End Function
 
@@ -66,7 +69,7 @@ Public Class Functions
     Public Shared Function RemoveXMLTagsInString(ByVal xmlHtmlString As String) As String
         Try
             Dim cleanText As String = New Regex("<[^>]*>").Replace(xmlHtmlString, "")
-            cleanText = cleanText.Replace("#39;", "'")
+            cleanText = cleanText.Replace("&#39;", "'")
 
             Return cleanText
         Catch
@@ -91,7 +94,7 @@ Public Class Functions
             Dim maxMask As Integer = b.Width - 1
             Dim tMaxAlpha As Integer = 0
             Dim nbPixelsFinaux As Integer = CInt(Math.Round(((255) - ((pourcentageTransparence / 100) * (255))), 0))
-            For y As Integer = 0 To hauteurFondu
+            For y As Integer = 0 To Math.Min(hauteurFondu, b.Height - 1)
                 For x As Integer = 0 To maxMask
                     Dim momentP As Drawing.Color = b.GetPixel(x, y)
                     tMaxAlpha = CInt((nbPixelsFinaux / hauteurFondu) * y)
@@ -109,10 +112,13 @@ Public Class Functions
         Dim temp As Bitmap = ImageFond
         temp.MakeTransparent()
 
-        Dim gfx As Graphics = Graphics.FromImage(temp)
-        gfx.DrawImageUnscaled(ImageSuperpose, OffsetX, OffsetY)
+        Using gfx As Graphics = Graphics.FromImage(temp)
+            gfx.DrawImageUnscaled(ImageSuperpose, OffsetX, OffsetY)
 
-        gfx.DrawRectangle(New Pen(Color.Black, 1), New Rectangle(OffsetX, OffsetY, ImageSuperpose.Width - 1, ImageSuperpose.Height - 1))
+            Using p As New Pen(Color.Black, 1)
+                gfx.DrawRectangle(p, New Rectangle(OffsetX, OffsetY, ImageSuperpose.Width - 1, ImageSuperpose.Height - 1))
+            End Using
+        End Using
         Return temp
     End Function
 
@@ -123,12 +129,14 @@ Public Class Functions
         Dim tmpImage As Drawing.Image
         Try
             Dim Url As String = URLOfImage
-            Dim stream As IO.Stream = web.OpenRead(Url)
-            tmpImage = Drawing.Image.FromStream(stream)
-            web.Dispose() : web = Nothing
-            stream.Close() : stream = Nothing
-
-            Return New Bitmap(tmpImage)
+            Using stream As IO.Stream = web.OpenRead(Url)
+                tmpImage = Drawing.Image.FromStream(stream)
+                Using tmpImage
+                    Dim result As New Bitmap(tmpImage)
+                    web.Dispose() : web = Nothing
+                    Return result
+                End Using
+            End Using
         Catch ex As Exception
             web.Dispose() : web = Nothing
             Return Nothing
@@ -136,13 +144,13 @@ Public Class Functions
     End Function
 
     Public Shared Function GetNomFilmEmuleIsland(ByVal NomFilm As String) As String
-        Dim UrlRecherche As String = "http://www.emule-island.com/recherche.php?find=" & NomFilm.Replace(" ", "+") & "&categorie=99"
+        Dim UrlRecherche As String = "http://www.emule-island.com/recherche.php?find=" & HttpUtility.UrlEncode(NomFilm) & "&categorie=99"
         Dim source As String = GetHTMLSource(UrlRecherche)
         Dim NomFilmEmuleIsland As String = ""
 
         Try
             'Fonction permettant de récupérer le nom du film d'emule island affiché sur le site 
-            source = source.Remove(0, source.IndexOf("class=""f titre_fiche"">") + " class=""f titre_fiche"">".Length)
+            source = source.Remove(0, source.IndexOf("class=""f titre_fiche"">") + "class=""f titre_fiche"">".Length)
             source = source.Remove(source.IndexOf("</a>"), source.Length - source.IndexOf("</a>"))
             NomFilmEmuleIsland = source
             Return NomFilmEmuleIsland
