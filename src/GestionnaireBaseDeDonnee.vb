@@ -106,6 +106,10 @@ Public Class GestionnaireBaseDeDonnee
     End Sub
 
     Private Sub GetAllBaseDeDonneesSize()
+        If InvokeRequired Then
+            Invoke(New MethodInvoker(AddressOf GetAllBaseDeDonneesSize))
+            Return
+        End If
         Dim sz As Integer = Functions.GetSizeOfFolderInMB(Var.DIRECTORY_DB_MAIN)
         ' A size of -1 means the folder size could not be read.
         If sz = -1 Then
