@@ -7,7 +7,7 @@ Imports System.Xml.XPath
 Public Class InfoFilmAPI
     Public Shared Function GetURLsAllocineForFilm(ByVal filmName As String) As System.Collections.ObjectModel.Collection(Of String)
         Dim collectionW As New System.Collections.ObjectModel.Collection(Of String)
-        Dim nameOfFilmGoogle As String = filmName.Replace(" ", "+")
+        Dim nameOfFilmGoogle As String = HttpUtility.UrlEncode(filmName)
         If collectionW.Count = 0 Then
             Try
                 Dim url As String = "http://www.bing.com/search?q=allocine+" & nameOfFilmGoogle
@@ -81,7 +81,9 @@ Public Class InfoFilmAPI
             Try
                 If source.StartsWith("http://www.allocine.fr/film/fichefilm-") Then
                     source = source.Remove(0, source.IndexOf("http://www.allocine.fr/film/fichefilm-") + "http://www.allocine.fr/film/fichefilm-".Length)
-                    source = source.Remove(source.IndexOf("/"), source.Length - source.IndexOf("/"))
+                    Dim idEnd As Integer = source.IndexOf("/")
+                    If idEnd < 0 Then idEnd = source.IndexOf(".html")
+                    source = source.Remove(idEnd, source.Length - idEnd)
                     source = "http://www.allocine.fr/film/fichefilm_gen_cfilm=" & source & ".html"
                 End If
                 source = source.Remove(source.IndexOf(".html"), source.Length - source.IndexOf(".html"))
