@@ -43,6 +43,10 @@ Public Class InformationDetaillesFilm
 
     Private Sub AddItemInListView(ByVal InformationName As String, ByVal Value As String)
         ' Ajoute un item formatté dans la listview
+        If LV_InfosFilm.InvokeRequired Then
+            LV_InfosFilm.Invoke(New Action(Of String, String)(AddressOf AddItemInListView), InformationName, Value)
+            Return
+        End If
         Static sw As Boolean = False
 
         Dim lvi As New ListViewItem
