@@ -301,8 +301,8 @@ Public Class InformationFilm
         L_InfoNumeroFilmDisplay.Text = currentFilmItemSelected.Index + 1 & "/" & DM.LV_Films.Items.Count
 
         ' RunWorkerAsync throws while the worker is still busy with the previous film. The
-        ' exception is ignored, and the running worker sees the changed Path and restarts the scan
-        ' for this film.
+        ' exception is ignored: the running worker sees the changed Path and restarts the scan, or
+        ' BW_ShowJaquette_RunWorkerCompleted starts it again for this film.
         Try
             BW_ShowJaquette.RunWorkerAsync()
         Catch
@@ -313,8 +313,8 @@ Public Class InformationFilm
     Public Sub New(ByVal DM As DivXManager, ByVal currentFilmItemSelected As ListViewItem)
 
         InitializeComponent()
-        ' The cover worker in BW_ShowJaquette_DoWork depends on this to update controls from its
-        ' own thread.
+        ' Turns off cross-thread checks for all forms. The cover worker in BW_ShowJaquette_DoWork
+        ' passes its updates to PB_JaquetteFilm through SetJaquetteImage.
         System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
         Me.DM = DM
         Me.currentFilmItemSelected = currentFilmItemSelected
@@ -491,6 +491,7 @@ Public Class InformationFilm
                         Exit For
                     End If
 
+                    ig.Dispose()
                     If bitmapJaquette IsNot Nothing Then bitmapJaquette.Dispose()
                     bitmapJaquette = New Bitmap(bitmapWhereIsAdded)
                     ig = Graphics.FromImage(bitmapJaquette)
@@ -499,10 +500,9 @@ Public Class InformationFilm
                     ig.DrawImageUnscaledAndClipped(imgJaquette, New Rectangle(12, 12, imgJaquette.Width, i))
                     ig.DrawImage(lazer, 0, i)
 
-                    ' The constructor turns off cross-thread checks, and this worker relies on
-                    ' that to set PB_JaquetteFilm directly.
-                    PB_JaquetteFilm.Image = New Bitmap(bitmapJaquette)
-                    PB_JaquetteFilm.Refresh()
+                    ' SetJaquetteImage sets PB_JaquetteFilm on the UI thread and frees the
+                    ' previous frame.
+                    SetJaquetteImage(New Bitmap(bitmapJaquette))
                     Functions.Wait(5)
 
                 Next
@@ -511,23 +511,46 @@ Public Class InformationFilm
                 ' a height of 150 the last row drawn is 150 and i ends at 152. So i = 0 means only
                 ' the Exit For above.
                 If i = 0 Then
-                    PB_JaquetteFilm.Image = Nothing
-                    PB_JaquetteFilm.Refresh()
+                    SetJaquetteImage(Nothing)
                 Else
+                    ig.Dispose()
                     If bitmapJaquette IsNot Nothing Then bitmapJaquette.Dispose()
                     bitmapJaquette = New Bitmap(bitmapWhereIsAdded)
                     ig = Graphics.FromImage(bitmapJaquette)
                     ig.DrawImageUnscaledAndClipped(imgJaquette, New Rectangle(12, 12, imgJaquette.Width, imgJaquette.Height))
-                    PB_JaquetteFilm.Image = New Bitmap(bitmapJaquette) 
-                    PB_JaquetteFilm.Refresh()
+                    SetJaquetteImage(New Bitmap(bitmapJaquette))
+                    e.Result = thisPath
                     isFinish = True
                 End If
+                ig.Dispose()
 
             Loop
 
         Catch ex As Exception
-            PB_JaquetteFilm.Image = filmToDisplay.GetJaquette
+            Dim jaq As Bitmap = filmToDisplay.GetJaquette
+            If jaq IsNot Nothing Then jaq = New Bitmap(jaq)
+            SetJaquetteImage(jaq)
         End Try
+
+    End Sub
+    Private Sub SetJaquetteImage(ByVal img As Image)
+
+        If PB_JaquetteFilm.InvokeRequired Then
+            PB_JaquetteFilm.Invoke(New Action(Of Image)(AddressOf SetJaquetteImage), img)
+        Else
+            Dim old As Image = PB_JaquetteFilm.Image
+            PB_JaquetteFilm.Image = img
+            PB_JaquetteFilm.Refresh()
+            If old IsNot Nothing Then old.Dispose()
+        End If
+
+    End Sub
+    Private Sub BW_ShowJaquette_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BW_ShowJaquette.RunWorkerCompleted
+
+        ' The scan finished for a film that is no longer shown: start it again for the current one.
+        If e.Error Is Nothing AndAlso e.Result IsNot Nothing AndAlso CStr(e.Result) <> filmToDisplay.Path Then
+            BW_ShowJaquette.RunWorkerAsync()
+        End If
 
     End Sub
     Private Sub P_DisplayFilmNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P_DisplayFilmNext.Click
