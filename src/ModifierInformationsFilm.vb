@@ -212,10 +212,15 @@ Public Class ModifierInformationsFilm
                     ' scaled to 97x133 and then drawn onto the film-strip image at offset 32,6. If
                     ' this fails, only a message is shown: the rest of the save still runs and the
                     ' film is still marked as updated.
-                    Dim bitmapTemp As New Bitmap(GetImageFromFile(Me.OFD_ChercheImage.FileName), 97, 133)
+                    Dim bitmapTemp As Bitmap
+                    Using imageSource As Image = GetImageFromFile(Me.OFD_ChercheImage.FileName)
+                        bitmapTemp = New Bitmap(imageSource, 97, 133)
+                    End Using
+                    Dim bitmapReduit As Bitmap = bitmapTemp
 
                     'Superposition de la jaquette sur la pellicule
                     bitmapTemp = SuperposeImage(My.Resources.Resources.Pelicule, bitmapTemp, 32, 6)
+                    If Not bitmapTemp Is bitmapReduit Then bitmapReduit.Dispose()
 
                     'Ecriture de la jaquette dans le film
                     .WriteJaquette(bitmapTemp)
