@@ -5,7 +5,8 @@ Public Class MovieInfos
     Private Declare Function AVIStreamInfo Lib "avifil32" Alias "AVIStreamInfo" (ByVal pAVIStream As Integer, ByRef pfi As STREAMInfo, ByVal lSize As Integer) As Integer
     Private Declare Function AVIFileRelease Lib "avifil32" (ByVal pfile As Integer) As Integer
     Private Declare Function AVIFileGetStream Lib "avifil32" (ByVal pfile As Integer, ByRef pStream As Integer, ByVal fccType As Integer, ByVal lParam As Integer) As Integer
-    Private Declare Function AVIFileInfo Lib "avifil32" Alias "AVIFileInfoA" (ByVal pfile As Integer, ByRef pfi As AVIInfo, ByRef lSize As Integer) As Integer
+    Private Declare Function AVIFileInfo Lib "avifil32" Alias "AVIFileInfoA" (ByVal pfile As Integer, ByRef pfi As AVIInfo, ByVal lSize As Integer) As Integer
+    Private Declare Function AVIStreamRelease Lib "avifil32" (ByVal pavi As Integer) As Integer
     Private Declare Sub AVIFileInit Lib "avifil32" ()
     Private Declare Sub AVIFileExit Lib "avifil32" ()
 
@@ -63,6 +64,11 @@ Public Class MovieInfos
 
         If (AVIFileOpen(AVIHandle, MoviePath, OF_SHARE_DENY_WRITE, dwFlags) = 0) Then
             If (AVIFileInfo(AVIHandle, AVIInfo1, Len(AVIInfo1)) <> 0) Then MInformations.IsInitialized = False
+            Dim StreamHandle As Integer
+            If (AVIFileGetStream(AVIHandle, StreamHandle, streamtypeVIDEO, 0) = 0) Then
+                AVIStreamInfo(StreamHandle, STREAMInfo1, Marshal.SizeOf(STREAMInfo1))
+                AVIStreamRelease(StreamHandle)
+            End If
             AVIFileRelease(AVIHandle)
         Else
             MInformations.IsInitialized = False

@@ -1,10 +1,11 @@
 /*
- * Stand-in for avifil32.dll's AVIFileInit, AVIFileOpenA, AVIFileInfoA, AVIFileRelease and
- * AVIFileExit, the avifil32 functions that MovieInfos (src/MovieInfos.vb) calls. Not the Windows
- * library: a small replacement that reads the file's RIFF AVI header (the "avih" chunk and the
- * "strh" chunk of each stream) and fills the AVIInfo structure declared in MovieInfos.vb. It is
- * mapped to avifil32 by <dllmap> in src/App.config. Handles are 32-bit integers there, so a
- * handle is an index into a table of opened files.
+ * Stand-in for avifil32.dll's AVIFileInit, AVIFileOpenA, AVIFileInfoA, AVIFileGetStream,
+ * AVIStreamInfo, AVIStreamRelease, AVIFileRelease and AVIFileExit, the avifil32 functions that
+ * MovieInfos (src/MovieInfos.vb) calls. Not the Windows library: a small replacement that reads
+ * the file's RIFF AVI header (the "avih" chunk, and the "strh" and "strn" chunks of each stream)
+ * and fills the AVIInfo and STREAMInfo structures declared in MovieInfos.vb. It is mapped to
+ * avifil32 by <dllmap> in src/App.config. Handles are 32-bit integers there, so a file handle is
+ * an index into a table of opened files, and a stream handle one into its streams.
  */
 #include <stdint.h>
 #include <stdio.h>
@@ -15,6 +16,7 @@
 #define AVIERR_MEMORY ((int32_t)0x80044067)
 #define AVIERR_BADHANDLE ((int32_t)0x8004406C)
 #define AVIERR_FILEOPEN ((int32_t)0x8004406F)
+#define AVIERR_NODATA ((int32_t)0x80044073)
 #define AVIFILECAPS_CANREAD 0x01
 #define MAX_FILES 64
 #define MAX_STREAMS 32
@@ -49,7 +51,7 @@ typedef struct {
     uint32_t dwReserved[4];
 } MAIN_HEADER;
 
-/* The start of a "strh" chunk, up to the fields used here. */
+/* A "strh" chunk. */
 typedef struct {
     char fccType[4];
     char fccHandler[4];
@@ -61,16 +63,44 @@ typedef struct {
     uint32_t dwRate;
     uint32_t dwStart;
     uint32_t dwLength;
+    uint32_t dwSuggestedBufferSize;
+    uint32_t dwQuality;
+    uint32_t dwSampleSize;
+    int16_t rcFrame[4];
 } STREAM_HEADER;
+
+typedef struct {
+    uint32_t fccType;
+    uint32_t fccHandler;
+    uint32_t dwFlags;
+    uint32_t dwCaps;
+    uint16_t wPriority;
+    uint16_t wLanguage;
+    uint32_t dwScale;
+    uint32_t dwRate;
+    uint32_t dwStart;
+    uint32_t dwLength;
+    uint32_t dwInitialFrames;
+    uint32_t dwSuggestedBufferSize;
+    uint32_t dwQuality;
+    uint32_t dwSampleSize;
+    int32_t rcFrame[4];
+    uint32_t dwEditCount;
+    uint32_t dwFormatChangeCount;
+    char szName[64];
+} AVISTREAMINFOA;
 
 typedef struct {
     MAIN_HEADER main;
     STREAM_HEADER streams[MAX_STREAMS];
+    char names[MAX_STREAMS][64];
     int nStreams;
     int hasMain;
 } HEADERS;
 
 static AVIFILEINFOA files[MAX_FILES];
+static AVISTREAMINFOA streams[MAX_FILES][MAX_STREAMS];
+static int nStreams[MAX_FILES];
 static volatile int used[MAX_FILES];
 
 static uint32_t le32(const unsigned char *b)
@@ -85,6 +115,12 @@ static void read_body(FILE *f, long pos, uint32_t size, void *dst, size_t dstSiz
     fseek(f, pos, SEEK_SET);
     size_t n = fread(dst, 1, size < dstSize ? size : dstSize, f);
     (void)n;
+}
+
+/* The bytes to copy into a caller's structure of lSize bytes. */
+static size_t copy_size(int32_t lSize, size_t size)
+{
+    return lSize < 0 ? 0 : (size_t)lSize < size ? (size_t)lSize : size;
 }
 
 /* Walks the chunks between pos and end, going into the "hdrl" and "strl" lists. */
@@ -108,6 +144,8 @@ static void read_chunks(FILE *f, long pos, long end, HEADERS *h)
             h->hasMain = 1;
         } else if (memcmp(head, "strh", 4) == 0 && h->nStreams < MAX_STREAMS) {
             read_body(f, pos + 8, size, &h->streams[h->nStreams++], sizeof(STREAM_HEADER));
+        } else if (memcmp(head, "strn", 4) == 0 && h->nStreams > 0) {
+            read_body(f, pos + 8, size, h->names[h->nStreams - 1], 63);
         }
         pos = next;
     }
@@ -186,18 +224,70 @@ int32_t AVIFileOpenA(int32_t *ppfile, const char *szFile, int32_t mode, int32_t 
         if (len > info->dwLength)
             info->dwLength = (uint32_t)len;
     }
+    for (int s = 0; s < h.nStreams; s++) {
+        STREAM_HEADER *st = &h.streams[s];
+        AVISTREAMINFOA *si = &streams[i][s];
+        memset(si, 0, sizeof(*si));
+        memcpy(&si->fccType, st->fccType, 4);
+        memcpy(&si->fccHandler, st->fccHandler, 4);
+        si->dwFlags = st->dwFlags;
+        si->wPriority = st->wPriority;
+        si->wLanguage = st->wLanguage;
+        si->dwScale = st->dwScale;
+        si->dwRate = st->dwRate;
+        si->dwStart = st->dwStart;
+        si->dwLength = st->dwLength;
+        si->dwInitialFrames = st->dwInitialFrames;
+        si->dwSuggestedBufferSize = st->dwSuggestedBufferSize;
+        si->dwQuality = st->dwQuality;
+        si->dwSampleSize = st->dwSampleSize;
+        for (int k = 0; k < 4; k++)
+            si->rcFrame[k] = st->rcFrame[k];
+        memcpy(si->szName, h.names[s], 64);
+    }
+    nStreams[i] = h.nStreams;
     *ppfile = i + 1;
     return AVIERR_OK;
 }
 
-/* lSize comes by reference from MovieInfos.vb; the whole structure is filled in any case. */
-int32_t AVIFileInfoA(int32_t pfile, AVIFILEINFOA *pfi, void *lSize)
+/* Copies at most lSize bytes of the structure. */
+int32_t AVIFileInfoA(int32_t pfile, AVIFILEINFOA *pfi, int32_t lSize)
 {
-    (void)lSize;
     if (pfile < 1 || pfile > MAX_FILES || !used[pfile - 1])
         return AVIERR_BADHANDLE;
-    *pfi = files[pfile - 1];
+    memcpy(pfi, &files[pfile - 1], copy_size(lSize, sizeof(*pfi)));
     return AVIERR_OK;
+}
+
+/* Gives the lParam-th stream of type fccType (any type for 0). */
+int32_t AVIFileGetStream(int32_t pfile, int32_t *ppavi, int32_t fccType, int32_t lParam)
+{
+    *ppavi = 0;
+    if (pfile < 1 || pfile > MAX_FILES || !used[pfile - 1])
+        return AVIERR_BADHANDLE;
+    for (int s = 0; s < nStreams[pfile - 1]; s++) {
+        if (fccType != 0 && streams[pfile - 1][s].fccType != (uint32_t)fccType)
+            continue;
+        if (lParam-- == 0) {
+            *ppavi = (pfile - 1) * MAX_STREAMS + s + 1;
+            return AVIERR_OK;
+        }
+    }
+    return AVIERR_NODATA;
+}
+
+int32_t AVIStreamInfo(int32_t pavi, AVISTREAMINFOA *psi, int32_t lSize)
+{
+    if (pavi < 1 || pavi > MAX_FILES * MAX_STREAMS)
+        return AVIERR_BADHANDLE;
+    memcpy(psi, &streams[(pavi - 1) / MAX_STREAMS][(pavi - 1) % MAX_STREAMS], copy_size(lSize, sizeof(*psi)));
+    return AVIERR_OK;
+}
+
+int32_t AVIStreamRelease(int32_t pavi)
+{
+    (void)pavi;
+    return 0;
 }
 
 int32_t AVIFileRelease(int32_t pfile)

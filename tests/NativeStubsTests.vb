@@ -46,7 +46,7 @@ Public Class NativeStubsTests
         Dim dossier As String = Path.Combine(HOME_TEST, "AVI")
         Directory.CreateDirectory(dossier)
         ' 250 frames at 30000/1001 images/s in 320 x 240, and a shorter audio stream.
-        Dim video = Bloc("strh", Entiers(&H73646976, 0, 0, 0, 0, 1001, 30000, 0, 250, 0, 0, 0, 0, 0))
+        Dim video = Bloc("strh", Entiers(&H73646976, &H58564944, 0, 0, 0, 1001, 30000, 0, 250, 0, 0, 0, 0, 0))
         Dim audio = Bloc("strh", Entiers(&H73647561, 0, 0, 0, 0, 1152, 44100, 0, 300, 0, 0, 0, 0, 0))
         Dim hdrl = Liste("hdrl", Bloc("avih", Entiers(33367, 100000, 0, &H10, 250, 0, 2, 0, 320, 240, 0, 0, 0, 0)),
                          Liste("strl", video), Liste("strl", audio))
@@ -58,6 +58,8 @@ Public Class NativeStubsTests
         Assert.True(infos.IsInitialized)
         Assert.Equal({320, 240, 2}, {infos.dwWidth, infos.dwHeight, infos.dwStreams})
         Assert.Equal({30000, 1001, 250}, {infos.dwRate, infos.dwScale, infos.dwLength})
+        ' The video stream's own header.
+        Assert.Equal({&H73646976, &H58564944}, {infos.fccType, infos.fccHandler})
 
         infos = MovieInfos.GetMovieInformations(dossier & "\film.mkv")
         Assert.False(infos.IsInitialized)
