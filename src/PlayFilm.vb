@@ -12,6 +12,7 @@ Public Class PlayFilm
     Private isError As Boolean = False
     Private errorMessage As String = ""
     Private Const DEFAULT_TEXT_FOR_COMMENT As String = "Ajouter un commentaire..."
+    Private ReadOnly flashLock As New Object()
 
 #End Region
 
@@ -302,16 +303,18 @@ Public Class PlayFilm
         ' The loop toggles 8 times, an even count, so both controls end in the state they started
         ' in, after about 0.8 s. It runs on its own thread and relies on cross-thread checks being
         ' off.
-        For I As Integer = 1 To 8
-            Me.Bt_Valider.Enabled = Not Me.Bt_Valider.Enabled
-            Me.CB_EtatLecture.Enabled = Not Me.CB_EtatLecture.Enabled
-            Functions.Wait(100)
-        Next
+        SyncLock flashLock
+            For I As Integer = 1 To 8
+                Me.Bt_Valider.Enabled = Not Me.Bt_Valider.Enabled
+                Me.CB_EtatLecture.Enabled = Not Me.CB_EtatLecture.Enabled
+                Functions.Wait(100)
+            Next
+        End SyncLock
     End Sub
     Private Sub PlayFilm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Every close that does not come through ForceClose is cancelled, so the user has to
+        ' Every user close that does not come through ForceClose is cancelled, so the user has to
         ' confirm with the validate button.
-        If Not autorizedExit Then
+        If Not autorizedExit And e.CloseReason = System.Windows.Forms.CloseReason.UserClosing Then
             FlashOkButton_thread()
             e.Cancel = True : Exit Sub
         End If
