@@ -25,9 +25,21 @@ Public Class RechercheFilmSimilaire
     Dim PD_showActor As ShowActors
 
     Private Sub RechercheFilmSimilaire_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' This static setting is process-wide. It lets the search thread write labels and images
-        ' directly in DisplayResults without raising a cross-thread exception.
+        ' This static setting is process-wide. It turns off the cross-thread check for every
+        ' control of the application.
         Control.CheckForIllegalCrossThreadCalls = False
+    End Sub
+
+    Private Sub RechercheFilmSimilaire_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If filmTrouve1 IsNot Nothing Then LibererJaquette(Me.P_JaquetteF1)
+        If filmTrouve2 IsNot Nothing Then LibererJaquette(Me.P_JaquetteF2)
+        If filmTrouve3 IsNot Nothing Then LibererJaquette(Me.P_JaquetteF3)
+    End Sub
+
+    Private Sub LibererJaquette(ByVal p As Control)
+        Dim img As Image = p.BackgroundImage
+        p.BackgroundImage = Nothing
+        If img IsNot Nothing Then img.Dispose()
     End Sub
 
     Public Sub New(ByVal filmMaster As Film)
@@ -221,11 +233,10 @@ Public Class RechercheFilmSimilaire
                 Dim name As String
 
                 For i As Integer = 0 To listActeurs.Length - 1
-                    ' The match is a substring test on the whole source string. An empty entry,
-                    ' such as one left by a trailing comma, is contained in any string and also
-                    ' counts.
+                    ' The match compares the whole name with each actor of the source film. An
+                    ' empty entry, such as one left by a trailing comma, does not count.
                     name = listActeurs(i).TrimStart(" ").TrimEnd(" ")
-                    If acteursMaster.Contains(name) Then noteSimilitude += 1
+                    If name <> "" AndAlso Array.Exists(acteursMaster.Split(","c), Function(a As String) a.TrimStart(" ").TrimEnd(" ") = name) Then noteSimilitude += 1
                 Next
             End If
 
@@ -270,7 +281,7 @@ Public Class RechercheFilmSimilaire
             Next
 
             'Afficher les résultats
-            Me.DisplayResults()
+            Me.Invoke(New MethodInvoker(AddressOf Me.DisplayResults))
         End If
 
         ' The search thread can finish before the wait dialog's ShowDialog has created its window.
@@ -290,8 +301,12 @@ Public Class RechercheFilmSimilaire
         Else
             ' The form is created with Opacity 0 and only becomes visible when at least one film
             ' was found.
-            Me.Opacity = 1
+            Me.Invoke(New MethodInvoker(AddressOf Me.AfficherFenetre))
         End If
+    End Sub
+
+    Private Sub AfficherFenetre()
+        Me.Opacity = 1
     End Sub
 
     Private Sub ShowMessageNoFilmFound()
