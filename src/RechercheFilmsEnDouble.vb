@@ -77,15 +77,14 @@ Public Class RechercheFilmsEnDouble
         pd_wait.ForceClose()
 
         If allFilmsDoublonFound.Count = 0 Then
-            ' Hides the dialog before the message, and Invoke runs the message and Close on the UI
-            ' thread.
-            Me.Opacity = 0
+            ' Invoke hides the dialog, then runs the message and Close on the UI thread.
             Me.Invoke(New MethodInvoker(AddressOf NoResultFound))
         End If
 
     End Sub
 
     Private Sub NoResultFound()
+        Me.Opacity = 0
         MessageBox.Show("DivX Manager n'a trouvé aucun doublon dans vos collections." _
                         & Chr(13) + Chr(10) _
                         & "Avez-vous recherché les informations sur tous vos films ?", " ", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -129,7 +128,7 @@ Public Class RechercheFilmsEnDouble
         ' Index 0 is the Alert icon added in the Load handler.
         item.ImageIndex = 0
 
-        LV_Films.Items.Add(item)
+        LV_Films.Invoke(New MethodInvoker(Sub() LV_Films.Items.Add(item)))
 
     End Sub
 
@@ -144,7 +143,7 @@ Public Class RechercheFilmsEnDouble
     End Sub
 
     Private Sub RechercheFilmsEnDouble_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Lets SearchFilms, which runs on a worker thread, add rows to LV_Films directly.
+        ' SearchFilms runs on a worker thread and marshals its control changes to the UI thread.
         Control.CheckForIllegalCrossThreadCalls = False
         Dim imageListFilms As New ImageList
         imageListFilms.Images.Add(My.Resources.Alert)
@@ -187,8 +186,9 @@ Public Class RechercheFilmsEnDouble
     End Sub
 
     Private Function AskPasswordWindow() As Boolean
-        Dim fgp As New PasswordGet
-        fgp.ShowDialog()
+        Using fgp As New PasswordGet
+            fgp.ShowDialog()
+        End Using
         Return Not DivXManager.SM.loginFailed
     End Function
 
