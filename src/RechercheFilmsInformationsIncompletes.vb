@@ -4,9 +4,13 @@ Public Class RechercheFilmsInformationsIncompletes
 
     Public searchFilmsResults As New Collections.ObjectModel.Collection(Of Film)
     Dim pd_wait As New ProgressDialog("")
+    Dim searchAucuneInformations As Boolean
+    Dim searchInformationsManquantes As Boolean
 
     Private Sub SearchFilms_thread()
         Dim searchThread As New System.Threading.Thread(AddressOf SearchFilms)
+        searchAucuneInformations = RB_FilmsAucuneInformations.Checked
+        searchInformationsManquantes = RB_FilmsInformationsManquantes.Checked
         searchThread.Priority = ThreadPriority.Normal
         searchThread.Start()
         pd_wait = New ProgressDialog("Recherche des films en cours...")
@@ -23,10 +27,10 @@ Public Class RechercheFilmsInformationsIncompletes
             ' option.
             Select Case f.GetInformationsStatus()
                 Case 1
-                    If RB_FilmsInformationsManquantes.Checked Then searchFilmsResults.Add(f)
+                    If searchInformationsManquantes Then searchFilmsResults.Add(f)
                 Case 2
-                    If RB_FilmsAucuneInformations.Checked Then searchFilmsResults.Add(f) _
-                    Else If RB_FilmsInformationsManquantes.Checked Then searchFilmsResults.Add(f)
+                    If searchAucuneInformations Then searchFilmsResults.Add(f) _
+                    Else If searchInformationsManquantes Then searchFilmsResults.Add(f)
             End Select
 
         Next
@@ -40,7 +44,7 @@ Public Class RechercheFilmsInformationsIncompletes
             Me.Invoke(New MethodInvoker(AddressOf ShowMessage_NoFilmFound))
         Else
             ' Closing only on a match leaves the dialog open for another search.
-            Me.Close()
+            Me.Invoke(New MethodInvoker(AddressOf Me.Close))
         End If
     End Sub
     Private Sub ShowMessage_NoFilmFound()
@@ -52,7 +56,7 @@ Public Class RechercheFilmsInformationsIncompletes
     End Sub
 
     Private Sub RechercheFilmsInformationsIncompletes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' SearchFilms reads the radio buttons and closes the form from its worker thread.
+        ' SearchFilms calls ForceClose on the progress dialog from its worker thread.
         Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 
