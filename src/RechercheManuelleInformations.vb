@@ -15,7 +15,9 @@ Public Class RechercheManuelleInformations
 #End Region
 
     Private pd_wait As New ProgressDialog("")
+    Private urlToApply As String
     Private Sub ApplyInformationsForFilm_thread()
+        urlToApply = Me.WB_ChercheManuel.Url.ToString
         Dim t_ApplyInformationsForFilm As New System.Threading.Thread(AddressOf ApplyInformationsForFilm)
         t_ApplyInformationsForFilm.Priority = Threading.ThreadPriority.Highest
         t_ApplyInformationsForFilm.Start()
@@ -23,19 +25,22 @@ Public Class RechercheManuelleInformations
         ' ShowDialog blocks the UI thread until the worker closes the dialog, so the click handler
         ' returns only after the fetch has finished.
         pd_wait.ShowDialog()
+        Me.Close()
     End Sub
 
     Private Sub ApplyInformationsForFilm()
         ' Uses the page being shown, which can only be a film page because Bt_Termine is enabled
         ' only there.
-        Me.filmToSearch.UpdateInformations_WithAlloCine(Me.WB_ChercheManuel.Url.ToString, True, Nothing)
-        ' Waits until the wait dialog's window exists, so ForceClose cannot run before ShowDialog
-        ' has opened it.
-        While pd_wait Is Nothing Or pd_wait.Created = False
-            System.Threading.Thread.Sleep(1)
-        End While
-        pd_wait.ForceClose()
-        Me.Close()
+        Try
+            Me.filmToSearch.UpdateInformations_WithAlloCine(urlToApply, True, Nothing)
+        Finally
+            ' Waits until the wait dialog's window exists, so ForceClose cannot run before ShowDialog
+            ' has opened it.
+            While pd_wait Is Nothing Or pd_wait.Created = False
+                System.Threading.Thread.Sleep(1)
+            End While
+            pd_wait.ForceClose()
+        End Try
     End Sub
 
     Public Sub New(ByVal filmToSearch As Film)
@@ -50,7 +55,7 @@ Public Class RechercheManuelleInformations
     Private Sub WB_ChercheManuel_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WB_ChercheManuel.ProgressChanged
         Me.PB_Etat.Visible = True
         Me.PB_Etat.Maximum = CInt(e.MaximumProgress)
-        Me.PB_Etat.Value = CInt(e.CurrentProgress)
+        Me.PB_Etat.Value = Math.Max(Me.PB_Etat.Minimum, Math.Min(CInt(e.CurrentProgress), Me.PB_Etat.Maximum))
     End Sub
 
     Private Sub WB_ChercheManuel_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WB_ChercheManuel.DocumentCompleted
