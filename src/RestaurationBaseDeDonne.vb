@@ -11,7 +11,7 @@ Public Class RestaurationBaseDeDonne
     Private Sub RestoreDonne()
         Dim erreur As Boolean = False
         Try
-            IO.Directory.Delete(Var.DIRECTORY_DB_MAIN, True)
+            If IO.Directory.Exists(Var.DIRECTORY_DB_MAIN) Then IO.Directory.Delete(Var.DIRECTORY_DB_MAIN, True)
             Zip.decompression(Var.DIRECTORY_DOCUMENT, Var.DIRECTORY_DOCUMENT & "\DM_RESTORE_DB_REQUIRED")
             SetAttr(Var.DIRECTORY_DB_MAIN, FileAttribute.Hidden)
             ' The queued backup is deleted only after unpacking succeeds, so a failed restore
