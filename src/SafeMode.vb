@@ -26,11 +26,12 @@ Public Class SafeMode
 
         ' The work runs on its own thread because ShowDialog below blocks the UI thread until the
         ' worker calls ForceClose.
+        pd_wait = New ProgressDialog("Sauvegarde de vos bases de données en cours...")
+
         Dim t As Threading.Thread = New Threading.Thread(AddressOf DeleteDB)
         t.Priority = Threading.ThreadPriority.Highest
         t.Start()
 
-        pd_wait = New ProgressDialog("Sauvegarde de vos bases de données en cours...")
         pd_wait.ShowDialog()
 
     End Sub
