@@ -3,8 +3,6 @@ Imports System.IO
 Imports System.Security.Cryptography
 
 Public Class SecurityManager
-    Private ReadOnly DEFAULT_PASSWORD As String = "<MASTER_PASSWORD>"
-
     Private Const HASH_PREFIX As String = "PBKDF2:"
     Private Const HASH_ITERATIONS As Integer = 10000
     Private Const SALT_SIZE As Integer = 16
@@ -97,7 +95,6 @@ Public Class SecurityManager
 
     Public Function IsPasswordValid(ByVal password As String) As Boolean
         Dim stored As String = GetPassword()
-        If password = DEFAULT_PASSWORD Then Return True
         If password Is Nothing Then password = ""
         If IsHashed(stored) Then Return VerifyHash(password, stored)
 
