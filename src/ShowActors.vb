@@ -63,17 +63,25 @@ Public Class ShowActors
         Dim w As Integer = Windows.Forms.Screen.PrimaryScreen.WorkingArea.Width
         While Not isExited
 
-            Top = Cursor.Position.Y + 20
-            If (Cursor.Position.X + 20 + Width) > w Then
-                Left = Cursor.Position.X + 20 - Width
-            Else
-                Left = Cursor.Position.X + 20
-            End If
+            Try
+                Invoke(New Action(Of Integer)(AddressOf MoveToCursor), w)
+            Catch ex As Exception
+                Exit While
+            End Try
 
             System.Threading.Thread.Sleep(10)
 
         End While
 
+    End Sub
+
+    Private Sub MoveToCursor(ByVal w As Integer)
+        Top = Cursor.Position.Y + 20
+        If (Cursor.Position.X + 20 + Width) > w Then
+            Left = Cursor.Position.X + 20 - Width
+        Else
+            Left = Cursor.Position.X + 20
+        End If
     End Sub
 
     ''' <summary>
