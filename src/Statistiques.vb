@@ -86,6 +86,7 @@ Public Class Statistiques
 
         ' The overlay is drawn last so it sits over the slice edges.
         G_Dessin.DrawImage(DessinFond, -1, -1, DessinFond.Width, DessinFond.Height)
+        G_Dessin.Dispose() : DessinFond.Dispose()
         ' The 220 pixel bitmap is zoomed down to fit the 143 pixel panel.
         P_Dessin.BackgroundImage = Dessin
 
@@ -159,6 +160,7 @@ Public Class Statistiques
         Next Compteur
 
         G_Dessin.DrawImage(DessinFond, -1, -1, DessinFond.Width, DessinFond.Height)
+        G_Dessin.Dispose() : DessinFond.Dispose()
         P_DessinInformation.BackgroundImage = Dessin
 
 
@@ -202,24 +204,16 @@ Public Class Statistiques
             Try
                 Dim Ligne As String = LeFilm.Acteurs
 
-                'On isole le premier acteur
-                Acteurs(0) = Ligne.Remove(Ligne.IndexOf(", "), Ligne.Length - Ligne.IndexOf(", "))
-                Ligne = Ligne.Replace(Acteurs(0) & ", ", "")
+                'On isole les trois premiers acteurs; le troisième garde la fin de la ligne.
+                Acteurs = Ligne.Split(New String() {", "}, 3, StringSplitOptions.RemoveEmptyEntries)
 
-                'On isole le deuxième acteur.
-                Acteurs(1) = Ligne.Remove(Ligne.IndexOf(", "), Ligne.Length - Ligne.IndexOf(", "))
-
-                'On isole le troisième acteur
-                Acteurs(2) = Ligne.Replace(Acteurs(1) & ", ", "")
-
-                For Compteur As Integer = 0 To 2
+                For Compteur As Integer = 0 To Acteurs.Length - 1
                     If Not Array_Acteurs.Contains(Acteurs(Compteur)) And Not Acteurs(Compteur).ToLower.Contains("inconnu") Then
                         Array_Acteurs.Add(Acteurs(Compteur))
                         Array_NbFilmsParActeurs.Add(1)
-                    Else
-                        ' A name containing "inconnu" is never added, so IndexOf gives -1 here.
-                        ' The update then throws, and the Catch drops the rest of that film's
-                        ' names.
+                    ElseIf Not Acteurs(Compteur).ToLower.Contains("inconnu") Then
+                        ' A name containing "inconnu" is never added, so it is skipped here
+                        ' and the other names of that film are still counted.
                         Array_NbFilmsParActeurs(Array_Acteurs.IndexOf(Acteurs(Compteur))) += 1
                     End If
                 Next
@@ -464,6 +458,7 @@ Public Class Statistiques
             AngleActuel = GenresPref_Array(Compteur, 0)
         Next
         G_Dessin.DrawImage(DessinFond, -1, -1, DessinFond.Width, DessinFond.Height)
+        G_Dessin.Dispose() : DessinFond.Dispose()
         P_DessinPlusGrosGenre.BackgroundImage = Dessin
     End Sub
 

@@ -27,7 +27,7 @@ Public Class RecherchesEtStatistiquesTests
             Ecrire("Brazil.avi", "Brazil", "Science fiction", "Terry Gilliam", "1985", BRAZIL, Film.ETAT_LECTURE_VU, True)
             Ecrire("Brazil.copie.avi", "Brazil", "Science fiction", "Terry Gilliam", "1985", BRAZIL, Film.ETAT_LECTURE_JAMAIS_VU, True)
             Ecrire("Douze.singes.avi", "L'Armée des douze singes", "Science fiction", "Terry Gilliam", "1995", "Bruce Willis, Madeleine Stowe, Brad Pitt", Film.ETAT_LECTURE_JAMAIS_VU, False)
-            Ecrire("Heat.avi", "Heat", "Policier", "Michael Mann", "1995", "Al Pacino, Robert De Niro, Val Kilmer", Film.ETAT_LECTURE_VU, False)
+            Ecrire("Heat.avi", "Heat", "Policier", "Michael Mann", "1995", "Al Pacino, Robert De Niro", Film.ETAT_LECTURE_VU, False)
             Ecrire("sans.nom.avi", Nothing, Nothing, Nothing, Nothing, Nothing, Film.ETAT_LECTURE_JAMAIS_VU, False)
         End If
         DivXManager.films = DivXManager.CM.GetAllFilmsInDBForACollection(collection, True)
@@ -153,6 +153,7 @@ Public Class RecherchesEtStatistiquesTests
         Assert.Equal("Films jamais vus: 3 soit 60%", Ctl(Of Label)(stats, "L_NbDivXRouge").Text)
         Assert.Equal("Films avec des informations manquantes: 2 soit 40%", Ctl(Of Label)(stats, "L_InfosManquante").Text)
         Assert.Equal("Films n'ayant aucune information: 1 soit 20%", Ctl(Of Label)(stats, "L_AucuneInfo").Text)
+        ' Heat names two actors only, and its actors count too.
         Assert.Equal("Robert De Niro (3 fois)", Ctl(Of ComboBox)(stats, "CB_ActeursPreferer").Items(0))
         Assert.Equal("Terry Gilliam (3 fois)", Ctl(Of ComboBox)(stats, "CB_RealisateurPreferer").Items(0))
         Assert.EndsWith("1990", Ctl(Of Label)(stats, "L_AnneMoyenne").Text)
