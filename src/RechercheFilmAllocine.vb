@@ -10,7 +10,7 @@ Public Class RechercheFilmAllocine
         End If
 
         ' Spaces become "+" in the query, as in RechercheManuelleInformations.
-        Dim url As String = "http://www.allocine.fr/recherche/?q=" + TB_NomFilm.Text.Trim.Replace(" ", "+")
+        Dim url As String = "http://www.allocine.fr/recherche/?q=" + System.Web.HttpUtility.UrlEncode(TB_NomFilm.Text.Trim)
         Try
             Process.Start(url)
         Catch ex As Exception

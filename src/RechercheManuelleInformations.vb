@@ -50,7 +50,7 @@ Public Class RechercheManuelleInformations
         Dim nomFilm As String = Film.CleanName(filmToSearch.NomFichier)
         Me.Bt_Termine.Enabled = False
         ' Spaces become "+" in the query, e.g. "Le Grand Bleu" gives q=Le+Grand+Bleu.
-        Me.WB_ChercheManuel.Url = New System.Uri("http://www.allocine.fr/recherche/?q=" + nomFilm.Replace(" ", "+"))
+        Me.WB_ChercheManuel.Url = New System.Uri("http://www.allocine.fr/recherche/?q=" + System.Web.HttpUtility.UrlEncode(nomFilm))
     End Sub
     Private Sub WB_ChercheManuel_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WB_ChercheManuel.ProgressChanged
         Me.PB_Etat.Visible = True

@@ -64,7 +64,7 @@ Public Class RechercherJaquetteDVD
                 MovieName = TB_FilmToSearch.Text
             End If
 
-            Dim UrlGoogleImageSearch As String = "http://www.google.fr/images?hl=fr&safe=off&gbv=2&tbs=isch:1,isz:lt,islt:6mp&sa=1&q=" & "%22jaquette+dvd%22+%22cinemapassion.com%22+" & Film.CleanName(MovieName).Replace(" ", "+")
+            Dim UrlGoogleImageSearch As String = "http://www.google.fr/images?hl=fr&safe=off&gbv=2&tbs=isch:1,isz:lt,islt:6mp&sa=1&q=" & "%22jaquette+dvd%22+%22cinemapassion.com%22+" & System.Web.HttpUtility.UrlEncode(Film.CleanName(MovieName))
             Dim HTMLSourceGoogle As String = Functions.GetHTMLSource(UrlGoogleImageSearch)
 
             Dim NewImage As Bitmap = GetJaquetteFromGoogle(HTMLSourceGoogle)
