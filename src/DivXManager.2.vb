@@ -596,6 +596,7 @@ Partial Public Class DivXManager
     Private Function AskPasswordWindow() As Boolean
         Dim pg As New PasswordGet()
         pg.ShowDialog()
+        pg.Dispose()
         ' The result is read from SM.loginFailed after the dialog closes.
         Return Not SM.loginFailed
     End Function

@@ -205,6 +205,7 @@ Public Class GestionnaireCollections
     Private Function AskPasswordWindow() As Boolean
         Dim dlg As New PasswordGet
         dlg.ShowDialog()
+        dlg.Dispose()
         ' Success is read from SM.loginFailed after the dialog closes, not from its DialogResult.
         Return Not SM.loginFailed
     End Function

@@ -91,6 +91,7 @@ Public Class PlayFilm
     Private Function AskPasswordWindow() As Boolean
         Dim PasswordWindow As New PasswordGet()
         PasswordWindow.ShowDialog()
+        PasswordWindow.Dispose()
 
         If Not DivXManager.SM.loginFailed Then
             Return True
