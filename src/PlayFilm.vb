@@ -48,10 +48,10 @@ Public Class PlayFilm
         pd_wait.ForceClose()
 
         If isError Then
-            Me.Invoke(New MethodInvoker(AddressOf ShowMessageUnableToOpenFilm)) : ForceClose()
+            Me.Invoke(New MethodInvoker(AddressOf ShowMessageUnableToOpenFilm)) : Me.Invoke(New MethodInvoker(AddressOf ForceClose))
         Else
             If Not DivXManager.PM.display_WindowEtatDeLecture Then
-                ForceClose()
+                Me.Invoke(New MethodInvoker(AddressOf ForceClose))
             End If
         End If
 
