@@ -202,6 +202,7 @@ Public Class RechercheFilmSimilaire
         Dim notesCandidats As Collection(Of Integer) = New Collection(Of Integer)
 
         Dim acteursMaster As String = filmMaster.Acteurs
+        Dim nomsActeursMaster As String() = acteursMaster.Split(","c).Select(Function(a) a.TrimStart(" ").TrimEnd(" ")).ToArray()
         Dim genreMaster As String = filmMaster.Genre
         Dim realisateurMaster As String = filmMaster.Realisateur
 
@@ -236,7 +237,7 @@ Public Class RechercheFilmSimilaire
                     ' The match compares the whole name with each actor of the source film. An
                     ' empty entry, such as one left by a trailing comma, does not count.
                     name = listActeurs(i).TrimStart(" ").TrimEnd(" ")
-                    If name <> "" AndAlso Array.Exists(acteursMaster.Split(","c), Function(a As String) a.TrimStart(" ").TrimEnd(" ") = name) Then noteSimilitude += 1
+                    If name <> "" AndAlso nomsActeursMaster.Contains(name) Then noteSimilitude += 1
                 Next
             End If
 
