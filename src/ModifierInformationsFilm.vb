@@ -220,7 +220,7 @@ Public Class ModifierInformationsFilm
 
                     'Superposition de la jaquette sur la pellicule
                     bitmapTemp = SuperposeImage(My.Resources.Resources.Pelicule, bitmapTemp, 32, 6)
-                    If Not bitmapTemp Is bitmapReduit Then bitmapReduit.Dispose()
+                    bitmapReduit.Dispose()
 
                     'Ecriture de la jaquette dans le film
                     .WriteJaquette(bitmapTemp)
