@@ -114,6 +114,15 @@ Public Class MiseAJour
     End Sub
 
     Private Sub DownloadFileCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+        ' A download that failed, was cut off or cancelled comes with its error: it installs
+        ' nothing and is reported as in DownloadMAJ.
+        If e.Error IsNot Nothing Then
+            operationInProgress = False
+            errorMessageDuringDownloadMAJ = e.Error.Message
+            Me.Invoke(New MethodInvoker(AddressOf HidePanelInfoDownloadMAJ))
+            Me.Invoke(New MethodInvoker(AddressOf ShowMessage_unableToDownloadMAJ))
+            Exit Sub
+        End If
         L_InformationMessage.Text = "Téléchargement de la mise à jour terminé."
         L_InformationMessage.ForeColor = Color.Green
         PB_Progress.Value = PB_Progress.Maximum

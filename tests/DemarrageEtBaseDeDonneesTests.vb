@@ -245,9 +245,18 @@ Public Class DemarrageEtBaseDeDonneesTests
             AvecReponses(Sub() Attendre(Function() montrees.ContainsKey(nouvelle) AndAlso aJour.MiseAJourStatus <> MiseAJour.MISE_A_JOUR_SEARCHING, 60),
                          Sub(f)
                              montrees(f) = {Ctl(Of Label)(f, "L_NouvelleVersionNumber").Text}.Concat(Ctl(Of TreeView)(f, "TV_ChangeLog").Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text.Trim())).ToArray()
+                             ' Its download, here through a port where no server answers, fails:
+                             ' that is said, and nothing is installed.
+                             Dim ferme As New Sockets.TcpListener(IPAddress.Loopback, 0)
+                             ferme.Start()
+                             ferme.Stop()
+                             ProxyDuFil.Adresse.Value = New Uri("http://127.0.0.1:" & CType(ferme.LocalEndpoint, IPEndPoint).Port)
+                             Ctl(Of Button)(f, "Bt_Telecharger").PerformClick()
+                             Attendre(Function() messages.Count > 0 AndAlso Ctl(Of Panel)(f, "P_InfoDownloadMAJ").Visible = False)
                              f.Close()
                          End Sub)
             Assert.Equal({"5.1.0", "Catalogue de douze films", "Jaquettes DVD et photos des acteurs", "Listes des meilleurs films par genre"}, montrees(nouvelle))
+            Assert.StartsWith("Impossible de télécharger la mise à jour:", messages.Single())
             Assert.Equal(MiseAJour.MISE_A_JOUR_NOT_FOUND, aJour.MiseAJourStatus)
         Finally
             WebRequest.DefaultWebProxy = proxy
