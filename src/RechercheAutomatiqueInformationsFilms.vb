@@ -427,11 +427,16 @@ Public Class RechercheAutomatiqueInformationsFilms
 
                         gr = Graphics.FromImage(Earth)
                         gr.DrawImage(loupe, x, y, 55, 55)
+                        gr.Dispose()
 
                         ' A separate copy is handed to the picture box because Earth is disposed
-                        ' on the next frame.
-                        Me.Invoke(New MethodInvoker(Sub()
+                        ' on the next frame; the copy it showed until now is disposed once replaced.
+                        ' The picture box's own Invoke reaches the UI thread while Load still runs,
+                        ' when Mono runs the form's Invoke on this thread.
+                        Me.PB_ImageRecherche.Invoke(New MethodInvoker(Sub()
+                                                        Dim imagePrecedente As Image = Me.PB_ImageRecherche.Image
                                                         Me.PB_ImageRecherche.Image = New Bitmap(Earth)
+                                                        If imagePrecedente IsNot Nothing Then imagePrecedente.Dispose()
                                                         Me.PB_ImageRecherche.Refresh()
                                                     End Sub))
 

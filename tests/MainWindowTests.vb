@@ -141,14 +141,22 @@ Public Class MainWindowTests
                    Cursor.Position = New Drawing.Point(1200, 900)
                    Dim recherche As New RechercheAutomatiqueInformationsFilms(fenetre, True)
                    Dim hauteur As Integer
+                   Dim imageRemplacee As Exception = Nothing
                    AddHandler recherche.Shown, Sub()
                                                    ' 349, and 169 for the second film.
                                                    hauteur = recherche.Height
+                                                   ' Each frame of the search animation releases the picture it replaces.
+                                                   Dim animation As PictureBox = CType(recherche.Controls.Find("PB_ImageRecherche", True)(0), PictureBox)
+                                                   Attendre(Function() animation.Image IsNot Nothing)
+                                                   Dim premiere As Drawing.Image = animation.Image
+                                                   Attendre(Function() animation.Image IsNot premiere)
+                                                   imageRemplacee = Record.Exception(Function() premiere.Width)
                                                    Attendre(Function() CBool(GetType(RechercheAutomatiqueInformationsFilms).GetField("isSearchEnd", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(recherche)))
                                                    recherche.Close()
                                                End Sub
                    recherche.ShowDialog()
                    Assert.Equal(518, hauteur)
+                   Assert.IsType(Of ArgumentException)(imageRemplacee)
                End Sub)
     End Sub
 
