@@ -126,7 +126,9 @@ Partial Public Class DivXManager
 #Region "Supprimer un film"
     Private Sub DeleteSelectedFilms()
         ' Suppression des objets
-        For Each itemSelected As ListViewItem In LV_Films.SelectedItems
+        ' This runs on a worker thread: the selection is read on the window's thread.
+        Dim selection As ListViewItem() = CType(Me.Invoke(New Func(Of ListViewItem())(Function() LV_Films.SelectedItems.Cast(Of ListViewItem)().ToArray())), ListViewItem())
+        For Each itemSelected As ListViewItem In selection
             Dim leFilm As Film = GetFilmForListViewItem(itemSelected)
             leFilm.Remove()
         Next itemSelected
