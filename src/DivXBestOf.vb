@@ -23,7 +23,9 @@ Public Class DivXBestOf
     Private Sub searchMeilleursFilms()
         ' Ceiling(99 / 20) = 5 pages fetched per genre, assuming 20 films per page.
         Dim nbPageMax As Integer = Math.Ceiling(NBFILMSTODO / 20)
-        LV_Films.BeginUpdate()
+        ' The list is changed on the UI thread, through its own Invoke, which also reaches that
+        ' thread while Load still runs (Mono runs the form's Invoke on the caller then).
+        LV_Films.Invoke(New MethodInvoker(AddressOf LV_Films.BeginUpdate))
 
         'Préparations des listes
         filmsMeilleursOnInternet.Clear()
@@ -67,9 +69,16 @@ Public Class DivXBestOf
         End If
 
         ' Verif avec les films présents dans les collections
-        LV_Films.Items.Clear()
-        LV_Films.SmallImageList.Images.Clear()
-        LV_Films.LargeImageList.Images.Clear()
+        ' Once the window is closed the list takes no more Invoke, and the search goes on as
+        ' before, without it.
+        Try
+            LV_Films.Invoke(New MethodInvoker(Sub()
+                                                  LV_Films.Items.Clear()
+                                                  LV_Films.SmallImageList.Images.Clear()
+                                                  LV_Films.LargeImageList.Images.Clear()
+                                              End Sub))
+        Catch
+        End Try
         For Each film As Film In DivXManager.films
             Dim FilmAllocine As String = film.NomAllocine
             For Each line As String In filmsMeilleursOnInternet
@@ -99,9 +108,14 @@ Public Class DivXBestOf
                         item.ToolTipText = film.Path
                         ' The item count before adding equals the index of the cover added next,
                         ' because both lists were cleared together.
-                        item.ImageIndex = Me.LV_Films.Items.Count
-                        LV_Films.LargeImageList.Images.Add(film.GetJaquette)
-                        LV_Films.Items.Add(item)
+                        Try
+                            LV_Films.Invoke(New MethodInvoker(Sub()
+                                                                  item.ImageIndex = Me.LV_Films.Items.Count
+                                                                  LV_Films.LargeImageList.Images.Add(film.GetJaquette)
+                                                                  LV_Films.Items.Add(item)
+                                                              End Sub))
+                        Catch
+                        End Try
                         filmsMeilleursOnCollections.Add(film)
                     End If
                 End If
@@ -113,7 +127,7 @@ Public Class DivXBestOf
             If LV_Films.Items.Count = 0 Then
                 ' Hides the dialog before the message; Invoke runs the message and Close on the UI
                 ' thread.
-                Me.Opacity = 0
+                Me.Invoke(New MethodInvoker(Sub() Me.Opacity = 0))
                 Me.Invoke(New MethodInvoker(AddressOf ShowMessage_NoFilmFound))
             Else
                 ' Modifie l'interface
@@ -182,7 +196,8 @@ Public Class DivXBestOf
 #Region "Partie 2 - affichage des meilleurs films"
 
     Private Sub DivXBestOf_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Lets the search thread set controls directly.
+        ' The search thread changes the controls through Invoke; the check stays off, as in the
+        ' other windows.
         Control.CheckForIllegalCrossThreadCalls = False
 
         ' Verif du fichier
