@@ -55,6 +55,8 @@ Public Class DivXMentalist
 
         Dim filmVuCount As Integer = 0
         Dim filmNonVUCount As Integer = 0
+        ' The items found are added to the list on the UI thread, with the results panel.
+        Dim itemsTrouves As New List(Of ListViewItem)
 
         Try
             ' The wait grows with the library: 1000 films give 1000 + 9000 ms = 10 s.
@@ -384,10 +386,10 @@ Public Class DivXMentalist
                 Item.Checked = True
             End If
 
-            LV_FilmsPourcentage.Items.Add(Item)
+            itemsTrouves.Add(Item)
         Next
 
-        If LV_FilmsPourcentage.Items.Count = 0 Then
+        If itemsTrouves.Count = 0 Then
             'aucun film trouvé par DivX Mentalist
 
             Try
@@ -403,6 +405,7 @@ Public Class DivXMentalist
         ' la barre de progression disparait et la listview prend la place
         Try
             Me.Invoke(New MethodInvoker(Sub()
+                                            LV_FilmsPourcentage.Items.AddRange(itemsTrouves.ToArray())
                                             P_SearchInProgress.Visible = False
                                             Me.Height = 547
                                             'je suis obligé de recentrer la form
@@ -466,8 +469,8 @@ Public Class DivXMentalist
 
     Private Sub DivXMentalist_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' This lets GetGouts, running on its own thread, change LV_FilmsPourcentage directly
-        ' without an exception.
+        ' GetGouts, running on its own thread, changes LV_FilmsPourcentage through Invoke; the
+        ' check stays off, as in the other windows.
         Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
 
         ' CREATION LISTE IMAGE:

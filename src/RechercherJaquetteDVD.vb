@@ -57,12 +57,15 @@ Public Class RechercherJaquetteDVD
             End If
 
             Dim MovieName As String = ""
+            ' The choices are read, and the cover found is shown, on the form's thread.
+            Me.Invoke(New MethodInvoker(Sub()
             If (RB_FilmCollection.Checked) Then
                 ' Not empty: Load selects the first item or disables this choice.
                 MovieName = CB_ListeFilm.SelectedItem.ToString
             ElseIf (RB_FilmRecherche.Checked) Then
                 MovieName = TB_FilmToSearch.Text
             End If
+                                        End Sub))
 
             Dim UrlGoogleImageSearch As String = "http://www.google.fr/images?hl=fr&safe=off&gbv=2&tbs=isch:1,isz:lt,islt:6mp&sa=1&q=" & "%22jaquette+dvd%22+%22cinemapassion.com%22+" & System.Web.HttpUtility.UrlEncode(Film.CleanName(MovieName))
             Dim HTMLSourceGoogle As String = Functions.GetHTMLSource(UrlGoogleImageSearch)
@@ -74,6 +77,7 @@ Public Class RechercherJaquetteDVD
 
                 ' The previous cover is disposed before it is replaced, and the panel keeps its
                 ' own copy of the bitmap.
+                Me.Invoke(New MethodInvoker(Sub()
                 If (P_Jaquette.BackgroundImage IsNot Nothing) Then
                     P_Jaquette.BackgroundImage.Dispose()
                     P_Jaquette.BackgroundImage = Nothing
@@ -94,6 +98,7 @@ Public Class RechercherJaquetteDVD
                 Else
                     L_Format.Text = "Jaquette pour boitier normal"
                 End If
+                                            End Sub))
 
                 ' Set only on success; the save file name and the print document name use it.
                 NomTrouver = Film.CleanName(MovieName)
@@ -132,8 +137,8 @@ Public Class RechercherJaquetteDVD
     End Sub
 
     Private Sub RechercherJaquetteDVD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The worker thread sets labels and the panel image directly, so the cross-thread check
-        ' is switched off.
+        ' The worker thread sets the labels and the panel image through Invoke; the cross-thread
+        ' check stays off, as in the other windows.
         Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
 
         Me.Height = HEIGHT_SMALL

@@ -189,6 +189,9 @@ Public Class UtilitairesDivXTests
     Public Sub DivXMentalistProposeLesFilmsProchesDesFilmsVusEtAfficheLesCoches()
         Lancer(Sub(fenetre)
                    Dim proposes As New Dictionary(Of String, String)
+                   ' The list is filled on the window's thread, not on the search's.
+                   Dim fils As New List(Of Threading.Thread)
+                   Quand(Of DivXMentalist)(Function(d) True, Sub(d) AddHandler Controle(Of ListView)(d, "LV_FilmsPourcentage").Invalidated, Sub() fils.Add(Threading.Thread.CurrentThread))
                    ' Fewer than 50 films seen: a warning comes with the results.
                    Repondre(DialogResult.OK)
                    Quand(Of DivXMentalist)(Function(d) True,
@@ -214,6 +217,7 @@ Public Class UtilitairesDivXTests
                    Assert.Equal("99% coché", proposes("Le Vieux Fort"))
                    Assert.Equal("20%", proposes("Le Glacier"))
                    Assert.False(proposes.ContainsKey("Le Puits"))
+                   Assert.All(fils, Sub(fil) Assert.Same(Threading.Thread.CurrentThread, fil))
                    Assert.Equal({"La Comète rousse", "Le Vieux Fort"}, Affiches(fenetre))
                End Sub)
     End Sub
@@ -331,6 +335,9 @@ Public Class UtilitairesDivXTests
         Dim dlg As New RechercherJaquetteDVD()
         Dim jaquette As Panel = Controle(Of Panel)(dlg, "P_Jaquette")
         Dim format As String = ""
+        ' The cover found is shown on the window's thread, not on the search's.
+        Dim fils As New List(Of Threading.Thread)
+        AddHandler jaquette.BackgroundImageChanged, Sub() fils.Add(Threading.Thread.CurrentThread)
         ' No cover for a film the search does not know.
         Repondre(DialogResult.OK)
         Montrer(dlg, Sub()
@@ -348,6 +355,7 @@ Public Class UtilitairesDivXTests
 
         Assert.Equal(New Drawing.Size(900, 600), jaquette.BackgroundImage.Size)
         Assert.Equal("Jaquette pour boitier normal", format)
+        Assert.All(fils, Sub(fil) Assert.Same(Threading.Thread.CurrentThread, fil))
         Assert.Equal("DivX Manager n'a pas trouvé de jaquette DVD pour ce film.", messages(0))
     End Sub
 
