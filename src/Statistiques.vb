@@ -463,13 +463,17 @@ Public Class Statistiques
     End Sub
 
     ''' <summary>
-    ''' Runs on the worker thread; the four chart methods fill their controls directly.
+    ''' Runs on the worker thread. The four chart methods fill their controls, so they run on the
+    ''' UI thread through the combo box's Invoke, which reaches that thread while Load waits in the
+    ''' dialog (Mono runs the form's own Invoke on the calling thread until Load is over).
     ''' </summary>
     Private Sub GetStatistiques()
-        GetEtatLecture()
-        GetEtatRechercheInformations()
-        GetGouts()
-        GetPlusGrosGenres()
+        CB_StatistiqueToDisplay.Invoke(New MethodInvoker(Sub()
+                                                             GetEtatLecture()
+                                                             GetEtatRechercheInformations()
+                                                             GetGouts()
+                                                             GetPlusGrosGenres()
+                                                         End Sub))
 
 
         ' The worker starts before the real dialog replaces pd_wait and is shown. Waiting until it
@@ -490,8 +494,8 @@ Public Class Statistiques
         pd_wait.ShowDialog()
     End Sub
     ''' <summary>
-    ''' CheckForIllegalCrossThreadCalls is Shared. Turning it off lets GetStatistiques fill controls
-    ''' from its worker thread, and it also stays off for every control in the process.
+    ''' CheckForIllegalCrossThreadCalls is Shared: turned off here, it stays off for every control
+    ''' in the process.
     ''' </summary>
     Private Sub Statistiques_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Va permettre d'afficher l'avancement de l'actualisation des films

@@ -147,7 +147,11 @@ Public Class RecherchesEtStatistiquesTests
     <Fact>
     Public Sub LesStatistiquesComptentLesFiches()
         Dim stats As New Statistiques()
+        ' The charts fill their labels on the window's thread, not on the worker's.
+        Dim fils As New List(Of Threading.Thread)
+        AddHandler Ctl(Of Label)(stats, "L_NbDivXVert").TextChanged, Sub() fils.Add(Threading.Thread.CurrentThread)
         Montrer(stats, Sub() stats.Close())
+        Assert.Equal({Threading.Thread.CurrentThread}, fils)
 
         Assert.Equal("Films déjà vus: 2 soit 40%", Ctl(Of Label)(stats, "L_NbDivXVert").Text)
         Assert.Equal("Films jamais vus: 3 soit 60%", Ctl(Of Label)(stats, "L_NbDivXRouge").Text)
