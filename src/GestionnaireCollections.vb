@@ -20,8 +20,8 @@ Public Class GestionnaireCollections
 
     Private Sub GestionnaireCollections_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' UpdateStatusCollection runs on its own thread and writes ListView items and controls
-        ' directly; with this check on, those writes would throw InvalidOperationException.
+        ' UpdateStatusCollection runs on its own thread and changes the ListView items and
+        ' controls through Invoke; the cross-thread check stays off, as in the other windows.
         System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
         CenterToScreen()
         DisplayPopupActualiseStatusCollection(False)
@@ -132,14 +132,20 @@ Public Class GestionnaireCollections
 
     Private Sub UpdateStatusCollection()
 
-        Me.DisplayPopupActualiseStatusCollection(True)
-        Me.P_Actualise.Enabled = False
-
+        ' The controls are read and changed on the UI thread, through the list's Invoke, which
+        ' reaches that thread even while Load runs (Mono runs the form's Invoke on the caller
+        ' then). The scan goes through the items listed when it starts: a list cleared and
+        ' refilled meanwhile gets its own scan.
         ' Any exception ends the pass silently; items not yet reached keep the
         ' "(Actualisation...)" placeholder and their orange colour.
         Try
+            Me.LV_Collections.Invoke(New MethodInvoker(Sub()
+                                                           Me.DisplayPopupActualiseStatusCollection(True)
+                                                           Me.P_Actualise.Enabled = False
+                                                       End Sub))
+
             ' Mise à jour de l'info
-            For Each l As ListViewItem In Me.LV_Collections.Items
+            For Each l As ListViewItem In Me.LV_Collections.Invoke(New Func(Of ListViewItem())(Function() Me.LV_Collections.Items.Cast(Of ListViewItem)().ToArray()))
 
                 ' ToolTipText holds the full path and is the key every handler in this form passes
                 ' to CM; the item text is only a shortened label.
@@ -159,8 +165,10 @@ Public Class GestionnaireCollections
                 ' The placeholder written in GetCollections is swapped for the result, e.g.
                 ' "(Actualisation...)" becomes "(12 films)"; SetColorCollection then reads this
                 ' same text to pick the colour.
-                l.Text = l.Text.Replace("(Actualisation...)", info)
-                SetColorCollection(l)
+                Me.LV_Collections.Invoke(New MethodInvoker(Sub()
+                                                               l.Text = l.Text.Replace("(Actualisation...)", info)
+                                                               SetColorCollection(l)
+                                                           End Sub))
 
             Next
         Catch ex As Exception
@@ -168,9 +176,14 @@ Public Class GestionnaireCollections
         End Try
 
         ' Runs after the Try, so the refresh button and progress bar come back even when the scan
-        ' failed.
-        Me.P_Actualise.Enabled = True
-        Me.DisplayPopupActualiseStatusCollection(False)
+        ' failed; a window closed meanwhile takes no more Invoke.
+        Try
+            Me.LV_Collections.Invoke(New MethodInvoker(Sub()
+                                                           Me.P_Actualise.Enabled = True
+                                                           Me.DisplayPopupActualiseStatusCollection(False)
+                                                       End Sub))
+        Catch ex As Exception
+        End Try
 
     End Sub
 

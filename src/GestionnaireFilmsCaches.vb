@@ -54,7 +54,9 @@ Public Class GestionnaireFilmsCaches
         Dim isThereFilmsHided As Boolean = False
         Dim search As String = TB_Search.Text.ToLower
         films.Clear()
-        LV_Films.Items.Clear()
+        ' The list is changed on the UI thread through its own Invoke, which reaches that thread
+        ' even while Load runs (Mono runs the form's Invoke on the caller then).
+        LV_Films.Invoke(New MethodInvoker(AddressOf LV_Films.Items.Clear))
         autoCompletitionListSearchRapide = New AutoCompleteStringCollection
 
         For Each f As Film In allFilms
@@ -70,16 +72,16 @@ Public Class GestionnaireFilmsCaches
             ' The path in the tooltip is what GetFilmForListViewItem matches on.
             Dim lvi As New ListViewItem(nom, 0, GetListViewGroupForFilm(f.Genre))
             lvi.ToolTipText = f.Path
-            LV_Films.Items.Add(lvi)
+            LV_Films.Invoke(New MethodInvoker(Sub() LV_Films.Items.Add(lvi)))
         Next
-        Me.Invoke(New MethodInvoker(AddressOf ApplyCompletionOnRapideSearch))
+        LV_Films.Invoke(New MethodInvoker(AddressOf ApplyCompletionOnRapideSearch))
 
         While pd_wait Is Nothing Or Not pd_wait.Created
             Thread.Sleep(1)
         End While
         pd_wait.ForceClose()
 
-        If Not isThereFilmsHided Then Me.Invoke(New MethodInvoker(AddressOf ShowMessageNoFilmsHideFoundAndExit))
+        If Not isThereFilmsHided Then LV_Films.Invoke(New MethodInvoker(AddressOf ShowMessageNoFilmsHideFoundAndExit))
     End Sub
 
     Private Function GetListViewGroupForFilm(ByVal filmGenre As String) As ListViewGroup
@@ -112,8 +114,8 @@ Public Class GestionnaireFilmsCaches
     End Sub
 
     Private Sub GestionnaireFilmsCaches_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Turns off the WinForms check on control access from other threads, since the hidden
-        ' films are loaded on a worker thread.
+        ' The hidden films are loaded on a worker thread, which changes the controls through
+        ' Invoke; the check on control access from other threads stays off, as in the other windows.
         Control.CheckForIllegalCrossThreadCalls = False
         Me.isUpdateListFilmRequired = False
         InitListView()

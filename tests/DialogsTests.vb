@@ -145,6 +145,9 @@ Public Class DialogsTests
 
         Dim dlg As New GestionnaireFilmsCaches(dossier)
         Dim liste As ListView = Ctl(Of ListView)(dlg, "LV_Films")
+        ' The list is filled on the window's thread, not on the search's.
+        Dim fils As New List(Of Threading.Thread)
+        AddHandler liste.Invalidated, Sub() fils.Add(Threading.Thread.CurrentThread)
         Dim caches, trouves As New List(Of String)
         Dim groupe As String = ""
         Montrer(dlg, Sub()
@@ -164,6 +167,7 @@ Public Class DialogsTests
 
         caches.Sort()
         Assert.Equal(New String() {"alien.avi", "brazil.avi"}, caches)
+        Assert.All(fils, Sub(fil) Assert.Same(Threading.Thread.CurrentThread, fil))
         Assert.Equal(New String() {"alien.avi"}, trouves)
         Assert.Equal("Science fiction", groupe)
     End Sub
@@ -174,12 +178,18 @@ Public Class DialogsTests
         Dim desactivee As CollectionFilms = Collection(Path.Combine(HOME_TEST, "Desactivee"), "b.avi")
         DivXManager.CM.EnableCollection(desactivee.GetPath(), False)
         Dim gestionnaire As New GestionnaireCollections()
+        ' The scan of the collections disables its button, then enables it again, on the window's
+        ' thread, not on its own.
+        Dim fils As New List(Of Threading.Thread)
+        AddHandler Ctl(Of Panel)(gestionnaire, "P_Actualise").EnabledChanged, Sub() fils.Add(Threading.Thread.CurrentThread)
         Montrer(gestionnaire, Sub()
                                   Dim liste As ListView = Ctl(Of ListView)(gestionnaire, "LV_Collections")
                                   Assert.NotEqual(Drawing.Color.Gray, liste.ForeColor)
                                   Assert.Equal(Drawing.Color.Gray, liste.Items.Cast(Of ListViewItem)().Single(Function(i) i.ToolTipText = desactivee.GetPath()).ForeColor)
+                                  Attendre(Function() fils.Count = 2)
                                   gestionnaire.Close()
                               End Sub)
+        Assert.Equal({Threading.Thread.CurrentThread, Threading.Thread.CurrentThread}, fils)
     End Sub
 
     <Fact>
