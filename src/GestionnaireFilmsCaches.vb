@@ -54,9 +54,7 @@ Public Class GestionnaireFilmsCaches
         Dim isThereFilmsHided As Boolean = False
         Dim search As String = TB_Search.Text.ToLower
         films.Clear()
-        ' The list is changed on the UI thread through its own Invoke, which reaches that thread
-        ' even while Load runs (Mono runs the form's Invoke on the caller then).
-        LV_Films.Invoke(New MethodInvoker(AddressOf LV_Films.Items.Clear))
+        Dim itemsCaches As New List(Of ListViewItem)
         autoCompletitionListSearchRapide = New AutoCompleteStringCollection
 
         For Each f As Film In allFilms
@@ -72,9 +70,15 @@ Public Class GestionnaireFilmsCaches
             ' The path in the tooltip is what GetFilmForListViewItem matches on.
             Dim lvi As New ListViewItem(nom, 0, GetListViewGroupForFilm(f.Genre))
             lvi.ToolTipText = f.Path
-            LV_Films.Invoke(New MethodInvoker(Sub() LV_Films.Items.Add(lvi)))
+            itemsCaches.Add(lvi)
         Next
-        LV_Films.Invoke(New MethodInvoker(AddressOf ApplyCompletionOnRapideSearch))
+        ' The list is refilled on the UI thread through its own Invoke, which reaches that thread
+        ' even while Load runs (Mono runs the form's Invoke on the caller then).
+        LV_Films.Invoke(New MethodInvoker(Sub()
+                                              LV_Films.Items.Clear()
+                                              LV_Films.Items.AddRange(itemsCaches.ToArray())
+                                              ApplyCompletionOnRapideSearch()
+                                          End Sub))
 
         While pd_wait Is Nothing Or Not pd_wait.Created
             Thread.Sleep(1)

@@ -51,12 +51,13 @@ Public Class RechercheAutomatiqueInformationsFilms
         End If
 
         filmsToSearch = New ObjectModel.Collection(Of Film)
+        ' The selection is read once, on the main window's thread.
+        Dim selection As ListViewItem() = dm.Invoke(New Func(Of ListViewItem())(Function() dm.LV_Films.SelectedItems.Cast(Of ListViewItem)().ToArray()))
         For Each film1 As Film In DivXManager.films
             ' Items in the main list carry the film UUID in ToolTipText, while items in this
             ' dialog carry the Path. A film is added once for each selected item that matches it.
-            ' The selection is read on the main window's thread.
             If searchInformationsFilms_onlySelected = True Then
-                For Each itemSelected As ListViewItem In dm.Invoke(New Func(Of ListViewItem())(Function() dm.LV_Films.SelectedItems.Cast(Of ListViewItem)().ToArray()))
+                For Each itemSelected As ListViewItem In selection
                     Dim itemDuFilm As String = itemSelected.ToolTipText
                     If itemDuFilm = film1.UUID Then
                         filmsToSearch.Add(film1)
