@@ -40,6 +40,7 @@ Public Class DemarrageEtBaseDeDonneesTests
     ''' </summary>
     Private Sub AvecReponses(action As Action, Optional repondre As Action(Of Form) = Nothing)
         Dim vues As New List(Of Form)
+        Dim erreurs As New List(Of Exception)
         Dim minuterie As New Timer With {.Interval = 50}
         AddHandler minuterie.Tick,
             Sub()
@@ -52,7 +53,16 @@ Public Class DemarrageEtBaseDeDonneesTests
                         Dim bouton As Button = If(boutons.FirstOrDefault(Function(b) b.Text = "Yes"), boutons.First(Function(b) b.Text = "OK"))
                         f.BeginInvoke(New MethodInvoker(Sub() bouton.PerformClick()))
                     ElseIf repondre IsNot Nothing Then
-                        f.BeginInvoke(New MethodInvoker(Sub() repondre(f)))
+                        ' BeginInvoke keeps an exception to itself: a failed Assert closes the dialog,
+                        ' which would else stay open, and fails the test below.
+                        f.BeginInvoke(New MethodInvoker(Sub()
+                                                            Try
+                                                                repondre(f)
+                                                            Catch ex As Exception
+                                                                erreurs.Add(ex)
+                                                                f.Close()
+                                                            End Try
+                                                        End Sub))
                     End If
                 Next
             End Sub
@@ -62,6 +72,7 @@ Public Class DemarrageEtBaseDeDonneesTests
         Finally
             minuterie.Dispose()
         End Try
+        If erreurs.Count > 0 Then Throw erreurs(0)
     End Sub
 
     Private Shared Sub Montrer(dlg As Form, actionsUtilisateur As Action)
@@ -245,12 +256,9 @@ Public Class DemarrageEtBaseDeDonneesTests
             AvecReponses(Sub() Attendre(Function() montrees.ContainsKey(nouvelle) AndAlso aJour.MiseAJourStatus <> MiseAJour.MISE_A_JOUR_SEARCHING, 60),
                          Sub(f)
                              montrees(f) = {Ctl(Of Label)(f, "L_NouvelleVersionNumber").Text}.Concat(Ctl(Of TreeView)(f, "TV_ChangeLog").Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text.Trim())).ToArray()
-                             ' Its download, here through a port where no server answers, fails:
-                             ' that is said, and nothing is installed.
-                             Dim ferme As New Sockets.TcpListener(IPAddress.Loopback, 0)
-                             ferme.Start()
-                             ferme.Stop()
-                             ProxyDuFil.Adresse.Value = New Uri("http://127.0.0.1:" & CType(ferme.LocalEndpoint, IPEndPoint).Port)
+                             ' Its download, here to a path that a folder takes, fails: that is
+                             ' said, and nothing is installed.
+                             Directory.CreateDirectory(Var.DIRECTORY_DB_MAIN & "\DM_MAJ.exe")
                              Ctl(Of Button)(f, "Bt_Telecharger").PerformClick()
                              Attendre(Function() messages.Count > 0 AndAlso Ctl(Of Panel)(f, "P_InfoDownloadMAJ").Visible = False)
                              f.Close()
